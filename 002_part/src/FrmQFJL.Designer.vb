@@ -1,0 +1,20 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmQFJL
+    Inherits System.Windows.Forms.Form
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblZT As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cboBJ As CCWin.SkinControl.SkinComboBox
+    Friend WithEvents btnClose As CCWin.SkinControl.SkinButton
+    Friend WithEvents btnFind As CCWin.SkinControl.SkinButton
+    Friend WithEvents dgvInfo As CCWin.SkinControl.SkinDataGridView
+    Friend WithEvents btnExcel As CCWin.SkinControl.SkinButton
+    Friend WithEvents cboPark As CCWin.SkinControl.SkinComboBox
+End Class

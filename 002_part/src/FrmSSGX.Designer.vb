@@ -1,0 +1,24 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmSSGX
+    Inherits System.Windows.Forms.Form
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents pgbJD As System.Windows.Forms.ProgressBar
+    Friend WithEvents lblZT As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents txtPY As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblZW As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cboPark As CCWin.SkinControl.SkinComboBox
+    Friend WithEvents dgvInfo As CCWin.SkinControl.SkinDataGridView
+    Friend WithEvents btnPrint As CCWin.SkinControl.SkinButton
+    Friend WithEvents btnClose As CCWin.SkinControl.SkinButton
+    Friend WithEvents btnExcel As CCWin.SkinControl.SkinButton
+    Friend WithEvents btnFind As CCWin.SkinControl.SkinButton
+    Friend WithEvents cboTeacher As CCWin.SkinControl.SkinComboBox
+End Class

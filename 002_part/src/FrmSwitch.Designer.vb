@@ -1,0 +1,38 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmSwitch
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtPwd As System.Windows.Forms.TextBox
+    Friend WithEvents lblPwd As System.Windows.Forms.Label
+    Friend WithEvents txtUser As System.Windows.Forms.TextBox
+    Friend WithEvents lblUser As System.Windows.Forms.Label
+    Friend WithEvents txtDbName As System.Windows.Forms.TextBox
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents txtServer As System.Windows.Forms.TextBox
+    Friend WithEvents lblServer As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btnSave As CCWin.SkinControl.SkinButton
+    Friend WithEvents btnExit As CCWin.SkinControl.SkinButton
+    Friend WithEvents cboFY As CCWin.SkinControl.SkinComboBox
+    Friend WithEvents btnTest As CCWin.SkinControl.SkinButton
+    Friend WithEvents cboLX As CCWin.SkinControl.SkinComboBox
+End Class

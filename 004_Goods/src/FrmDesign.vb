@@ -1,0 +1,12 @@
+Public Class FrmDesign
+    Dim rep As gregn6Lib.GridppReport
+    ''' <summary>
+    ''' Only closes the form. This handler itself saves nothing to the template.
+    ''' </summary>
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+
+    End Sub
+
+
+End Class

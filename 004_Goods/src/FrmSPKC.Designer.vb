@@ -1,0 +1,33 @@
+Imports System.ComponentModel
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmSPKC
+    Inherits System.Windows.Forms.Form
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents labTitle As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents dgvInfo As CCWin.SkinControl.SkinDataGridView
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents cboLB As CCWin.SkinControl.SkinComboBox
+    Friend WithEvents rdbMX As RadioButton
+    Friend WithEvents rdbXJ As RadioButton
+    Friend WithEvents lblNR As Label
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents ToolStripLabel2 As ToolStripLabel
+    Friend WithEvents cboKF As ToolStripComboBox
+    Friend WithEvents ToolStripLabel1 As ToolStripLabel
+    Friend WithEvents tsbPY As ToolStripTextBox
+    Friend WithEvents tsbBegin As ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents tsbLR As ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents tsbOut As ToolStripButton
+    Friend WithEvents tsbPrint As ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents tsbClose As ToolStripButton
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+End Class
