@@ -253,7 +253,7 @@ namespace garvoZo {
     [System.Runtime.InteropServices.CoClassAttribute(typeof(TalletraDeviceClass))]
     [System.Runtime.InteropServices.GuidAttribute("E40E7859-321E-4C0E-BA26-70BB18CB943E")]
     [System.Runtime.InteropServices.ComImportAttribute()]
-    public interface ITalletraDevice : TalletraDevice {
+    public partial interface ITalletraDevice : TalletraDevice {
     }
     
     /// <summary>
@@ -410,7 +410,7 @@ namespace garvoZo {
     [System.Runtime.InteropServices.CoClassAttribute(typeof(TalletraFontClass))]
     [System.Runtime.InteropServices.GuidAttribute("ECD66EE8-D928-4D0D-9779-E2FB2A783476")]
     [System.Runtime.InteropServices.ComImportAttribute()]
-    public interface ITalletraFont : TalletraFont {
+    public partial interface ITalletraFont : TalletraFont {
     }
     
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
@@ -431,7 +431,7 @@ namespace garvoZo {
     [System.Runtime.InteropServices.CoClassAttribute(typeof(TalletraFtpClass))]
     [System.Runtime.InteropServices.GuidAttribute("8D7F29C3-B3AF-4001-8A35-706C516BC008")]
     [System.Runtime.InteropServices.ComImportAttribute()]
-    public interface ITalletraFtp : TalletraFtp {
+    public partial interface ITalletraFtp : TalletraFtp {
     }
     
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]

@@ -103,7 +103,9 @@ internal sealed class _ITalletraGlobalEvents_EventProvider : _ITalletraGlobalEve
 
 #region _ITalletraGlobalEvents_Event Member
 
-public void add_DevChange( _ITalletraGlobalEvents_DevChangeEventHandler handler )
+public event _ITalletraGlobalEvents_DevChangeEventHandler DevChange
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -125,12 +127,12 @@ public void add_DevChange( _ITalletraGlobalEvents_DevChangeEventHandler handler 
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		// The remove method needs this cookie for Unadvise to detach exactly this sink.
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_DevChangeDelegate = handler;
+		eventSink.m_DevChangeDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_DevChange( _ITalletraGlobalEvents_DevChangeEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -146,7 +148,7 @@ public void remove_DevChange( _ITalletraGlobalEvents_DevChangeEventHandler handl
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
 				// Delegates match by Equals, so a null handler, or one never added, finds nothing
 				// and the call does nothing.
-				if ( null != eventSink.m_DevChangeDelegate && eventSink.m_DevChangeDelegate.Equals( handler ) )
+				if ( null != eventSink.m_DevChangeDelegate && eventSink.m_DevChangeDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					// Unadvise detaches only this sink's cookie. Other sinks on the same
@@ -170,12 +172,15 @@ public void remove_DevChange( _ITalletraGlobalEvents_DevChangeEventHandler handl
 		}
 	}
 }
+}
 
 /// <summary>
 /// Same steps as add_DevChange, but the handler goes in the IdCard slot and the sink's other slots
 /// stay null.
 /// </summary>
-public void add_IdCard( _ITalletraGlobalEvents_IdCardEventHandler handler )
+public event _ITalletraGlobalEvents_IdCardEventHandler IdCard
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -188,7 +193,7 @@ public void add_IdCard( _ITalletraGlobalEvents_IdCardEventHandler handler )
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_IdCardDelegate = handler;
+		eventSink.m_IdCardDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
@@ -196,7 +201,7 @@ public void add_IdCard( _ITalletraGlobalEvents_IdCardEventHandler handler )
 /// <summary>
 /// Same steps as remove_DevChange, but only sinks whose IdCard slot holds this handler match.
 /// </summary>
-public void remove_IdCard( _ITalletraGlobalEvents_IdCardEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -208,7 +213,7 @@ public void remove_IdCard( _ITalletraGlobalEvents_IdCardEventHandler handler )
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_IdCardDelegate && eventSink.m_IdCardDelegate.Equals( handler ) )
+				if ( null != eventSink.m_IdCardDelegate && eventSink.m_IdCardDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -224,8 +229,11 @@ public void remove_IdCard( _ITalletraGlobalEvents_IdCardEventHandler handler )
 		}
 	}
 }
+}
 
-public void add_Ocr( _ITalletraGlobalEvents_OcrEventHandler handler )
+public event _ITalletraGlobalEvents_OcrEventHandler Ocr
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -238,12 +246,12 @@ public void add_Ocr( _ITalletraGlobalEvents_OcrEventHandler handler )
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_OcrDelegate = handler;
+		eventSink.m_OcrDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_Ocr( _ITalletraGlobalEvents_OcrEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -255,7 +263,7 @@ public void remove_Ocr( _ITalletraGlobalEvents_OcrEventHandler handler )
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_OcrDelegate && eventSink.m_OcrDelegate.Equals( handler ) )
+				if ( null != eventSink.m_OcrDelegate && eventSink.m_OcrDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -271,8 +279,11 @@ public void remove_Ocr( _ITalletraGlobalEvents_OcrEventHandler handler )
 		}
 	}
 }
+}
 
-public void add_Arrival( _ITalletraGlobalEvents_ArrivalEventHandler handler )
+public event _ITalletraGlobalEvents_ArrivalEventHandler Arrival
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -285,12 +296,12 @@ public void add_Arrival( _ITalletraGlobalEvents_ArrivalEventHandler handler )
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_ArrivalDelegate = handler;
+		eventSink.m_ArrivalDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_Arrival( _ITalletraGlobalEvents_ArrivalEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -302,7 +313,7 @@ public void remove_Arrival( _ITalletraGlobalEvents_ArrivalEventHandler handler )
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_ArrivalDelegate && eventSink.m_ArrivalDelegate.Equals( handler ) )
+				if ( null != eventSink.m_ArrivalDelegate && eventSink.m_ArrivalDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -318,8 +329,11 @@ public void remove_Arrival( _ITalletraGlobalEvents_ArrivalEventHandler handler )
 		}
 	}
 }
+}
 
-public void add_Touch( _ITalletraGlobalEvents_TouchEventHandler handler )
+public event _ITalletraGlobalEvents_TouchEventHandler Touch
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -332,12 +346,12 @@ public void add_Touch( _ITalletraGlobalEvents_TouchEventHandler handler )
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_TouchDelegate = handler;
+		eventSink.m_TouchDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_Touch( _ITalletraGlobalEvents_TouchEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -349,7 +363,7 @@ public void remove_Touch( _ITalletraGlobalEvents_TouchEventHandler handler )
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_TouchDelegate && eventSink.m_TouchDelegate.Equals( handler ) )
+				if ( null != eventSink.m_TouchDelegate && eventSink.m_TouchDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -365,8 +379,11 @@ public void remove_Touch( _ITalletraGlobalEvents_TouchEventHandler handler )
 		}
 	}
 }
+}
 
-public void add_MoveDetec( _ITalletraGlobalEvents_MoveDetecEventHandler handler )
+public event _ITalletraGlobalEvents_MoveDetecEventHandler MoveDetec
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -379,12 +396,12 @@ public void add_MoveDetec( _ITalletraGlobalEvents_MoveDetecEventHandler handler 
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_MoveDetecDelegate = handler;
+		eventSink.m_MoveDetecDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_MoveDetec( _ITalletraGlobalEvents_MoveDetecEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -396,7 +413,7 @@ public void remove_MoveDetec( _ITalletraGlobalEvents_MoveDetecEventHandler handl
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_MoveDetecDelegate && eventSink.m_MoveDetecDelegate.Equals( handler ) )
+				if ( null != eventSink.m_MoveDetecDelegate && eventSink.m_MoveDetecDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -412,8 +429,11 @@ public void remove_MoveDetec( _ITalletraGlobalEvents_MoveDetecEventHandler handl
 		}
 	}
 }
+}
 
-public void add_Biokey( _ITalletraGlobalEvents_BiokeyEventHandler handler )
+public event _ITalletraGlobalEvents_BiokeyEventHandler Biokey
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -426,12 +446,12 @@ public void add_Biokey( _ITalletraGlobalEvents_BiokeyEventHandler handler )
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_BiokeyDelegate = handler;
+		eventSink.m_BiokeyDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_Biokey( _ITalletraGlobalEvents_BiokeyEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -443,7 +463,7 @@ public void remove_Biokey( _ITalletraGlobalEvents_BiokeyEventHandler handler )
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_BiokeyDelegate && eventSink.m_BiokeyDelegate.Equals( handler ) )
+				if ( null != eventSink.m_BiokeyDelegate && eventSink.m_BiokeyDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -459,8 +479,11 @@ public void remove_Biokey( _ITalletraGlobalEvents_BiokeyEventHandler handler )
 		}
 	}
 }
+}
 
-public void add_TemplOcr( _ITalletraGlobalEvents_TemplOcrEventHandler handler )
+public event _ITalletraGlobalEvents_TemplOcrEventHandler TemplOcr
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -473,12 +496,12 @@ public void add_TemplOcr( _ITalletraGlobalEvents_TemplOcrEventHandler handler )
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_TemplOcrDelegate = handler;
+		eventSink.m_TemplOcrDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_TemplOcr( _ITalletraGlobalEvents_TemplOcrEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -490,7 +513,7 @@ public void remove_TemplOcr( _ITalletraGlobalEvents_TemplOcrEventHandler handler
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_TemplOcrDelegate && eventSink.m_TemplOcrDelegate.Equals( handler ) )
+				if ( null != eventSink.m_TemplOcrDelegate && eventSink.m_TemplOcrDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -506,8 +529,11 @@ public void remove_TemplOcr( _ITalletraGlobalEvents_TemplOcrEventHandler handler
 		}
 	}
 }
+}
 
-public void add_Reader( _ITalletraGlobalEvents_ReaderEventHandler handler )
+public event _ITalletraGlobalEvents_ReaderEventHandler Reader
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -520,12 +546,12 @@ public void add_Reader( _ITalletraGlobalEvents_ReaderEventHandler handler )
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_ReaderDelegate = handler;
+		eventSink.m_ReaderDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_Reader( _ITalletraGlobalEvents_ReaderEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -537,7 +563,7 @@ public void remove_Reader( _ITalletraGlobalEvents_ReaderEventHandler handler )
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_ReaderDelegate && eventSink.m_ReaderDelegate.Equals( handler ) )
+				if ( null != eventSink.m_ReaderDelegate && eventSink.m_ReaderDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -553,8 +579,11 @@ public void remove_Reader( _ITalletraGlobalEvents_ReaderEventHandler handler )
 		}
 	}
 }
+}
 
-public void add_MagneticCard( _ITalletraGlobalEvents_MagneticCardEventHandler handler )
+public event _ITalletraGlobalEvents_MagneticCardEventHandler MagneticCard
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -567,12 +596,12 @@ public void add_MagneticCard( _ITalletraGlobalEvents_MagneticCardEventHandler ha
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_MagneticCardDelegate = handler;
+		eventSink.m_MagneticCardDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_MagneticCard( _ITalletraGlobalEvents_MagneticCardEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -584,7 +613,7 @@ public void remove_MagneticCard( _ITalletraGlobalEvents_MagneticCardEventHandler
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_MagneticCardDelegate && eventSink.m_MagneticCardDelegate.Equals( handler ) )
+				if ( null != eventSink.m_MagneticCardDelegate && eventSink.m_MagneticCardDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -600,8 +629,11 @@ public void remove_MagneticCard( _ITalletraGlobalEvents_MagneticCardEventHandler
 		}
 	}
 }
+}
 
-public void add_ShenZhenTong( _ITalletraGlobalEvents_ShenZhenTongEventHandler handler )
+public event _ITalletraGlobalEvents_ShenZhenTongEventHandler ShenZhenTong
+{
+add
 {
 	_ITalletraGlobalEvents_SinkHelper eventSink;
 	int cookie;
@@ -614,12 +646,12 @@ public void add_ShenZhenTong( _ITalletraGlobalEvents_ShenZhenTongEventHandler ha
 		cookie = 0;
 		m_ConnectionPoint.Advise( eventSink, out cookie );
 		eventSink.m_dwCookie = cookie;
-		eventSink.m_ShenZhenTongDelegate = handler;
+		eventSink.m_ShenZhenTongDelegate = value;
 		m_aEventSinkHelpers.Add( eventSink );
 	}
 }
 
-public void remove_ShenZhenTong( _ITalletraGlobalEvents_ShenZhenTongEventHandler handler )
+remove
 {
 	int index, count;
 	_ITalletraGlobalEvents_SinkHelper eventSink;
@@ -631,7 +663,7 @@ public void remove_ShenZhenTong( _ITalletraGlobalEvents_ShenZhenTongEventHandler
 			for ( index = 0; index < count; ++index )
 			{
 				eventSink = (_ITalletraGlobalEvents_SinkHelper) m_aEventSinkHelpers[index];
-				if ( null != eventSink.m_ShenZhenTongDelegate && eventSink.m_ShenZhenTongDelegate.Equals( handler ) )
+				if ( null != eventSink.m_ShenZhenTongDelegate && eventSink.m_ShenZhenTongDelegate.Equals( value ) )
 				{
 					m_aEventSinkHelpers.RemoveAt( index );
 					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
@@ -646,6 +678,7 @@ public void remove_ShenZhenTong( _ITalletraGlobalEvents_ShenZhenTongEventHandler
 			}
 		}
 	}
+}
 }
 
 #endregion

@@ -485,5 +485,18 @@ namespace garvoZo
         [DispId(114), MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string GetKeyFromSoftDog([In] int len);
+
+        // Events of the source interface _ITalletraGlobalEvents.
+        public virtual extern event _ITalletraGlobalEvents_DevChangeEventHandler DevChange;
+        public virtual extern event _ITalletraGlobalEvents_IdCardEventHandler IdCard;
+        public virtual extern event _ITalletraGlobalEvents_OcrEventHandler Ocr;
+        public virtual extern event _ITalletraGlobalEvents_ArrivalEventHandler Arrival;
+        public virtual extern event _ITalletraGlobalEvents_TouchEventHandler Touch;
+        public virtual extern event _ITalletraGlobalEvents_MoveDetecEventHandler MoveDetec;
+        public virtual extern event _ITalletraGlobalEvents_BiokeyEventHandler Biokey;
+        public virtual extern event _ITalletraGlobalEvents_TemplOcrEventHandler TemplOcr;
+        public virtual extern event _ITalletraGlobalEvents_ReaderEventHandler Reader;
+        public virtual extern event _ITalletraGlobalEvents_MagneticCardEventHandler MagneticCard;
+        public virtual extern event _ITalletraGlobalEvents_ShenZhenTongEventHandler ShenZhenTong;
     }
 }

@@ -5,10 +5,8 @@ namespace garvoZo
     /// vtable, so members must stay in this exact order. Inserting, removing or reordering one
     /// shifts every later slot and calls the wrong native method.
     /// </summary>
-    [global::System.Runtime.InteropServices.ComImportAttribute()]
-    [global::System.Runtime.InteropServices.GuidAttribute("25519945-1DE4-484F-98AB-03D923F23B2C")]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
-    public interface ITalletraDevice
+    public partial interface ITalletraDevice
     {
         /// <summary>
         /// Each DispId must match the type library. Late-bound IDispatch callers use it instead of
@@ -168,10 +166,8 @@ namespace garvoZo
     /// This interface uses the same dual, non-extensible layout as ITalletraDevice, so its member
     /// order is fixed as well.
     /// </summary>
-    [global::System.Runtime.InteropServices.ComImportAttribute()]
-    [global::System.Runtime.InteropServices.GuidAttribute("5AE529AC-DC9B-4302-AD18-25345168D61F")]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
-    public interface ITalletraFont
+    public partial interface ITalletraFont
     {
         /// <summary>
         /// This releases the native font object through its own method; dropping the managed
@@ -185,10 +181,8 @@ namespace garvoZo
     /// <summary>
     /// This has the same dual vtable layout, so member order must be kept.
     /// </summary>
-    [global::System.Runtime.InteropServices.ComImportAttribute()]
-    [global::System.Runtime.InteropServices.GuidAttribute("0C36E18A-6483-43C7-98CC-63B71729C092")]
     [global::System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
-    public interface ITalletraFtp
+    public partial interface ITalletraFtp
     {
         [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [global::System.Runtime.InteropServices.DispIdAttribute(1)]
@@ -235,6 +229,10 @@ namespace garvoZo
     [global::System.Runtime.InteropServices.ClassInterfaceAttribute(global::System.Runtime.InteropServices.ClassInterfaceType.None)]
     public class TalletraViewClass : ITalletraView, TalletraView, _ITalletraViewEvents_Event
     {
+        // Events of the source interface _ITalletraViewEvents.
+        public virtual extern event _ITalletraViewEvents_VideoAttachEventHandler VideoAttach;
+        public virtual extern event _ITalletraViewEvents_ViewEventHandler View;
+        
         
         /// <summary>
         /// The extern InternalCall members of this class carry no managed body. The runtime
