@@ -47,7 +47,7 @@ display() { [ -n "$DISPLAY" ] || { export DISPLAY=:99; pgrep -f "Xvfb :99" >/dev
 case "${1:-app}" in
   db) up; makedb kindergarten ;;
   resetdb) up; makedb kindergarten drop ;;
-  testdb) up; makedb kindergarten_test drop ;;
+  testdb) up; makedb ${TESTDB:-kindergarten_test} drop ;;
   test) up; display; dotnet build Kindergarten.sln && dotnet test tests/tests.vbproj --no-build ;;
   app|restore)
     up; makedb kindergarten

@@ -11,9 +11,21 @@ create function dbo.len(text) returns integer language sql immutable as 'select 
 create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
 -- == issue 3: data layer ==
+
+
 -- == issue 5: 003 forms ==
+
+
 -- == issue 6: goods ==
+
+
 -- == issue 7: 002 forms A-G ==
+
+
 -- == issue 8: 002 forms J-R ==
+
+
 -- == issue 9: 002 forms S-Z ==
+
+
 -- == issue 10: device ==

@@ -24,7 +24,7 @@ Public Module TestDb
         Dim p = Process.Start(New ProcessStartInfo("bash", "start.sh testdb") With {.WorkingDirectory = Root, .UseShellExecute = False})
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
-        WriteSetXML("kinder", "kinder", "54329", "kindergarten_test", "127.0.0.1", Environment.GetEnvironmentVariable("COMPUTERNAME"))
+        WriteSetXML("kinder", "kinder", "54329", If(Environment.GetEnvironmentVariable("TESTDB"), "kindergarten_test"), "127.0.0.1", Environment.GetEnvironmentVariable("COMPUTERNAME"))
         ready = True
     End Sub
 
