@@ -23,6 +23,22 @@ create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
 
 -- == issue 8: 002 forms J-R ==
+-- pupils, with their attendance, overtime, fees and settlements (FrmKQJL, FrmJBCX, FrmLRFY, FrmQZSH, FrmJZCX)
+create table dbo.T_YE (ID serial primary key, XM text, PY text, SFZH text, NJ text, BJ text);
+create table dbo.T_KQ (ID serial primary key, YEID int references dbo.T_YE, RQ date, ZT text);
+create table dbo.T_JB (ID serial primary key, YEID int references dbo.T_YE, RQ date, XS numeric(6,1), BZ text);
+create table dbo.T_JZ (LSH text primary key, YEID int references dbo.T_YE, RQ date, JE numeric(12,2), ZFFS text);
+create table dbo.T_FY (ID serial primary key, YEID int references dbo.T_YE, RQ date, XM text, JE numeric(12,2), LSH text references dbo.T_JZ);
+-- staff archive, wage standards and wages (FrmJGDA, FrmJGGZ)
+create table dbo.T_Staff (ID serial primary key, BM text, XM text, XB text, CSRQ date, SFZH text, Dept text, ZW text,
+  RYRQ date, ZT text, SJ text, BZ text, GRJJ text, LW text);
+create table dbo.T_WageStd (ID serial primary key, MC text, JE numeric(12,2));
+create table dbo.T_Wage (ID serial primary key, StaffID int references dbo.T_Staff on delete cascade, RQ date, GZBZ text, JE numeric(12,2), BZ text);
+-- income and expense items, LB 收入 or 支出 (FrmQTSZ)
+create table dbo.T_SZXM (ID serial primary key, MC text, LB text);
+-- diaries (FrmRJGL)
+create table dbo.T_RJ (ID serial primary key, Park text, LB text, RQ date, BT text, ZW text, SXR text);
+
 
 
 -- == issue 9: 002 forms S-Z ==

@@ -38,4 +38,22 @@ Partial Public Class FrmJBCX
 
     End Sub
 
+    Private Sub FrmJBCX_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        FillNJBJ(cboNJ, cboBJ)
+        SetQueryMode()
+    End Sub
+
+    ''' <summary>
+    ''' Enables only the input of the chosen filter, then lists the overtime of the pupils it picks.
+    ''' </summary>
+    Private Sub SetQueryMode()
+        cboBJ.Enabled = rdbBJ.Checked
+        cboNJ.Enabled = rdbNJ.Checked
+        txtXM.Enabled = rdbXM.Checked
+        strSql = "select y.XM as 姓名, y.NJ as 年级, y.BJ as 班级, j.RQ as 日期, j.XS as 时数, j.BZ as 备注 from T_JB j join T_YE y on y.ID=j.YEID" &
+            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by j.RQ, y.XM"
+        dtInfo = DB.GetDataTable(strSql)
+        dgvInfo.DataSource = dtInfo
+    End Sub
+
 End Class

@@ -125,4 +125,93 @@ Public Class FrmJGDA
 
 
 #End Region
+
+#Region "方法"
+
+    ''' <summary>
+    ''' 档案字段: T_Staff 的列, 与 Fields 的控件一一对应
+    ''' </summary>
+    Private Shared ReadOnly strCols() As String = {"BM", "XM", "XB", "CSRQ", "SFZH", "Dept", "ZW", "RYRQ", "ZT", "SJ", "BZ", "GRJJ", "LW"}
+
+    ''' <summary>
+    ''' 正在修改的记录
+    ''' </summary>
+    Private strID As String
+
+    Private Function Fields() As Control()
+        Return New Control() {txtBM, txtXM, cboXB, dtpCSRQ, txtSFZH, cboBM, txtZW, dtpRYRQ, cboZT, txtSJ, txtBZ, rtbGRJJ, rtbLW}
+    End Function
+
+    ''' <summary>
+    ''' 查询: 按状态、姓名或编号
+    ''' </summary>
+    Private Sub QueryInfo()
+        Dim strWhere As String = ""
+        If rdbZT.Checked Then strWhere = " where ZT='" & Replace(cboCXZT.Text, "'", "''") & "'"
+        If rdbXM.Checked Then strWhere = " where XM like '%" & Replace(txtCXXM.Text, "'", "''") & "%'"
+        If rdbBM.Checked Then strWhere = " where BM like '%" & Replace(txtCXXM.Text, "'", "''") & "%'"
+        dtInfo = DB.GetDataTable("select ID, BM as 编号, XM as 姓名, XB as 性别, Dept as 部门, ZW as 职务, ZT as 状态 from T_Staff" & strWhere & " order by BM")
+        dtInfo.Columns("ID").ColumnMapping = MappingType.Hidden
+        dgvInfo.DataSource = dtInfo
+    End Sub
+
+    ''' <summary>
+    ''' 新增: 清空档案, 待保存
+    ''' </summary>
+    Private Sub AddInfo(ByVal sender As Object, ByVal e As EventArgs)
+        blnState = True
+        For Each c As Control In Fields()
+            If TypeOf c Is DateTimePicker Then CType(c, DateTimePicker).Value = Today Else c.Text = ""
+        Next
+        pnlInfo.Enabled = True
+        txtBM.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' 修改: 选中记录的档案, 待保存
+    ''' </summary>
+    Private Sub EditInfo(ByVal sender As Object, ByVal e As EventArgs)
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        blnState = False
+        strID = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView)("ID").ToString
+        Dim dr As DataRow = DB.GetDataTable("select * from T_Staff where ID=" & strID).Rows(0)
+        Dim ctls() As Control = Fields()
+        For i As Integer = 0 To ctls.Length - 1
+            If TypeOf ctls(i) Is DateTimePicker Then
+                If Not IsDBNull(dr(strCols(i))) Then CType(ctls(i), DateTimePicker).Value = dr(strCols(i))
+            Else
+                ctls(i).Text = dr(strCols(i)).ToString
+            End If
+        Next
+        pnlInfo.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' 删除选中记录
+    ''' </summary>
+    Private Sub DeleteInfo(ByVal sender As Object, ByVal e As EventArgs)
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        DB.ExecuteNonQuery("delete from T_Staff where ID=" & CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView)("ID").ToString)
+        QueryInfo()
+    End Sub
+
+    ''' <summary>
+    ''' 保存: 新增插入, 修改更新
+    ''' </summary>
+    Private Sub SaveInfo(ByVal sender As Object, ByVal e As EventArgs)
+        Dim ctls() As Control = Fields()
+        Dim vals(ctls.Length - 1) As String
+        For i As Integer = 0 To ctls.Length - 1
+            vals(i) = "'" & Replace(If(TypeOf ctls(i) Is DateTimePicker, CType(ctls(i), DateTimePicker).Value.ToString("yyyy-MM-dd"), ctls(i).Text), "'", "''") & "'"
+        Next
+        If blnState Then
+            DB.ExecuteNonQuery("insert into T_Staff(" & String.Join(",", strCols) & ") values(" & String.Join(",", vals) & ")")
+        Else
+            DB.ExecuteNonQuery("update T_Staff set " & String.Join(",", strCols.Select(Function(c, i) c & "=" & vals(i))) & " where ID=" & strID)
+        End If
+        pnlInfo.Enabled = False
+        QueryInfo()
+    End Sub
+
+#End Region
 End Class

@@ -31,4 +31,17 @@ Public Class FrmJZCX
     Private Sub btnFind_Click(sender As System.Object, e As System.EventArgs) Handles btnFind.Click
         RefreshList()
     End Sub
+
+    Private Sub FrmJZCX_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        FillNJBJ(cboNJ, cboBJ)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the settlements of the pupils that the chosen filter picks within the dates.
+    ''' </summary>
+    Private Sub RefreshList()
+        Dt = DB.GetDataTable("select j.LSH as 流水号, y.XM as 姓名, y.NJ as 年级, y.BJ as 班级, j.RQ as 结账日期, j.JE as 金额, j.ZFFS as 支付方式 from T_JZ j join T_YE y on y.ID=j.YEID" &
+            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by j.RQ, j.LSH")
+        dgvInfo.DataSource = Dt
+    End Sub
 End Class

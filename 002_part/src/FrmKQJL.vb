@@ -105,4 +105,18 @@ Partial Public Class FrmKQJL
     Private Sub dtpEnd_CloseUp(ByVal sender As System.Object, ByVal e As System.EventArgs)
         QueryInfo()
     End Sub
+
+    Private Sub FrmKQJL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        FillNJBJ(cboNJ, cboBJ)
+        QueryInfo()
+    End Sub
+
+    ''' <summary>
+    ''' Attendance of the chosen class, grade or name within the dates.
+    ''' </summary>
+    Private Sub QueryInfo()
+        dtZqInfo = DB.GetDataTable("select y.XM as 姓名, y.NJ as 年级, y.BJ as 班级, k.RQ as 日期, k.ZT as 考勤 from T_KQ k join T_YE y on y.ID=k.YEID" &
+            QueryWhere("k.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by k.RQ, y.XM")
+        dgvInfo.DataSource = dtZqInfo
+    End Sub
 End Class
