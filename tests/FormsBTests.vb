@@ -64,4 +64,91 @@ Public Class FormsBTests
         Assert.Equal(0L, New Database().ExecuteScalar("select count(*) from T_Staff"))
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub OvertimeAndSettlementFilters()
+        Seed()
+        TestDb.Exec("insert into T_JZ(LSH,YEID,RQ,JE,ZFFS) values('S0901',901,'2024-05-10',1100,'现金'),('S0902',902,'2024-05-11',800,'微信')")
+        Dim jb = TestDb.Show(New FrmJBCX)
+        May(jb.dtpBegin, jb.dtpEnd)
+        jb.cboBJ.SelectedItem = "中一班"
+        jb.rdbBJ.Checked = True
+        Assert.False(jb.txtXM.Enabled)
+        Assert.Equal(1.5D, CDec(jb.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("时数").Value))
+        jb.rdbXM.Checked = True
+        jb.txtXM.Text = "张"
+        Assert.Equal("张小明", jb.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("姓名").Value)
+        jb.Close()
+        Dim jz = TestDb.Show(New FrmJZCX)
+        May(jz.dtpBegin, jz.dtpEnd)
+        jz.rdbNJ.Checked = True
+        jz.cboNJ.SelectedItem = "小班"
+        jz.btnFind.PerformClick()
+        Assert.Equal("S0901", jz.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("流水号").Value)
+        jz.dtpEnd.Value = #5/10/2024#
+        jz.rdbXM.Checked = True
+        Assert.Equal("S0901", jz.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("流水号").Value)
+        jz.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IncomeAndExpenseItems()
+        TestDb.Exec("insert into T_SZXM(MC,LB) values('捐赠','收入'),('租金','收入'),('水电','支出')")
+        Dim frm = TestDb.Show(New FrmQTSZ)
+        Assert.Equal({"捐赠", "租金"}, frm.cboSZ.Items.Cast(Of String)())
+        frm.rdbZC.Checked = True
+        Assert.Equal({"水电"}, frm.cboSZ.Items.Cast(Of String)())
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FindByPinyinAndSettle()
+        Seed()
+        Dim frm = TestDb.Show(New FrmQZSH)
+        May(frm.dtpBegin, frm.dtpEnd)
+        frm.txtPY.Text = "ZX"
+        Assert.Equal(1100D, CDec(frm.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("未结金额").Value))
+        frm.cboZFFS.Text = "微信"
+        frm.btnJZ.PerformClick()
+        Assert.Equal(0, frm.dgvInfo.Rows.Count)
+        Dim jz = New Database().GetDataTable("select j.JE, j.ZFFS, (select count(*) from T_FY f where f.LSH=j.LSH) n from T_JZ j where j.YEID=901 and j.RQ=current_date").Rows(0)
+        Assert.Equal(1100D, CDec(jz("JE")))
+        Assert.Equal("微信", jz("ZFFS"))
+        Assert.Equal(2L, jz("n"))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DiaryShowsTheClickedRow()
+        TestDb.Exec("insert into T_RJ(Park,LB,RQ,BT,ZW,SXR) values('东园','校园日记','2024-05-02','春游','去公园','王老师'),('东园','校园日记','2024-05-01','开学','第一天','李老师'),('西园','校园日记','2024-05-03','运动会','跑步','赵老师')")
+        Dim frm = TestDb.Show(New FrmRJGL)
+        frm.cboPark.SelectedItem = "东园"
+        Assert.Equal(2, frm.dgvInfo.Rows.Count)
+        frm.dgvInfo.CurrentCell = frm.dgvInfo.Rows(1).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(frm.dgvInfo, {New DataGridViewCellEventArgs(0, 1)})
+        Assert.Equal("开学", frm.txtBT.Text)
+        Assert.Equal("第一天", frm.txtZW.Text)
+        Assert.Equal("李老师", frm.cboSXR.Text)
+        Assert.Equal(#5/1/2024#, frm.dtpDate.Value)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ParkEnterMovesToTheNextField()
+        Dim frm = TestDb.Show(New FrmPark)
+        Dim enter = Sub(c As Control)
+                        c.Focus()
+                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                            Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+                        Application.DoEvents()
+                    End Sub
+        enter(frm.cboXZ)
+        Assert.Same(frm.cboLJ, frm.ActiveControl)
+        enter(frm.txtTel)
+        Assert.Same(frm.txtAddress, frm.ActiveControl)
+        enter(frm.cboStatus)
+        Assert.Same(frm.txtMC, frm.ActiveControl)
+        frm.Close()
+    End Sub
 End Class

@@ -154,7 +154,6 @@ Partial Class FrmJBCX
         AddHandler Me.Shown, AddressOf Me.FrmJBCX_Shown
     End Sub
 
-
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label

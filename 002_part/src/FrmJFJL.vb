@@ -31,10 +31,10 @@ Partial Public Class FrmJFJL
     End Sub
 
     ''' <summary>
-    ''' No Handles clause, so this runs only when attached with AddHandler. It carries the chain
+    ''' Enter in the minimum-score box; it carries the chain
     ''' from minimum to maximum score.
     ''' </summary>
-    Private Sub txtFractionMin_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtFractionMin_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFractionMin.KeyPress
         setFocus(e, txtFractionMax, Nothing)
     End Sub
 

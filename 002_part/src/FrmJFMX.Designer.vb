@@ -4,6 +4,29 @@ Partial Class FrmJFMX
 
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        '
+        'FrmJFMX
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmJFMX"
+        Me.Text = "积分明细"
+        Me.ResumeLayout(False)
+        AddHandler Me.btnClose.Click, AddressOf Me.btnClose_Click
+    End Sub
+
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents lblZT As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

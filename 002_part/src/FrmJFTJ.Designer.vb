@@ -5,6 +5,28 @@ Partial Class FrmJFTJ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        '
+        'FrmJFTJ
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmJFTJ"
+        Me.Text = "积分统计"
+        Me.ResumeLayout(False)
+        AddHandler Me.btnClose.Click, AddressOf Me.btnClose_Click
+    End Sub
+
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ctmInfo As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents tsmZF As System.Windows.Forms.ToolStripMenuItem

@@ -431,7 +431,6 @@ Partial Class FrmJGDA
         Me.ResumeLayout(False)
     End Sub
 
-
     Friend WithEvents pnlLeft As System.Windows.Forms.Panel
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Tools As System.Windows.Forms.ToolStrip

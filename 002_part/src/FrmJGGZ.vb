@@ -57,4 +57,29 @@ Public Class FrmJGGZ
     End Sub
 #End Region
 
+#Region "加载"
+
+    ''' <summary>
+    ''' Fills the department and wage-standard lists, the tree of departments and their staff, the
+    ''' wage records (dgvInfo) and the staff to be paid (dgvAdd).
+    ''' </summary>
+    Private Sub LoadInit(ByVal sender As Object, ByVal e As EventArgs)
+        tblSource = DB.GetDataTable("select BM as 工号, XM as 姓名, Dept as 部门 from T_Staff where ZT='在职' order by Dept, BM")
+        Dim node As TreeNode = Nothing
+        For Each dr As DataRow In tblSource.Rows
+            If node Is Nothing OrElse node.Text <> dr("部门").ToString Then
+                node = trvInfo.Nodes.Add(dr("部门").ToString)
+                cboBM.Items.Add(node.Text)
+            End If
+            node.Nodes.Add(dr("工号").ToString & " " & dr("姓名").ToString)
+        Next
+        For Each dr As DataRow In DB.GetDataTable("select MC from T_WageStd order by ID").Rows
+            cboGZBZ.Items.Add(dr(0))
+        Next
+        tblMain = DB.GetDataTable("select s.BM as 工号, s.XM as 姓名, s.Dept as 部门, w.RQ as 日期, w.GZBZ as 工资标准, w.JE as 金额, w.BZ as 备注 " &
+            "from T_Wage w join T_Staff s on s.ID=w.StaffID order by w.RQ desc, s.BM")
+        dgvInfo.DataSource = tblMain
+        dgvAdd.DataSource = tblSource
+    End Sub
+#End Region
 End Class

@@ -5,6 +5,34 @@ Partial Class FrmJSGL
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.tools.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'tools
+        '
+        Me.tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tools.Dock = System.Windows.Forms.DockStyle.Top
+        Me.tools.Name = "tools"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'FrmJSGL
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.tools)
+        Me.Name = "FrmJSGL"
+        Me.Text = "教师管理"
+        Me.tools.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
     Friend WithEvents tstName As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
     Friend WithEvents txtBZ As System.Windows.Forms.TextBox

@@ -142,7 +142,6 @@ Partial Class FrmJZCX
         Me.ResumeLayout(False)
     End Sub
 
-
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents dtpEnd As System.Windows.Forms.DateTimePicker
     Friend WithEvents dtpBegin As System.Windows.Forms.DateTimePicker

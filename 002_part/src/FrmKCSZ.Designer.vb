@@ -5,6 +5,35 @@ Partial Class FrmKCSZ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.Tools.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Tools
+        '
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.Tools.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Tools.Name = "Tools"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'FrmKCSZ
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.Tools)
+        Me.Name = "FrmKCSZ"
+        Me.Text = "课程设置"
+        Me.Tools.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        AddHandler Me.tsbClose.Click, AddressOf Me.tsbClose_Click
+    End Sub
+
     Friend WithEvents tslZT As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents timeInfo As System.Windows.Forms.Timer
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel

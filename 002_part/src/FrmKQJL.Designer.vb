@@ -143,7 +143,6 @@ Partial Class FrmKQJL
         AddHandler Me.dtpEnd.CloseUp, AddressOf Me.dtpEnd_CloseUp
     End Sub
 
-
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -74,4 +74,20 @@ Public Class FrmLRFY
     Private Sub tsbClear_Click(ByVal sender As Object, ByVal e As EventArgs)
         tsmClear_Click(Nothing, Nothing)
     End Sub
+
+    ''' <summary>
+    ''' Lists the fee entries of the pupils found by name and, when chosen, class.
+    ''' </summary>
+    Private Sub btnFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFind.Click
+        dtTable1 = DB.GetDataTable("select y.XM as 姓名, y.BJ as 班级, f.RQ as 日期, f.XM as 项目, f.JE as 金额, f.LSH as 流水号 from T_FY f join T_YE y on y.ID=f.YEID" &
+            " where y.XM like '%" & Replace(txtName.Text, "'", "''") & "%'" & If(cboBJ.Text = "", "", " and y.BJ='" & Replace(cboBJ.Text, "'", "''") & "'") & " order by y.XM, f.RQ")
+        dgvInfo.DataSource = dtTable1
+    End Sub
+
+    ''' <summary>
+    ''' Clears the entries from the list; the database keeps them, and Cancel lists them again.
+    ''' </summary>
+    Private Sub tsmClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmClear.Click
+        If dtTable1 IsNot Nothing Then dtTable1.Clear()
+    End Sub
 End Class

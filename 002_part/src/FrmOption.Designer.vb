@@ -4,6 +4,28 @@ Partial Class FrmOption
 
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose1 = New CCWin.SkinControl.SkinButton()
+        Me.SuspendLayout()
+        '
+        'btnClose1
+        '
+        Me.btnClose1.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose1.Name = "btnClose1"
+        Me.btnClose1.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose1.Text = "关闭"
+        '
+        'FrmOption
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose1)
+        Me.Name = "FrmOption"
+        Me.Text = "选项"
+        Me.ResumeLayout(False)
+        AddHandler Me.btnClose1.Click, AddressOf Me.btnClose1_Click
+    End Sub
+
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents lblZT As System.Windows.Forms.Label
     Friend WithEvents TabSF As System.Windows.Forms.TabPage

@@ -5,6 +5,60 @@ Partial Class FrmPartitionSettings
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.txtReceive = New System.Windows.Forms.TextBox()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.lblStatus = New System.Windows.Forms.Label()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
+        Me.Panel2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'txtReceive
+        '
+        Me.txtReceive.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtReceive.Multiline = True
+        Me.txtReceive.Name = "txtReceive"
+        Me.txtReceive.ReadOnly = True
+        Me.txtReceive.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.lblStatus)
+        Me.Panel2.Controls.Add(Me.btnClose)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(500, 40)
+        '
+        'lblStatus
+        '
+        Me.lblStatus.Location = New System.Drawing.Point(10, 12)
+        Me.lblStatus.Name = "lblStatus"
+        Me.lblStatus.Size = New System.Drawing.Size(300, 20)
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(400, 8)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        '
+        'SerialPort1
+        '
+        '
+        'FrmPartitionSettings
+        '
+        Me.ClientSize = New System.Drawing.Size(500, 360)
+        Me.Controls.Add(Me.txtReceive)
+        Me.Controls.Add(Me.Panel2)
+        Me.Name = "FrmPartitionSettings"
+        Me.Text = "分区设置"
+        Me.Panel2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents cboPort As System.Windows.Forms.ComboBox
     Friend WithEvents btnPort As System.Windows.Forms.Button

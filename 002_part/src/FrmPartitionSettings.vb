@@ -34,4 +34,19 @@ Partial Public Class FrmPartitionSettings
             RefreshStatus()
         End Set
     End Property
+
+    ''' <summary>
+    ''' Shows the text received from the partition device.
+    ''' </summary>
+    Private Sub ShowReceive(ByVal str As String)
+        ReceiveStr &= str
+        txtReceive.AppendText(str)
+    End Sub
+
+    ''' <summary>
+    ''' Shows whether the serial port is open.
+    ''' </summary>
+    Private Sub RefreshStatus()
+        lblStatus.Text = SerialPort1.PortName & If(SerialPort1.IsOpen, " 已打开", " 已关闭")
+    End Sub
 End Class

@@ -5,6 +5,18 @@ Partial Class FrmPrintFP
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'FrmPrintFP
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Name = "FrmPrintFP"
+        Me.Text = "打印发票"
+        Me.ResumeLayout(False)
+    End Sub
+
     Friend WithEvents lblID As System.Windows.Forms.Label
     Friend WithEvents txtZL As System.Windows.Forms.TextBox
     Friend WithEvents txtYS As System.Windows.Forms.TextBox

@@ -5,6 +5,18 @@ Partial Class FrmPrintYSF
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'FrmPrintYSF
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Name = "FrmPrintYSF"
+        Me.Text = "打印应收费"
+        Me.ResumeLayout(False)
+    End Sub
+
     Friend WithEvents btn241_14_2 As System.Windows.Forms.Button
     Friend WithEvents btn241_931 As System.Windows.Forms.Button
     Friend WithEvents btn241_14 As System.Windows.Forms.Button

@@ -5,6 +5,84 @@ Partial Class FrmQTSZ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.rdbSR = New System.Windows.Forms.RadioButton()
+        Me.rdbZC = New System.Windows.Forms.RadioButton()
+        Me.cboSZ = New CCWin.SkinControl.SkinComboBox()
+        Me.btnSZ = New CCWin.SkinControl.SkinButton()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.dgvFile = New CCWin.SkinControl.SkinDataGridView()
+        Me.Panel1.SuspendLayout()
+        CType(Me.dgvFile, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.rdbSR)
+        Me.Panel1.Controls.Add(Me.rdbZC)
+        Me.Panel1.Controls.Add(Me.cboSZ)
+        Me.Panel1.Controls.Add(Me.btnSZ)
+        Me.Panel1.Controls.Add(Me.btnClose)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(600, 40)
+        '
+        'rdbSR
+        '
+        Me.rdbSR.Checked = True
+        Me.rdbSR.Location = New System.Drawing.Point(10, 10)
+        Me.rdbSR.Name = "rdbSR"
+        Me.rdbSR.Size = New System.Drawing.Size(55, 22)
+        Me.rdbSR.Text = "收入"
+        '
+        'rdbZC
+        '
+        Me.rdbZC.Location = New System.Drawing.Point(70, 10)
+        Me.rdbZC.Name = "rdbZC"
+        Me.rdbZC.Size = New System.Drawing.Size(55, 22)
+        Me.rdbZC.Text = "支出"
+        '
+        'cboSZ
+        '
+        Me.cboSZ.Location = New System.Drawing.Point(135, 10)
+        Me.cboSZ.Name = "cboSZ"
+        Me.cboSZ.Size = New System.Drawing.Size(160, 20)
+        '
+        'btnSZ
+        '
+        Me.btnSZ.Location = New System.Drawing.Point(305, 7)
+        Me.btnSZ.Name = "btnSZ"
+        Me.btnSZ.Size = New System.Drawing.Size(85, 25)
+        Me.btnSZ.Text = "收支设置"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(400, 7)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        '
+        'dgvFile
+        '
+        Me.dgvFile.AllowUserToAddRows = False
+        Me.dgvFile.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvFile.Name = "dgvFile"
+        '
+        'FrmQTSZ
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.dgvFile)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "FrmQTSZ"
+        Me.Text = "其他收支"
+        Me.Panel1.ResumeLayout(False)
+        CType(Me.dgvFile, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        AddHandler Me.dgvFile.CellContentClick, AddressOf Me.dgvFile_CellContentClick
+    End Sub
+
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents stsZT As System.Windows.Forms.StatusStrip

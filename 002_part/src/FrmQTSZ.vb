@@ -31,4 +31,15 @@ Partial Public Class FrmQTSZ
     Private Sub rdbZC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbZC.CheckedChanged
         OO01Ol0()
     End Sub
+
+    ''' <summary>
+    ''' Lists the income items (收入) or the expense items (支出), as the chosen kind says.
+    ''' </summary>
+    Private Sub OO01Ol0()
+        infoKind = DB.GetDataTable("select MC from T_SZXM where LB='" & If(rdbSR.Checked, "收入", "支出") & "' order by ID")
+        cboSZ.Items.Clear()
+        For Each dr As DataRow In infoKind.Rows
+            cboSZ.Items.Add(dr("MC"))
+        Next
+    End Sub
 End Class

@@ -30,4 +30,46 @@ Public Class FrmQZSH
     Private Sub dgvET_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         dgvET.Visible = False
     End Sub
+
+    ''' <summary>
+    ''' Condition on the fees f within the dates that are not settled yet.
+    ''' </summary>
+    Private Function strOpen() As String
+        Return " f.LSH is null and f.RQ between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
+    End Function
+
+    ''' <summary>
+    ''' Finds the pupils whose pinyin or ID card number starts with the text, with the sum of their
+    ''' fees still to settle.
+    ''' </summary>
+    Private Sub txtPY_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPY.TextChanged
+        strPYSFZH = Replace(txtPY.Text.Trim, "'", "''")
+        dtFound = DB.GetDataTable("select y.ID, y.XM as 姓名, y.PY as 拼音, y.BJ as 班级, sum(f.JE) as 未结金额 from T_YE y join T_FY f on f.YEID=y.ID and" & strOpen() &
+            " where y.PY ilike '" & strPYSFZH & "%' or y.SFZH like '" & strPYSFZH & "%' group by y.ID, y.XM, y.PY, y.BJ order by y.PY")
+        dtFound.Columns("ID").ColumnMapping = MappingType.Hidden
+        dgvInfo.DataSource = dtFound
+    End Sub
+
+    ''' <summary>
+    ''' Shows the pupil list over the grid: mode 1 every pupil, otherwise the pupils found.
+    ''' </summary>
+    Private Sub FillGrid(ByVal intMode As Integer)
+        dgvET.DataSource = If(intMode = 1, DB.GetDataTable("select XM as 姓名, PY as 拼音, NJ as 年级, BJ as 班级 from T_YE order by PY"), dtFound)
+        dgvET.Visible = True
+        dgvET.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Settles the selected pupil's open fees under a new serial number, paid as cboZFFS says.
+    ''' </summary>
+    Private Sub tsmJZ_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmJZ.Click
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        drSelected = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row
+        strSelectedLSH = "JZ" & Now.ToString("yyyyMMddHHmmssfff")
+        Dim strWhere As String = " where f.YEID=" & drSelected("ID").ToString & " and" & strOpen()
+        DB.ExecuteNonQuery("insert into T_JZ(LSH,YEID,RQ,JE,ZFFS) select '" & strSelectedLSH & "', f.YEID, current_date, sum(f.JE), '" & Replace(cboZFFS.Text, "'", "''") &
+            "' from T_FY f" & strWhere & " group by f.YEID; update T_FY f set LSH='" & strSelectedLSH & "'" & strWhere)
+        tslZT.Text = "已结账, 流水号 " & strSelectedLSH
+        txtPY_TextChanged(Nothing, Nothing)
+    End Sub
 End Class

@@ -64,4 +64,43 @@ Public Class FrmRJGL
 
     End Sub
 
+    Private Sub FrmRJGL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        For Each dr As DataRow In DB.GetDataTable("select distinct Park from T_RJ where Park is not null order by Park").Rows
+            cboPark.Items.Add(dr(0))
+        Next
+        RefreshDgv()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the diaries of this kind (strLB) of the chosen park, or of every park.
+    ''' </summary>
+    Private Sub RefreshDgv()
+        dtInfo = DB.GetDataTable("select ID, RQ as 日期, BT as 标题, SXR as 书写人, Park as 园区, ZW from T_RJ where LB='" & strLB & "'" &
+            If(cboPark.Text = "", "", " and Park='" & Replace(cboPark.Text, "'", "''") & "'") & " order by RQ desc, ID desc")
+        dtInfo.Columns("ID").ColumnMapping = MappingType.Hidden
+        dtInfo.Columns("ZW").ColumnMapping = MappingType.Hidden
+        dgvInfo.DataSource = dtInfo
+    End Sub
+
+    ''' <summary>
+    ''' Shows the diary of the selected row.
+    ''' </summary>
+    Private Sub dgvInfo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        Dim drv As DataRowView = dgvInfo.CurrentRow.DataBoundItem
+        intCurrentRow = dgvInfo.CurrentRow.Index
+        txtBT.Text = drv("标题").ToString
+        txtZW.Text = drv("ZW").ToString
+        cboSXR.Text = drv("书写人").ToString
+        dtpDate.Value = drv("日期")
+        grbInfo.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Unlocks the diary shown for editing.
+    ''' </summary>
+    Private Sub tsbEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbEdit.Click
+        grbInfo.Enabled = True
+        txtBT.Focus()
+    End Sub
 End Class
