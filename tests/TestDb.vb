@@ -33,6 +33,26 @@ Public Module TestDb
         Return New Database().ExecuteNonQuery(sql)
     End Function
 
+    ''' <summary>
+    ''' Answers the message boxes that open from now on with the given result, and keeps their
+    ''' texts in the list it returns, so a job that asks or tells can run in a test.
+    ''' </summary>
+    Public Function AnswerBoxes(ByVal answer As DialogResult) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.OfType(Of Form).ToList
+                                   If f.GetType.Name.Contains("MessageBox") Then
+                                       texts.Add(String.Join("|", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                                               Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))) & "|" & f.Text)
+                                       f.DialogResult = answer
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Return texts
+    End Function
+
     Public Function Show(Of T As Form)(ByVal frm As T) As T
         Init()
         frm.Show()

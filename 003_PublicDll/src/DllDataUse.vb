@@ -73,7 +73,7 @@ Namespace DllDataUse
 
         ''' <summary>ip is the server's address, server its port.</summary>
         Public Function ConnString(ByVal ip As String, ByVal server As String, ByVal dbName As String, ByVal user As String, ByVal pwd As String) As String
-            Dim b As New NpgsqlConnectionStringBuilder With {.Host = ip, .Database = dbName, .Username = user, .Password = pwd, .Timeout = 5}
+            Dim b As New NpgsqlConnectionStringBuilder With {.Host = ip, .Database = dbName, .Username = user, .Password = pwd, .SearchPath = "dbo,public", .Timeout = 5}
             If server <> "" Then b.Port = CInt(server)
             Return b.ConnectionString
         End Function
