@@ -37,20 +37,25 @@ Public Module TestDb
     ''' Answers the message boxes that open from now on with the given result, and keeps their
     ''' texts in the list it returns, so a job that asks or tells can run in a test.
     ''' </summary>
+    Private boxTimer As Timer
+    Private boxAnswer As DialogResult
+    Private boxTexts As List(Of String)
+
     Public Function AnswerBoxes(ByVal answer As DialogResult) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.OfType(Of Form).ToList
-                                   If f.GetType.Name.Contains("MessageBox") Then
-                                       texts.Add(String.Join("|", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                                               Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))) & "|" & f.Text)
-                                       f.DialogResult = answer
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return texts
+        boxAnswer = answer
+        boxTexts = New List(Of String)
+        If boxTimer Is Nothing Then
+            boxTimer = New Timer With {.Interval = 50}
+            AddHandler boxTimer.Tick, Sub()
+                                          For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType.Name.Contains("MessageBox")).ToList
+                                              boxTexts.Add(String.Join("|", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                                  Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))) & "|" & f.Text)
+                                              f.DialogResult = boxAnswer
+                                          Next
+                                      End Sub
+            boxTimer.Start()
+        End If
+        Return boxTexts
     End Function
 
     Public Function Show(Of T As Form)(ByVal frm As T) As T
