@@ -100,6 +100,7 @@ Partial Public Class FrmCamera
             vcd = New VideoCaptureDevice(.MonikerString)
         End With
 
+        VideoSourcePlayer1.VideoSource = vcd
         vcd.Start()
 
         AddHandler DirectCast(VideoSourcePlayer1.VideoSource, VideoCaptureDevice).VideoSourceError, _
@@ -121,7 +122,7 @@ Partial Public Class FrmCamera
         ' Errors from stopping are shown rather than raised, so the form still closes.
         Try
 
-            objCaptureDevice.Stop()
+            If objCaptureDevice IsNot Nothing Then objCaptureDevice.Stop()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -173,6 +174,16 @@ Partial Public Class FrmCamera
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub VideoErrorHandler(sender As Object, eventArgs As VideoSourceErrorEventArgs)
+        MessageBox.Show(eventArgs.Description)
+    End Sub
+
+    ' The window opened with a child's details closes by itself after a while.
+    Private Sub timeClose_Tick(sender As Object, e As EventArgs) Handles timeClose.Tick
+        timeClose.Enabled = False
         Me.Close()
     End Sub
 End Class

@@ -15,4 +15,10 @@ Partial Public Class FrmDisplayImage
         tsbDisplayFile_Click(Nothing, Nothing)
     End Sub
 
+    ' Shows the image file of the selected row (its first column holds the file) in picImage.
+    Private Sub tsbDisplayFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDisplayFile.Click
+        If dgvFile.CurrentRow Is Nothing Then Return
+        picImage.Image = Image.FromFile(dgvFile.CurrentRow.Cells(0).Value.ToString())
+    End Sub
+
 End Class

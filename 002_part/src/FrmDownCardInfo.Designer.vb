@@ -14,6 +14,29 @@ Partial Class FrmDownCardInfo
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(300, 220)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 28)
+        Me.btnClose.Text = "关闭"
+        '
+        'FrmDownCardInfo
+        '
+        Me.ClientSize = New System.Drawing.Size(390, 260)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmDownCardInfo"
+        Me.Text = "下载卡信息"
+        Me.ResumeLayout(False)
+    End Sub
+
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents lblBT As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -31,6 +31,11 @@ Public Class FrmDownCardInfo
     Dim str3 As String
     Dim readSatNum As String
 
+    ' Keeps the machine number the card reader sent.
+    Private Sub getSatNum(ByVal SATNum As String)
+        readSatNum = SATNum
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Close()
     End Sub

@@ -32,5 +32,10 @@ Public Module PublicModule
 
 
     ' == issue 10: device ==
+    ' Whether a camera window is open, and which, for the parts that reach the camera.
+    Public Class NetSrv
+        Public Shared IsCameraOpen As Boolean
+        Public Shared Camera As FrmCamera
+    End Class
 
 End Module
