@@ -14,6 +14,13 @@ create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
 
 -- == issue 5: 003 forms ==
+-- operation log (FrmCZRZ)
+create table dbo.T_Log (LogID serial primary key, MK text, CZNR text, CZSJ timestamp);
+-- users (FrmUser)
+create table dbo.T_User (UserID text primary key, UserName text, PY text, ParkName text, ClassName text,
+  Post text, Status text, Phone text, Wechat text);
+-- data dictionary (FrmSJZD)
+create table dbo.T_SJZD (ID serial primary key, ZDMC text);
 
 
 -- == issue 6: goods ==

@@ -31,4 +31,43 @@ Public Class FrmCZRZ
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         DeleteInfo(Nothing, Nothing)
     End Sub
+
+    Private Sub FrmCZRZ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DB = New Database
+        For Each dr As DataRow In DB.GetDataTable("select distinct MK from T_Log order by MK").Rows
+            cboMK.Items.Add(dr("MK"))
+        Next
+        If cboMK.Items.Count > 0 Then cboMK.SelectedIndex = 0
+    End Sub
+
+    '按模块和日期查询日志
+    Private Sub ShowMe(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        DT = DB.GetDataTable("select LogID as 编号, MK as 模块, CZNR as 操作内容, CZSJ as 操作时间 from T_Log where MK = '" & cboMK.Text & _
+            "' and CZSJ >= '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and CZSJ < '" & dtpEnd.Value.AddDays(1).ToString("yyyy-MM-dd") & "' order by CZSJ")
+        dgvInfo.DataSource = DT
+    End Sub
+
+    Private Sub CopyInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim d = dgvInfo.GetClipboardContent()
+        If d IsNot Nothing Then Clipboard.SetDataObject(d)
+    End Sub
+
+    '清空日志
+    Private Sub ClearInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If MessageBox.Show("确定清空全部操作日志吗？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+        DB.ExecuteNonQuery("delete from T_Log")
+        ShowMe(Nothing, Nothing)
+    End Sub
+
+    Private Sub DeleteInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If MessageBox.Show("确定删除选中的日志吗？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then DeleteSelected()
+    End Sub
+
+    '删除选中的日志
+    Friend Sub DeleteSelected()
+        For Each r As DataGridViewRow In dgvInfo.SelectedRows
+            DB.ExecuteNonQuery("delete from T_Log where LogID = " & r.Cells("编号").Value)
+        Next
+        ShowMe(Nothing, Nothing)
+    End Sub
 End Class

@@ -21,4 +21,15 @@ Partial Public Class FrmQXFP
         Me.Close()
     End Sub
 
+    Private Sub FrmQXFP_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        List.Items.AddRange(strQXMC.Split("|"c))
+    End Sub
+
+    '全选
+    Private Sub O1lOl0ll()
+        For i As Integer = 0 To List.Items.Count - 1
+            List.SetItemChecked(i, True)
+        Next
+    End Sub
+
 End Class

@@ -14,6 +14,19 @@ Partial Class FrmReg
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnClose.Location = New System.Drawing.Point(100, 20)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "退出"
+        Me.ClientSize = New System.Drawing.Size(280, 70)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmReg"
+        Me.Text = "注册"
+    End Sub
+
     Friend WithEvents btnReg As System.Windows.Forms.Button
     Friend WithEvents txtDWMC As System.Windows.Forms.TextBox
     Friend WithEvents btnClose As System.Windows.Forms.Button

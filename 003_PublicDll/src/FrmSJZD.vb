@@ -38,4 +38,39 @@ Partial Public Class FrmSJZD
     Private Sub HideRYLB(ByVal sender As Object, ByVal e As EventArgs)
         cboRYLB.Visible = False
     End Sub
+
+    Private Sub FrmSJZD_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        db = New Database
+        dtInfo = db.GetDataTable("select ID as 编号, ZDMC as 字典名称 from T_SJZD order by ID")
+        dgvInfo.DataSource = dtInfo
+        dgvInfo.Columns(0).ReadOnly = True
+    End Sub
+
+    '添加
+    Private Sub Ol00Olll10lO(ByVal sender As Object, ByVal e As EventArgs)
+        dtInfo.Rows.Add()
+        dgvInfo.CurrentCell = dgvInfo.Rows(dgvInfo.Rows.Count - 1).Cells(1)
+    End Sub
+
+    '删除
+    Private Sub O0lO0l0l1000(ByVal sender As Object, ByVal e As EventArgs)
+        If dgvInfo.CurrentRow Is Nothing Then Exit Sub
+        Dim dr As DataRow = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row
+        If Not IsDBNull(dr("编号")) Then db.ExecuteNonQuery("delete from T_SJZD where ID = " & dr("编号"))
+        dgvInfo.Rows.Remove(dgvInfo.CurrentRow)
+    End Sub
+
+    '保存
+    Private Sub OO0OlOO100lOO(ByVal sender As Object, ByVal e As EventArgs)
+        dgvInfo.EndEdit()
+        Me.BindingContext(dtInfo).EndCurrentEdit()
+        For Each dr As DataRow In dtInfo.Rows
+            If dr.RowState = DataRowState.Added Then
+                db.ExecuteNonQuery("insert into T_SJZD(ZDMC) values('" & dr("字典名称") & "')")
+            ElseIf dr.RowState = DataRowState.Modified Then
+                db.ExecuteNonQuery("update T_SJZD set ZDMC = '" & dr("字典名称") & "' where ID = " & dr("编号"))
+            End If
+        Next
+        FrmSJZD_Load(Nothing, Nothing)
+    End Sub
 End Class

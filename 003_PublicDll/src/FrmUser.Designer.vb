@@ -14,6 +14,86 @@ Partial Class FrmUser
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.gbInfo = New System.Windows.Forms.GroupBox()
+        Me.txtID = New System.Windows.Forms.TextBox()
+        Me.txtName = New System.Windows.Forms.TextBox()
+        Me.txtPY = New System.Windows.Forms.TextBox()
+        Me.cboPark = New System.Windows.Forms.ComboBox()
+        Me.cboClass = New System.Windows.Forms.ComboBox()
+        Me.cboPost = New System.Windows.Forms.ComboBox()
+        Me.cboStatus = New System.Windows.Forms.ComboBox()
+        Me.txtPhone = New System.Windows.Forms.TextBox()
+        Me.txtWechat = New System.Windows.Forms.TextBox()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.dgvInfo = New System.Windows.Forms.DataGridView()
+        '
+        'gbInfo
+        '
+        Me.gbInfo.Controls.Add(Me.txtID)
+        Me.gbInfo.Controls.Add(Me.txtName)
+        Me.gbInfo.Controls.Add(Me.txtPY)
+        Me.gbInfo.Controls.Add(Me.cboPark)
+        Me.gbInfo.Controls.Add(Me.cboClass)
+        Me.gbInfo.Controls.Add(Me.cboPost)
+        Me.gbInfo.Controls.Add(Me.cboStatus)
+        Me.gbInfo.Controls.Add(Me.txtPhone)
+        Me.gbInfo.Controls.Add(Me.txtWechat)
+        Me.gbInfo.Controls.Add(Me.btnClose)
+        Me.gbInfo.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.gbInfo.Name = "gbInfo"
+        Me.gbInfo.Size = New System.Drawing.Size(760, 90)
+        Me.gbInfo.Text = "用户信息"
+        Me.txtID.Location = New System.Drawing.Point(10, 20)
+        Me.txtID.Name = "txtID"
+        Me.txtID.Size = New System.Drawing.Size(130, 21)
+        Me.txtName.Location = New System.Drawing.Point(150, 20)
+        Me.txtName.Name = "txtName"
+        Me.txtName.Size = New System.Drawing.Size(130, 21)
+        Me.txtPY.Location = New System.Drawing.Point(290, 20)
+        Me.txtPY.Name = "txtPY"
+        Me.txtPY.Size = New System.Drawing.Size(130, 21)
+        Me.cboPark.Location = New System.Drawing.Point(430, 20)
+        Me.cboPark.Name = "cboPark"
+        Me.cboPark.Size = New System.Drawing.Size(130, 20)
+        Me.cboClass.Location = New System.Drawing.Point(570, 20)
+        Me.cboClass.Name = "cboClass"
+        Me.cboClass.Size = New System.Drawing.Size(130, 20)
+        Me.cboPost.Location = New System.Drawing.Point(10, 55)
+        Me.cboPost.Name = "cboPost"
+        Me.cboPost.Size = New System.Drawing.Size(130, 20)
+        Me.cboStatus.Location = New System.Drawing.Point(150, 55)
+        Me.cboStatus.Name = "cboStatus"
+        Me.cboStatus.Size = New System.Drawing.Size(130, 20)
+        Me.txtPhone.Location = New System.Drawing.Point(290, 55)
+        Me.txtPhone.Name = "txtPhone"
+        Me.txtPhone.Size = New System.Drawing.Size(130, 21)
+        Me.txtWechat.Location = New System.Drawing.Point(430, 55)
+        Me.txtWechat.Name = "txtWechat"
+        Me.txtWechat.Size = New System.Drawing.Size(130, 21)
+        Me.btnClose.Location = New System.Drawing.Point(620, 53)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.ReadOnly = True
+        Me.dgvInfo.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        '
+        'FrmUser
+        '
+        Me.ClientSize = New System.Drawing.Size(760, 480)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.gbInfo)
+        Me.Name = "FrmUser"
+        Me.Text = "用户管理"
+    End Sub
+
     Friend WithEvents txtPWRE As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtPW As System.Windows.Forms.TextBox

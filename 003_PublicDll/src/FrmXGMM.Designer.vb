@@ -14,6 +14,19 @@ Partial Class FrmXGMM
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnClose.Location = New System.Drawing.Point(105, 20)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(290, 70)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmXGMM"
+        Me.Text = "修改密码"
+    End Sub
+
     Friend WithEvents btnClose As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents btnSave As System.Windows.Forms.Button
