@@ -31,14 +31,17 @@ Public Class PublicDllTests
         frm.Close()
     End Sub
 
-    ' btnDel asks first (a message box); on Yes it deletes the selected rows as here.
     <Fact>
-    Public Sub LogDeleteSelectedRows()
+    Public Sub LogDeleteSelectedRowsAfterConfirm()
         Dim frm = OpenLog(#3/1/2024#, #4/30/2024#)
         Assert.Equal(2, frm.dgvInfo.Rows.Count)
         frm.dgvInfo.ClearSelection()
         frm.dgvInfo.Rows(1).Selected = True
-        frm.DeleteSelected()
+        TestDb.AnswerBoxes(DialogResult.No)
+        frm.btnDel.PerformClick()
+        Assert.Equal(2, frm.dgvInfo.Rows.Count)
+        TestDb.AnswerBoxes(DialogResult.Yes)
+        frm.btnDel.PerformClick()
         Assert.Equal(1, frm.dgvInfo.Rows.Count)
         Assert.Equal("新增用户", frm.dgvInfo.Rows(0).Cells("操作内容").Value)
         Assert.Equal(0L, New Database().ExecuteScalar("select count(*) from T_Log where CZNR = '删除用户'"))

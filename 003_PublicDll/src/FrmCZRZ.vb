@@ -60,11 +60,7 @@ Public Class FrmCZRZ
     End Sub
 
     Private Sub DeleteInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If MessageBox.Show("确定删除选中的日志吗？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then DeleteSelected()
-    End Sub
-
-    '删除选中的日志
-    Friend Sub DeleteSelected()
+        If MessageBox.Show("确定删除选中的日志吗？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         For Each r As DataGridViewRow In dgvInfo.SelectedRows
             DB.ExecuteNonQuery("delete from T_Log where LogID = " & r.Cells("编号").Value)
         Next
