@@ -36,7 +36,7 @@ Public Module PublicModule
     End Sub
 
     Public Function Encode(ByVal value As Object) As String
-        Return Net.WebUtility.HtmlEncode(Convert.ToString(value))
+        Return Convert.ToString(value).Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
     End Function
 
     ''' <summary>Saves the HTML table as an .xls file, which Excel opens, and says where.</summary>

@@ -27,15 +27,15 @@ Public Module PrintModule
 
     ''' <summary>Writes the grid, under its title, as an HTML table to an .xls file, which Excel opens, and says where.</summary>
     Public Sub PrintExcel(ByVal dgv As DataGridView, ByVal title As String)
-        Dim html As New Text.StringBuilder("<html><head><meta charset=""utf-8""></head><body><table border=1><caption>" & Net.WebUtility.HtmlEncode(title) & "</caption><tr>")
+        Dim html As New Text.StringBuilder("<html><head><meta charset=""utf-8""></head><body><table border=1><caption>" & Encode(title) & "</caption><tr>")
         For Each c As DataGridViewColumn In dgv.Columns
-            If c.Visible Then html.Append("<th>" & Net.WebUtility.HtmlEncode(c.HeaderText) & "</th>")
+            If c.Visible Then html.Append("<th>" & Encode(c.HeaderText) & "</th>")
         Next
         For Each r As DataGridViewRow In dgv.Rows
             If r.IsNewRow Then Continue For
             html.Append("</tr><tr>")
             For Each c As DataGridViewColumn In dgv.Columns
-                If c.Visible Then html.Append("<td>" & Net.WebUtility.HtmlEncode(Convert.ToString(r.Cells(c.Index).Value)) & "</td>")
+                If c.Visible Then html.Append("<td>" & Encode(r.Cells(c.Index).Value) & "</td>")
             Next
         Next
         html.Append("</tr></table></body></html>")
@@ -43,6 +43,10 @@ Public Module PrintModule
         IO.File.WriteAllText(file, html.ToString, Text.Encoding.UTF8)
         MsgBox("已导出到：" & file, MsgBoxStyle.Information, "导出Excel")
     End Sub
+
+    Private Function Encode(ByVal value As Object) As String
+        Return Convert.ToString(value).Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
+    End Function
 
 End Module
 
