@@ -39,12 +39,9 @@ Public Class ReportTests
         TestDb.Show(frm)
         dgv.Columns(1).HeaderText = "数量"
         Dim since = Now.AddSeconds(-1)
-        ' The export ends in a message box saying where; close it once it shows.
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of Form).Where(Function(f) f.Modal).ToList.ForEach(Sub(f) f.Close())
-        t.Start()
+        ' The export ends in a message box saying where.
+        TestDb.AnswerBoxes(DialogResult.OK)
         PrintExcel(dgv, "出库查询")
-        t.Dispose()
         frm.Close()
         Dim file = New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)).GetFiles("出库查询*.xls").Single(Function(f) f.LastWriteTime >= since)
         Dim html = IO.File.ReadAllText(file.FullName)
