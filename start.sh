@@ -54,5 +54,5 @@ case "${1:-app}" in
     [ -d 002_part/src/bin/Debug ] || dotnet build Kindergarten.sln >/dev/null
     settings 002_part/src/bin/Debug; display
     if [ "$1" = restore ]; then exec mono 006_part/src/bin/Debug/数据库还原工具.exe
-    else exec mono 002_part/src/bin/Debug/幼儿园管理系统.exe; fi ;;
+    else cd 002_part/src/bin/Debug && exec mono 幼儿园管理系统.exe; fi ;;
 esac

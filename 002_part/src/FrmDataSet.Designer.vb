@@ -5,6 +5,38 @@ Partial Class FrmDataSet
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnCreat = New System.Windows.Forms.Button()
+        Me.btnExit = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'btnCreat
+        '
+        Me.btnCreat.Location = New System.Drawing.Point(40, 30)
+        Me.btnCreat.Name = "btnCreat"
+        Me.btnCreat.Size = New System.Drawing.Size(100, 30)
+        Me.btnCreat.Text = "创建数据库"
+        Me.btnCreat.UseVisualStyleBackColor = True
+        '
+        'btnExit
+        '
+        Me.btnExit.Location = New System.Drawing.Point(170, 30)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(100, 30)
+        Me.btnExit.Text = "退出"
+        Me.btnExit.UseVisualStyleBackColor = True
+        '
+        'FrmDataSet
+        '
+        Me.ClientSize = New System.Drawing.Size(310, 90)
+        Me.Controls.Add(Me.btnCreat)
+        Me.Controls.Add(Me.btnExit)
+        Me.Name = "FrmDataSet"
+        Me.Text = "数据库设置"
+        Me.ResumeLayout(False)
+    End Sub
+
     Friend WithEvents cboLX As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -92,6 +92,99 @@ Namespace DllDataUse
             Next
             Return d
         End Function
+
+        ''' <summary>Name under which the connection password is kept (txtsave).</summary>
+        Public Const ConnKey As String = "ConnPwd"
+
+        ''' <summary>Reads the settings file back into the values given (ByRef; path gets its place). False when it can't be read.</summary>
+        Public Function GetAutoSetXmltoXML(ByRef path As String, ByRef ip As String, ByRef dbName As String, ByRef user As String, ByRef pwd As String, ByRef server As String, ByVal computer As String) As Boolean
+            Try
+                path = SetXMLPath()
+                Dim s = ReadSetXML()
+                ip = s("IP") : dbName = s("DbName") : user = s("User") : pwd = s("Pwd") : server = s("Server")
+                Return True
+            Catch
+                Return False
+            End Try
+        End Function
+
+        ''' <summary>Connection test with the values typed in: a one-row table named key, or Nothing when it fails.</summary>
+        Public Function DataTableFromText(ByVal ip As String, ByVal dbName As String, ByVal user As String, ByVal pwd As String, ByVal server As String, ByVal key As String) As DataTable
+            Try
+                Using conn As New NpgsqlConnection(ConnString(ip, server, dbName, user, pwd)), cmd As New NpgsqlCommand("select current_database()", conn)
+                    conn.Open()
+                    Dim dt As New DataTable(key)
+                    dt.Load(cmd.ExecuteReader())
+                    Return dt
+                End Using
+            Catch
+                Return Nothing
+            End Try
+        End Function
+
+        ''' <summary>Saves value under key in the config folder's text file.</summary>
+        Public Sub txtsave(ByVal key As String, ByVal value As String)
+            Call New BaudrateList(Path.GetDirectoryName(SetXMLPath())).txtsave(key, value)
+        End Sub
+
+        ''' <summary>The baud rates offered for a serial port.</summary>
+        Public Function GetBaudate() As Integer()
+            Return {1200, 2400, 4800, 9600, 19200, 38400, 57600, 115200}
+        End Function
+
+        ''' <summary>Indexes into GetBaudate of the two ports' rates (9600).</summary>
+        Public Sub BaudIndex(ByRef baud1 As Integer, ByRef baud2 As Integer)
+            baud1 = Array.IndexOf(GetBaudate(), 9600)
+            baud2 = baud1
+        End Sub
     End Module
+
+    ''' <summary>key=value lines in a text file of the config folder (machine code, saved passwords).</summary>
+    Public Class BaudrateList
+        Private ReadOnly file As String
+
+        Public Sub New(ByVal folder As String)
+            file = Path.Combine(folder, "SysSet.txt")
+        End Sub
+
+        Private Function Items() As Dictionary(Of String, String)
+            Dim d As New Dictionary(Of String, String)
+            If IO.File.Exists(file) Then
+                For Each l In IO.File.ReadAllLines(file)
+                    Dim i = l.IndexOf("="c)
+                    If i > 0 Then d(l.Substring(0, i)) = l.Substring(i + 1)
+                Next
+            End If
+            Return d
+        End Function
+
+        ''' <summary>The saved machine code (机器码).</summary>
+        Public ReadOnly Property Ycjx As String
+            Get
+                Dim d = Items()
+                Return If(d.ContainsKey("YCJX"), d("YCJX"), "")
+            End Get
+        End Property
+
+        Public Sub txtsave(ByVal key As String, ByVal value As String)
+            Dim d = Items()
+            d(key) = value
+            IO.File.WriteAllLines(file, d.Select(Function(p) p.Key & "=" & p.Value))
+        End Sub
+    End Class
+
+    ''' <summary>The machine code (机器码): the product code and a hash of this computer's name.</summary>
+    Public Class CreatYCJX
+        Public Function createycjx(ByVal code As String) As String
+            Using md5 = System.Security.Cryptography.MD5.Create()
+                Dim h = md5.ComputeHash(System.Text.Encoding.UTF8.GetBytes(Environment.MachineName))
+                Return code & BitConverter.ToString(h, 0, 6).Replace("-", "")
+            End Using
+        End Function
+
+        Public Sub savesystypeset(ByVal ycjx As String)
+            txtsave("YCJX", ycjx)
+        End Sub
+    End Class
 
 End Namespace

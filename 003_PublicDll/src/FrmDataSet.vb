@@ -125,7 +125,7 @@ Public Class FrmDataSet
                 End If
             End If
 
-            If GetAutoSetXmltoXML(PublicXMLPath, txtIP.Text.Trim, txtDbName.Text.Trim, txtUser.Text.Trim, txtPwd.Text.Trim, txtServer.Text.Trim, txtComputer.Text.Trim) = True Then
+            If GetAutoSetXmltoXML(PublicXMLPath, txtIP.Text, txtDbName.Text, txtUser.Text, txtPwd.Text, txtServer.Text, txtComputer.Text.Trim) = True Then
                 txtsave(ConnKey, txtPwd.Text)
             Else
 
