@@ -43,8 +43,13 @@ Public Class DataLayerTests
     <Fact>
     Public Sub ConnectionTestSucceedsAndFailsOnWrongPassword()
         Dim f = OpenSettings()
-        Assert.NotNull(DataTableFromText(f.txtIP.Text.Trim, f.txtDbName.Text.Trim, f.txtUser.Text.Trim, f.txtPwd.Text.Trim, f.txtServer.Text.Trim, ConnKey))
-        Assert.Null(DataTableFromText(f.txtIP.Text.Trim, f.txtDbName.Text.Trim, f.txtUser.Text.Trim, "wrong", f.txtServer.Text.Trim, ConnKey))
+        Dim pwd = f.txtPwd.Text
+        Dim boxes = TestDb.AnswerBoxes(DialogResult.OK)
+        f.btnTest.PerformClick()
+        f.txtPwd.Text = "wrong"
+        f.btnTest.PerformClick()
+        Assert.Equal({"连接成功！", "连接失败！"}, boxes.Select(Function(t) t.Split("|"c)(0)))
+        f.txtPwd.Text = pwd
         f.Close()
     End Sub
 
@@ -71,9 +76,9 @@ Public Class DataLayerTests
         Dim before = File.ReadAllText(SetXMLPath())
         f.txtComputer.Text = "OTHER-PC"
         f.txtDbName.Text = "kt_other"
-        Dim caption As String = Nothing
-        WithDialog(Sub() f.btnSave.PerformClick(), Sub(d) caption = d.Text)
-        Assert.Equal("提示", caption)
+        Dim boxes = TestDb.AnswerBoxes(DialogResult.OK)
+        f.btnSave.PerformClick()
+        Assert.StartsWith("请填写计算机名是", boxes.Single())
         Assert.Equal(before, File.ReadAllText(SetXMLPath()))
         f.txtComputer.Text = Environment.GetEnvironmentVariable("COMPUTERNAME")
         f.txtDbName.Text = ReadSetXML()("DbName")

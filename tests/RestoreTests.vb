@@ -11,6 +11,7 @@ Public Class RestoreTests
         Dim psi As New ProcessStartInfo("pg_dump", $"-h {s("IP")} -p {s("Server")} -U {s("User")} -f {file} {s("DbName")}") With {.UseShellExecute = False}
         psi.EnvironmentVariables("PGPASSWORD") = s("Pwd")
         Process.Start(psi).WaitForExit()
+        TestDb.Exec("drop table restore_probe")
         Return file
     End Function
 
