@@ -41,6 +41,23 @@ Public Class FormsBTests
     End Sub
 
     <Fact>
+    Public Sub AttendanceExportsToExcel()
+        Seed()
+        Dim frm = TestDb.Show(New FrmKQJL)
+        May(frm.dtpBegin, frm.dtpEnd)
+        frm.txtXM.Text = "李"
+        ' The export ends in a message box saying where the file is.
+        Dim boxes = TestDb.AnswerBoxes(DialogResult.OK)
+        frm.btnCopy.PerformClick()
+        frm.Close()
+        Dim file = boxes.Single().Split("："c)(1).Split("|"c)(0)
+        Dim html = IO.File.ReadAllText(file)
+        IO.File.Delete(file)
+        Assert.Contains("<td>姓名</td><td>年级</td><td>班级</td><td>日期</td><td>考勤</td></tr><tr><td>李小红</td><td>中班</td><td>中一班</td>", html)
+        Assert.Contains("<td>缺勤</td></tr></table>", html)
+    End Sub
+
+    <Fact>
     Public Sub StaffAddEditSaveDelete()
         TestDb.Exec("delete from T_Staff")
         Dim frm = TestDb.Show(New FrmJGDA)
