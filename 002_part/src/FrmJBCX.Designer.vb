@@ -104,6 +104,7 @@ Partial Class FrmJBCX
         '
         'dtpBegin
         '
+        Me.dtpBegin.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpBegin.Location = New System.Drawing.Point(65, 38)
         Me.dtpBegin.Name = "dtpBegin"
         Me.dtpBegin.Size = New System.Drawing.Size(120, 21)
@@ -117,6 +118,7 @@ Partial Class FrmJBCX
         '
         'dtpEnd
         '
+        Me.dtpEnd.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpEnd.Location = New System.Drawing.Point(245, 38)
         Me.dtpEnd.Name = "dtpEnd"
         Me.dtpEnd.Size = New System.Drawing.Size(120, 21)

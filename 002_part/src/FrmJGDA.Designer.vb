@@ -313,6 +313,7 @@ Partial Class FrmJGDA
         '
         'dtpCSRQ
         '
+        Me.dtpCSRQ.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpCSRQ.Location = New System.Drawing.Point(85, 105)
         Me.dtpCSRQ.Name = "dtpCSRQ"
         Me.dtpCSRQ.Size = New System.Drawing.Size(200, 21)
@@ -365,6 +366,7 @@ Partial Class FrmJGDA
         '
         'dtpRYRQ
         '
+        Me.dtpRYRQ.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpRYRQ.Location = New System.Drawing.Point(85, 225)
         Me.dtpRYRQ.Name = "dtpRYRQ"
         Me.dtpRYRQ.Size = New System.Drawing.Size(200, 21)

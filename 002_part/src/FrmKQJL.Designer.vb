@@ -83,6 +83,7 @@ Partial Class FrmKQJL
         '
         'dtpBegin
         '
+        Me.dtpBegin.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpBegin.Location = New System.Drawing.Point(65, 38)
         Me.dtpBegin.Name = "dtpBegin"
         Me.dtpBegin.Size = New System.Drawing.Size(120, 21)
@@ -96,6 +97,7 @@ Partial Class FrmKQJL
         '
         'dtpEnd
         '
+        Me.dtpEnd.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpEnd.Location = New System.Drawing.Point(245, 38)
         Me.dtpEnd.Name = "dtpEnd"
         Me.dtpEnd.Size = New System.Drawing.Size(120, 21)

@@ -108,6 +108,7 @@ Partial Class FrmRJGL
         '
         'dtpDate
         '
+        Me.dtpDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtpDate.Location = New System.Drawing.Point(5, 33)
         Me.dtpDate.Name = "dtpDate"
         Me.dtpDate.Size = New System.Drawing.Size(150, 21)
