@@ -55,5 +55,4 @@ Partial Public Class FrmJBCX
         dtInfo = DB.GetDataTable(strSql)
         dgvInfo.DataSource = dtInfo
     End Sub
-
 End Class
