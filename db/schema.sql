@@ -26,6 +26,25 @@ create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
 
 -- == issue 9: 002 forms S-Z ==
+-- Pupils (幼儿): ClassYear is the enrolment date; FrmXMCX/FrmXMHZ compare it with long-date text.
+create table dbo.T_Student (PersonID text primary key, area text, OwnerID text, Std_IsDel int not null default 0,
+  ClassYear date, Std_Name text, Std_Sex text, Std_Birth date, Std_Nation text, Std_NativePlace text,
+  Std_HomeAddress text, Std_FatherName text, Std_FatherTel text, Std_MotherName text, Std_MotherTel text,
+  Std_ParentName text, Std_Grade text, Std_Class text, Std_State text,
+  Std_FeeItemTotal numeric(12,2), Std_FeeItemTotalYJ numeric(12,2));
+create table dbo.T_Finance (PersonID text, Fin_Date date, Fin_Item text, Fin_Money numeric(12,2));
+create table dbo.T_Branch_Area (BranchID text, area text);
+create table dbo.T_Dev_Std_Link (F_PID text, F_Channel text);
+create table dbo.T_Std_Check (PersonID text, Chk_Date date, Chk_Height numeric(5,1), Chk_Weight numeric(5,1), Chk_Result text);
+create table dbo.T_Std_Attendance (PersonID text, Att_Date date, Att_Type text);
+create table dbo.学生表 ();
+-- Grades (年级), school years (年份), classes (班级) and class states of FrmXQKQ.
+create table dbo.TD_RXNF (NFID text primary key, NFMC text);
+create table dbo.TD_RXNJ (NJID text primary key, NJMC text, NF text);
+create table dbo.TD_BJZT (ID text primary key, MC text);
+create table dbo.TD_XSBJ (PKID serial primary key, BJID text, BJMC text, NJID text, NJMC text, ZWH text, RSXZ int,
+  BZRID text, HJZT text, YJKSSJ date, YJJSSJ date, EJKSSJ date, EJJSSJ date, ZT text, BJJS text default '0', TSZY text);
+create table dbo.TD_JXRWPZB (NJID text);
 
 
 -- == issue 10: device ==

@@ -24,6 +24,7 @@ Namespace Global.CCWin.SkinControl
         Inherits DataGridView
         Public Property ColumnFont As Font
         Public Property EnabledHeaderHighlight As Boolean
+        Public Property SelectedIndex As Integer
     End Class
 
     Public Class SkinToolStrip

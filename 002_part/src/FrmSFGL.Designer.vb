@@ -22,6 +22,92 @@ Partial Class FrmSFGL
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.pnlXM = New System.Windows.Forms.Panel()
+        Me.btnPLSC = New CCWin.SkinControl.SkinButton()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.Toolsf = New System.Windows.Forms.ToolStrip()
+        Me.tsbSave_P = New System.Windows.Forms.ToolStripButton()
+        Me.tsbQuit_sf = New System.Windows.Forms.ToolStripButton()
+        Me.cmsInfo = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.tsmClose = New System.Windows.Forms.ToolStripMenuItem()
+        Me.timeInfo = New System.Windows.Forms.Timer(Me.components)
+        Me.pnlXM.SuspendLayout()
+        Me.Toolsf.SuspendLayout()
+        Me.cmsInfo.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'pnlXM
+        '
+        Me.pnlXM.Controls.Add(Me.btnPLSC)
+        Me.pnlXM.Controls.Add(Me.btnClose)
+        Me.pnlXM.ContextMenuStrip = Me.cmsInfo
+        Me.pnlXM.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlXM.Name = "pnlXM"
+        '
+        'btnPLSC
+        '
+        Me.btnPLSC.Location = New System.Drawing.Point(12, 12)
+        Me.btnPLSC.Name = "btnPLSC"
+        Me.btnPLSC.Size = New System.Drawing.Size(90, 28)
+        Me.btnPLSC.Text = "批量删除"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(112, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(90, 28)
+        Me.btnClose.Text = "关闭"
+        '
+        'Toolsf
+        '
+        Me.Toolsf.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbSave_P, Me.tsbQuit_sf})
+        Me.Toolsf.Name = "Toolsf"
+        '
+        'tsbSave_P
+        '
+        Me.tsbSave_P.Name = "tsbSave_P"
+        Me.tsbSave_P.Text = "保存并打印"
+        '
+        'tsbQuit_sf
+        '
+        Me.tsbQuit_sf.Name = "tsbQuit_sf"
+        Me.tsbQuit_sf.Text = "退出"
+        '
+        'cmsInfo
+        '
+        Me.cmsInfo.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmClose})
+        Me.cmsInfo.Name = "cmsInfo"
+        '
+        'tsmClose
+        '
+        Me.tsmClose.Name = "tsmClose"
+        Me.tsmClose.Text = "关闭"
+        '
+        'timeInfo
+        '
+        '
+        'FrmSFGL
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.pnlXM)
+        Me.Controls.Add(Me.Toolsf)
+        Me.Name = "FrmSFGL"
+        Me.Text = "收费登记"
+        AddHandler Me.timeInfo.Tick, AddressOf Me.tmer_ys
+        AddHandler Me.tsmClose.Click, AddressOf Me.tsmClose_Click
+        Me.pnlXM.ResumeLayout(False)
+        Me.pnlXM.PerformLayout()
+        Me.Toolsf.ResumeLayout(False)
+        Me.Toolsf.PerformLayout()
+        Me.cmsInfo.ResumeLayout(False)
+        Me.cmsInfo.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents Toolsf As System.Windows.Forms.ToolStrip
     Friend WithEvents tsbSave_P As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator

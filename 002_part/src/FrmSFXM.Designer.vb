@@ -14,6 +14,45 @@ Partial Class FrmSFXM
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.dgvInfo = New System.Windows.Forms.DataGridView()
+        Me.Tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.Tools.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        '
+        'Tools
+        '
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.Tools.Name = "Tools"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'FrmSFXM
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.Tools)
+        Me.Name = "FrmSFXM"
+        Me.Text = "收费项目"
+        AddHandler Me.tsbClose.Click, AddressOf Me.btnClose_Click
+        AddHandler Me.dgvInfo.CellContentClick, AddressOf Me.dgvInfo_CellContentClick
+        Me.Tools.ResumeLayout(False)
+        Me.Tools.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents tslZT As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents cboStop_C As System.Windows.Forms.ComboBox
     Friend WithEvents tsbDel As System.Windows.Forms.ToolStripButton

@@ -17,6 +17,27 @@ Public Class FrmSPCX
         btnVideo_Click(Nothing, Nothing)
     End Sub
 
+    '查询园区在日期内入园的幼儿
+    Private Sub CX()
+        begintime = dtpBegin.Value.Date
+        endtime = dtpEnd.Value.Date
+        tab = CreateDataTable("select PersonID AS 学号,Std_Name AS 姓名,area AS 园区 from T_Student where Std_IsDel=0" & _
+            " and area like '%" & Replace(cboPark.Text, "'", "''") & "%' and ClassYear between '" & begintime.ToString("yyyy-MM-dd") & _
+            "' and '" & endtime.ToString("yyyy-MM-dd") & "' order by PersonID")
+        dgvInfo.DataSource = tab
+        tslZT.Text = "共 " & tab.Rows.Count & " 人"
+    End Sub
+
+    '当前幼儿的视频: its channels as ":[Video3];[Video7]"
+    Private Sub btnVideo_Click(sender As Object, e As EventArgs) Handles btnVideo.Click
+        Dim channels As String = ":"
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        For Each dr As DataRow In CreateDataTable("select F_Channel from T_Dev_Std_Link Where F_PID='" & _
+                Replace(dgvInfo.CurrentRow.Cells(0).Value.ToString, "'", "''") & "'").Rows
+            channels = channels & If(channels = ":", "", ";") & "[Video" & dr("F_Channel").ToString & "]"
+        Next
+        Utils.Utility.ShowPopupWindow(InputMode:=0, LinkChannel:=channels)
+    End Sub
 
 
 End Class

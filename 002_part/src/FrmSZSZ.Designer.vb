@@ -7,6 +7,35 @@ Partial Class FrmSZSZ
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.Tools.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Tools
+        '
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.Tools.Name = "Tools"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'FrmSZSZ
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.Tools)
+        Me.Name = "FrmSZSZ"
+        Me.Text = "收支设置"
+        Me.Tools.ResumeLayout(False)
+        Me.Tools.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents cboSZ_C As System.Windows.Forms.ComboBox
     Friend WithEvents dgvTemp As System.Windows.Forms.DataGridView
     Friend WithEvents tsbSave As System.Windows.Forms.ToolStripButton

@@ -33,4 +33,20 @@ Public Class FrmTJJL
     Private Sub dtpBegin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Call FindData()
     End Sub
+
+    '按选中的条件(姓名/年级/班级)和体检日期查询体检记录
+    Private Sub FindData()
+        strSQL = "select a.PersonID AS 学号,b.Std_Name AS 姓名,b.Std_Grade AS 年级,b.Std_Class AS 班级,a.Chk_Date AS 体检日期," & _
+            "a.Chk_Height AS 身高,a.Chk_Weight AS 体重,a.Chk_Result AS 体检结果 from T_Std_Check a join T_Student b on a.PersonID=b.PersonID" & _
+            " where a.Chk_Date between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
+        If rdbXM.Checked Then
+            strSQL = strSQL & " and b.Std_Name like '%" & Replace(txtXM.Text, "'", "''") & "%'"
+        ElseIf rdbNJ.Checked Then
+            strSQL = strSQL & " and b.Std_Grade='" & Replace(cboNJ.Text, "'", "''") & "'"
+        ElseIf rdbBJ.Checked Then
+            strSQL = strSQL & " and b.Std_Class='" & Replace(cboBJ.Text, "'", "''") & "'"
+        End If
+        Jldt = CreateDataTable(strSQL & " order by a.Chk_Date,a.PersonID")
+        dgvInfo.DataSource = Jldt
+    End Sub
 End Class

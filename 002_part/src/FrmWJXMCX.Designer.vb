@@ -251,6 +251,7 @@ Partial Class FrmWJXMCX
         Me.Controls.Add(Me.dgvInfo)
         Me.Name = "FrmWJXMCX"
         Me.Text = "问卷项目测量查询"
+        AddHandler Me.btnClose.Click, AddressOf Me.btnClose_Click
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.Panel2.ResumeLayout(False)

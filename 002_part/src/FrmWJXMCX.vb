@@ -18,6 +18,10 @@ Public Class FrmWJXMCX
         dgvInfo.DataSource = dt
     End Sub
 
+    Private Sub FrmWJXMCX_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        InitView()
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
     End Sub

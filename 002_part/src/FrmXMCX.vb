@@ -39,14 +39,14 @@ Public Class FrmXMCX
         If cboPark.Text = "全部" Then
             ' PersonID must stay the first column, because the selection, fee and video handlers
             ' read the pupil ID from Cells(0).
-            Sql = "select Top 50 PersonID,area from T_Student where Std_IsDel=0" & _
+            Sql = "select PersonID,area from T_Student where Std_IsDel=0" & _
                 " and T_Student.ClassYear between '" & dtpBegin.Value.ToLongDateString & "' and '" & _
                 dtpEnd.Value.ToLongDateString & "' and area in(select area from T_Branch_Area where BranchID='" & _
-                Replace(Utility.BranchID, "'", "''") & "')"
+                Replace(Utility.BranchID, "'", "''") & "') limit 50"
         Else
-            Sql = "select Top 50 PersonID,area from T_Student where Std_IsDel=0" & _
+            Sql = "select PersonID,area from T_Student where Std_IsDel=0" & _
                 " and T_Student.ClassYear between '" & dtpBegin.Value.ToLongDateString & "' and '" & _
-                dtpEnd.Value.ToLongDateString & "' and area ='" & Replace(cboPark.Text, "'", "''") & "'"
+                dtpEnd.Value.ToLongDateString & "' and area ='" & Replace(cboPark.Text, "'", "''") & "' limit 50"
         End If
         ' On Cancel the grid keeps its previous result.
         Utility.sStr = "你确定要查询吗?"
@@ -72,7 +72,7 @@ Public Class FrmXMCX
             txtName.Text = dt.Rows(0)("Std_Name").ToString
             txtSex.Text = dt.Rows(0)("Std_Sex").ToString
             ' Birth dates show as year, month and day, for example 2019年03月05日.
-            txtCSRQ.Text = CDate(dt.Rows(0)("Std_Birth").ToString).ToString("yyyy年MM月dd日")
+            txtCSRQ.Text = If(IsDBNull(dt.Rows(0)("Std_Birth")), "", CDate(dt.Rows(0)("Std_Birth").ToString).ToString("yyyy年MM月dd日"))
             txtMZ.Text = dt.Rows(0)("Std_Nation").ToString
             txtJG.Text = dt.Rows(0)("Std_NativePlace").ToString
             txtZZ.Text = dt.Rows(0)("Std_HomeAddress").ToString
@@ -114,7 +114,7 @@ Public Class FrmXMCX
         ' alone.
         dirName = ":"
 
-        dt = [Select]("select * from T_Dev_Std_Link Where F_PID='" & Replace(perid, "'", "''") & "'").Tables(0)
+        dt = [Select]("select * from T_Dev_Std_Link Where F_PID='" & Replace(perid, "'", "''") & "'")
         If dt.Rows.Count > 0 Then
             For i = 0 To dt.Rows.Count - 1
                 ' Only the first channel goes without a ";" separator. Channels 3 and 7 give
@@ -129,5 +129,10 @@ Public Class FrmXMCX
         Utils.Utility.ShowPopupWindow(InputMode:=0, LinkChannel:=dirName)
 
     End Sub
+
+    ''' <summary>Runs the query; a form member, as Control.Select hides a module function of that name.</summary>
+    Private Overloads Function [Select](ByVal sql As String) As DataTable
+        Return CreateDataTable(sql)
+    End Function
 
 End Class

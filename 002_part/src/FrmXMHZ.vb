@@ -37,15 +37,14 @@ Public Class FrmXMHZ
         ' For a principal ("园长") the "全部" query filters by OwnerID. Otherwise it filters by
         ' BranchID.
         If Utility.GetUserType = "园长" Then
-            dirName = Utility.OwnerID
+            dirName = "OwnerID ='" & Replace(Utility.OwnerID, "'", "''") & "'"
         Else
-            dirName = Utility.BranchID
+            dirName = "area in(select area from T_Branch_Area where BranchID='" & Replace(Utility.BranchID, "'", "''") & "')"
         End If
         If cboPark.Text = "全部" Then
             Sql = "select distinct area from T_Student where Std_IsDel=0" & _
                 " and T_Student.ClassYear between '" & dtpBegin.Value.ToLongDateString & "' and '" & _
-                dtpEnd.Value.ToLongDateString & "' and OwnerID ='" & _
-                Replace(dirName, "'", "''") & "'"
+                dtpEnd.Value.ToLongDateString & "' and " & dirName
         Else
             Sql = "select distinct area from T_Student where Std_IsDel=0" & _
                 " and T_Student.ClassYear between '" & dtpBegin.Value.ToLongDateString & "' and '" & _
@@ -102,13 +101,13 @@ Public Class FrmXMHZ
 
                 ' SUM over no rows returns NULL, which becomes an empty string here and is treated
                 ' as 0 below.
-                strSum = [Select](Sql).Tables(0).Rows(0)(0).ToString
+                strSum = [Select](Sql).Rows(0)(0).ToString
 
                 Sql = "select sum(Std_FeeItemTotalYJ) from T_Student where Std_IsDel=0 and area ='" & Replace(dirName, "'", "''") & _
                                 "' and T_Student.ClassYear between '" & dtpBegin.Value.ToLongDateString & "' and '" & _
                                 dtpEnd.Value.ToLongDateString & "'"
 
-                strYJ = [Select](Sql).Tables(0).Rows(0)(0).ToString
+                strYJ = [Select](Sql).Rows(0)(0).ToString
 
                 If strSum = "" Then strSum = "0"
                 sumTable.Rows(j)(1) = FormatCurrency(strSum, 2)
@@ -132,5 +131,10 @@ Public Class FrmXMHZ
         rptTitle = cboPark.Text & "园区学费"
         PrintDataGridView(dgvInfo, rptTitle)
     End Sub
+
+    ''' <summary>Runs the query; a form member, as Control.Select hides a module function of that name.</summary>
+    Private Overloads Function [Select](ByVal sql As String) As DataTable
+        Return CreateDataTable(sql)
+    End Function
 
 End Class

@@ -107,10 +107,32 @@ Public Class FrmXQKQ
     Private Sub DGVInit()
         Dim dt As DataTable
         dt = PublicDbImp.GetSingleInfo("SELECT BJID,BJMC FROM TD_XSBJ WHERE NJID='" & Replace(strCurNJ, "'", "''") & "' AND BJJS='0'")
-        Me.cboBJ.Items.Clear()
-        For i = 0 To dt.Rows.Count - 1
-            Me.cboBJ.Items.Add(dt.Rows(i)(1))
-        Next
+        ' Bound, so SelectedValue is the class ID (BJID) and the text its name.
+        Me.cboBJ.DisplayMember = "BJMC"
+        Me.cboBJ.ValueMember = "BJID"
+        Me.cboBJ.DataSource = dt
+    End Sub
+
+    '考勤表格初始化: the grades, whose SelectedValue is the grade ID (NJID)
+    Private Sub DGVInit1()
+        Dim dt As DataTable
+        dt = PublicDbImp.GetSingleInfo("SELECT NJID,NJMC FROM TD_RXNJ ORDER BY NJID")
+        Me.cboNJ.DisplayMember = "NJMC"
+        Me.cboNJ.ValueMember = "NJID"
+        Me.cboNJ.DataSource = dt
+    End Sub
+
+    '删除当前班级
+    Private Sub DeleteInfo()
+        If dgvInfo.CurrentRow Is Nothing Then Exit Sub
+        Dim drv As DataRowView = dgvInfo.CurrentRow.DataBoundItem
+        DB.ExecuteNonQuery("DELETE FROM TD_XSBJ WHERE PKID=" & CInt(drv("PKID")))
+        drv.Delete()
+    End Sub
+
+    '视频: the live-video window, no channel chosen
+    Private Sub VideoSta()
+        Utils.Utility.ShowPopupWindow(InputMode:=0, LinkChannel:=":")
     End Sub
 
     Private Sub FrmXQKQ_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -218,14 +240,14 @@ Public Class FrmXQKQ
         Dim iChildCount As Integer
         Dim arrNode() As TreeNode       '开辟一个节点数组
         Dim strFilter As String
-        strFilter = "SELECT PKID,BJID,BJMC,NJID,ZWH,RSXZ,BZRID,HJZT,NJMC,YJKSSJ,YJJSSJ,EJKSSJ,EJJSSJ FROM TD_XSBJ"
+        strFilter = ""
         If Not MyTrim(tstName.Text) = "" Then
             CurNode = trvInfo.SelectedNode
             ' A child count of zero means a single grade was picked, so the typed text is matched
             ' with LIKE. Otherwise the root was picked, and every child grade is joined with OR.
             iChildCount = CurNode.GetNodeCount(False)   '不深入搜索子节点
             If iChildCount = 0 Then     '说明选择的是次级节点
-                strFilter = strFilter & " WHERE NJID LIKE '%" & MyTrim(tstName.Text) & "%'" _
+                strFilter = strFilter & "NJID LIKE '%" & MyTrim(tstName.Text) & "%'" _
                                        & " or BJID LIKE '%" & MyTrim(tstName.Text) & "%'"
             Else
                 ReDim arrNode(iChildCount - 1)

@@ -136,4 +136,108 @@ Public Class FrmYEGL
         SelectTemp(Nothing, Nothing)
     End Sub
 
+#Region "幼儿信息"
+
+    '列表的列(字段 AS 标题); the first is the pupil's number
+    Const LIST As String = "PersonID AS 学号,Std_Name AS 姓名,Std_Sex AS 性别,Std_Nation AS 民族,Std_Grade AS 年级,Std_Class AS 班级,Std_State AS 状态"
+    '编辑区的字段, in the order of Inputs()
+    Const FIELDS As String = "PersonID,Std_Name,Std_Sex,Std_Birth,Std_Nation,Std_NativePlace,Std_HomeAddress,Std_FatherName,Std_FatherTel," & _
+        "Std_MotherName,Std_MotherTel,ClassYear,area,Std_Grade,Std_Class,Std_State"
+
+    Private Function Inputs() As Control()
+        Return New Control() {txtXH, txtXM, cboXB, dtpCSRQ, cboMZ, cboJG, txtDZ, txtFQXM, txtFQDH, txtMQXM, txtMQDH, dtpRYRQ, cboPark, cboNJ, cboBJ_add, cboZT}
+    End Function
+
+    '按姓名或学号查询
+    Private Sub QueryInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim key As String = Replace(tstName.Text, "'", "''")
+        dtInfo = CreateDataTable("select " & LIST & " from T_Student where Std_IsDel=0 and (Std_Name like '%" & key & _
+            "%' or PersonID like '%" & key & "%') order by PersonID")
+        dvInfo = dtInfo.DefaultView
+        dgvInfo.DataSource = dvInfo
+    End Sub
+
+    '刷新: all pupils
+    Private Sub RefreshInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        tstName.Text = ""
+        QueryInfo(sender, e)
+    End Sub
+
+    '把当前行的幼儿载入编辑区
+    Private Sub EditInfo()
+        If dgvInfo.CurrentRow Is Nothing Then Exit Sub
+        editId = dgvInfo.CurrentRow.Cells(0).Value.ToString
+        drCurrent = CreateDataTable("select " & FIELDS & " from T_Student where PersonID='" & Replace(editId, "'", "''") & "'").Rows(0)
+        Dim c() As Control = Inputs()
+        For i = 0 To c.Length - 1
+            If TypeOf c(i) IsNot DateTimePicker Then
+                c(i).Text = drCurrent(i).ToString
+            ElseIf Not IsDBNull(drCurrent(i)) Then
+                CType(c(i), DateTimePicker).Value = drCurrent(i)
+            End If
+        Next
+    End Sub
+
+    '快速复制: the current pupil's details as a new pupil
+    Private Sub CopyInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        EditInfo()
+        editId = ""
+        txtXH.Text = ""
+    End Sub
+
+    '保存编辑区: a new pupil, or the one being edited
+    Private Sub SaveInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim c() As Control = Inputs()
+        Dim f() As String = FIELDS.Split(","c)
+        Dim v(c.Length - 1) As String
+        For i = 0 To c.Length - 1
+            v(i) = "'" & Replace(c(i).Text, "'", "''") & "'"
+            f(i) = f(i) & "=" & v(i)
+        Next
+        If editId = "" Then
+            DB.ExecuteNonQuery("insert into T_Student(" & FIELDS & ") values(" & String.Join(",", v) & ")")
+        Else
+            DB.ExecuteNonQuery("update T_Student set " & String.Join(",", f) & " where PersonID='" & Replace(editId, "'", "''") & "'")
+        End If
+        editId = txtXH.Text
+        QueryInfo(sender, e)
+    End Sub
+
+    '保存列表里改过的行
+    Private Sub SaveRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim f() As String = LIST.Split(","c)
+        dgvInfo.EndEdit()
+        For Each dr As DataRow In dtInfo.Rows
+            If dr.RowState = DataRowState.Modified Then
+                Dim s As New List(Of String)
+                For i = 0 To f.Length - 1
+                    s.Add(f(i).Split(" "c)(0) & "='" & Replace(dr(i).ToString, "'", "''") & "'")
+                Next
+                DB.ExecuteNonQuery("update T_Student set " & String.Join(",", s) & " where PersonID='" & _
+                    Replace(dr(0, DataRowVersion.Original).ToString, "'", "''") & "'")
+            End If
+        Next
+        dtInfo.AcceptChanges()
+    End Sub
+
+    '删除当前行的幼儿(标为已删除)
+    Private Sub DeleteInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If dgvInfo.CurrentRow Is Nothing Then Exit Sub
+        DB.ExecuteNonQuery("update T_Student set Std_IsDel=1 where PersonID='" & Replace(dgvInfo.CurrentRow.Cells(0).Value.ToString, "'", "''") & "'")
+        QueryInfo(sender, e)
+    End Sub
+
+    '把 dgvTemp 选中的值填入列表的当前单元格
+    Private Sub SelectTemp(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If dgvTemp.CurrentRow Is Nothing OrElse dgvInfo.CurrentCell Is Nothing Then Exit Sub
+        dgvInfo.CurrentCell.Value = dgvTemp.CurrentRow.Cells(0).Value
+        dgvTemp.Visible = False
+    End Sub
+
+    Private Sub DoClose(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Close()
+    End Sub
+
+#End Region
+
 End Class

@@ -3,6 +3,58 @@ Partial Class FrmYEJC
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.grbJC = New System.Windows.Forms.GroupBox()
+        Me.btnCancel = New CCWin.SkinControl.SkinButton()
+        Me.tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.grbJC.SuspendLayout()
+        Me.tools.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'grbJC
+        '
+        Me.grbJC.Controls.Add(Me.btnCancel)
+        Me.grbJC.Location = New System.Drawing.Point(12, 40)
+        Me.grbJC.Name = "grbJC"
+        Me.grbJC.Size = New System.Drawing.Size(300, 120)
+        Me.grbJC.Text = "奖惩"
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(12, 24)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(90, 28)
+        Me.btnCancel.Text = "取消"
+        '
+        'tools
+        '
+        Me.tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tools.Name = "tools"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'FrmYEJC
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.grbJC)
+        Me.Controls.Add(Me.tools)
+        Me.Name = "FrmYEJC"
+        Me.Text = "幼儿奖惩"
+        AddHandler Me.tsbClose.Click, AddressOf Me.tsbClose_Click
+        AddHandler Me.btnCancel.Click, AddressOf Me.btnCancel_Click
+        Me.grbJC.ResumeLayout(False)
+        Me.grbJC.PerformLayout()
+        Me.tools.ResumeLayout(False)
+        Me.tools.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
     Friend WithEvents lblName As System.Windows.Forms.Label
     Friend WithEvents lblXH As System.Windows.Forms.Label
     Friend WithEvents trvInfo As System.Windows.Forms.TreeView

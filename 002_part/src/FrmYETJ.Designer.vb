@@ -5,6 +5,36 @@ Partial Class FrmYETJ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.tools.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'tools
+        '
+        Me.tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tools.Name = "tools"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'FrmYETJ
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.tools)
+        Me.Name = "FrmYETJ"
+        Me.Text = "幼儿体检"
+        AddHandler Me.tsbClose.Click, AddressOf Me.tsbClose_Click
+        Me.tools.ResumeLayout(False)
+        Me.tools.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents tstName As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents tslName As System.Windows.Forms.ToolStripLabel
     Friend WithEvents tsbFind As System.Windows.Forms.ToolStripButton

@@ -29,6 +29,73 @@ Public Module PublicModule
 
 
     ' == issue 9: forms S-Z ==
+    ''' <summary>The code entered at FrmXQKQ's authorisation prompt.</summary>
+    Public mstrDengJi As String
+    ''' <summary>The school-year file beside the program; its text is the school year, e.g. 2025-2026学年.</summary>
+    Public ReadOnly sXNSJ As String = IO.Path.DirectorySeparatorChar & "XNSJ.txt"
+
+    Public Function MyTrim(ByVal s As String) As String
+        Return Trim(s)
+    End Function
+
+    ''' <summary>Ticks the boxes from a flag text, one character a box ("1" ticked).</summary>
+    Public Sub LoadControls(ByVal flags As Object, ByVal ParamArray boxes() As CheckBox)
+        For i = 0 To boxes.Length - 1
+            boxes(i).Checked = Mid(flags.ToString, i + 1, 1) = "1"
+        Next
+    End Sub
+
+    <System.Runtime.CompilerServices.Extension>
+    Public Sub JJDataGridView(ByVal dgv As DataGridView)
+        ZalneVio.InitDataGridViewEx.JJDataGridView(dgv)
+    End Sub
+
+    ''' <summary>
+    ''' The program's culture: zh-CN with ISO long dates, so the long-date text that the forms put
+    ''' into their SQL (ToLongDateString) is a date PostgreSQL reads.
+    ''' </summary>
+    Public Sub UseProgramCulture()
+        Dim c = CType(Globalization.CultureInfo.GetCultureInfo("zh-CN").Clone(), Globalization.CultureInfo)
+        c.DateTimeFormat.LongDatePattern = "yyyy-MM-dd"
+        Threading.Thread.CurrentThread.CurrentCulture = c
+    End Sub
+
+    Public Class BasicInfo
+        ''' <summary>The classes in session.</summary>
+        Public Shared Function GetBJSet() As DataTable
+            Return DB.GetDataTable("SELECT BJID,BJMC,NJID FROM TD_XSBJ WHERE BJJS='0'")
+        End Function
+    End Class
+
+    ''' <summary>The current user's owner and branch, and the park list of the query forms.</summary>
+    Public Class Utility
+        Public Shared OwnerID As String = ""
+        Public Shared BranchID As String = ""
+        Public Shared UserType As String = ""
+        Public Shared sStr As String
+        Public Shared caption As String = "提示"
+
+        Public Shared Function GetUserType() As String
+            Return UserType
+        End Function
+
+        ''' <summary>The parks (areas) of the current branch.</summary>
+        Public Shared ReadOnly Property Ds As DataSet
+            Get
+                Return DB.GetDataSet("select area from T_Branch_Area where BranchID='" & Replace(BranchID, "'", "''") & "' order by area")
+            End Get
+        End Property
+
+        ''' <summary>Fills the combo with "全部" and the parks.</summary>
+        Public Shared Sub fill_Park(ByVal cbo As ComboBox, ByVal ds As DataSet)
+            cbo.Items.Clear()
+            cbo.Items.Add("全部")
+            For Each dr As DataRow In ds.Tables(0).Rows
+                cbo.Items.Add(dr("area").ToString)
+            Next
+            cbo.SelectedIndex = 0
+        End Sub
+    End Class
 
 
     ' == issue 10: device ==
