@@ -18,23 +18,6 @@ Public Class FormsCTests
             "insert into T_Finance values ('S1','2024-05-10','学费',8500);")
     End Sub
 
-    ''' <summary>Runs act; the message box it opens is answered with result. Returns the box's text.</summary>
-    Private Shared Function Answer(ByVal result As DialogResult, ByVal act As Action) As String
-        Dim text As String = Nothing
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = "MessageBoxForm")
-                               If box Is Nothing Then Return
-                               t.Stop()
-                               text = CStr(box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                               box.DialogResult = result
-                           End Sub
-        t.Start()
-        act()
-        t.Dispose()
-        Return text
-    End Function
-
     Private Shared Function Col(ByVal dgv As DataGridView, ByVal i As Integer) As String()
         Return dgv.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(i).Value.ToString).OrderBy(Function(s) s).ToArray
     End Function
@@ -50,12 +33,14 @@ Public Class FormsCTests
         Assert.Equal({"全部", "东园", "西园"}, frm.cboPark.Items.Cast(Of String))
         frm.dtpBegin.Value = #5/1/2024#
         frm.dtpEnd.Value = #11/30/2024#
-        Assert.Equal("你确定要查询吗?", Answer(DialogResult.OK, Sub() frm.btnFind.PerformClick()))
+        Dim boxes = TestDb.AnswerBoxes(DialogResult.OK)
+        frm.btnFind.PerformClick()
+        Assert.Contains("你确定要查询吗?", boxes.Single)
         Assert.Equal({"S1", "S2"}, Col(frm.dgvInfo, 0))
         frm.dgvInfo.CurrentCell = frm.dgvInfo.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = "S2").Cells(0)
         Assert.Equal({"李小红", "女", ""}, {frm.txtName.Text, frm.txtSex.Text, frm.txtCSRQ.Text})
         frm.cboPark.Text = "东园"
-        Answer(DialogResult.OK, Sub() frm.btnFind.PerformClick())
+        frm.btnFind.PerformClick()
         Assert.Equal({"S1"}, Col(frm.dgvInfo, 0))
         Assert.Equal({"张小明", "2019年03月05日", "13800000001"}, {frm.txtName.Text, frm.txtCSRQ.Text, frm.txtMQDH.Text})
         frm.btnCXMX.PerformClick()
@@ -66,7 +51,9 @@ Public Class FormsCTests
     <Fact>
     Public Sub XMCXSaysSoWhenThereIsNoPupilForTheAccounts()
         Dim frm = TestDb.Show(New FrmXMCX)
-        Assert.Equal("没有数据,无法查询每个人的账务明细！", Answer(DialogResult.OK, Sub() frm.btnCXMX.PerformClick()))
+        Dim boxes = TestDb.AnswerBoxes(DialogResult.OK)
+        frm.btnCXMX.PerformClick()
+        Assert.Contains("没有数据,无法查询每个人的账务明细！", boxes.Single)
         frm.Close()
     End Sub
 
@@ -80,7 +67,8 @@ Public Class FormsCTests
         Dim frm = TestDb.Show(New FrmXMHZ)
         frm.dtpBegin.Value = #5/1/2024#
         frm.dtpEnd.Value = #11/30/2024#
-        Answer(DialogResult.OK, Sub() frm.btnFind.PerformClick())
+        TestDb.AnswerBoxes(DialogResult.OK)
+        frm.btnFind.PerformClick()
         ' 区域名称, 总金额, 已缴金额, 未缴金额 (amounts as currency text)
         Dim want = expected.Split(";"c).Select(Function(s) s.Split("|"c)).
             Select(Function(a) a(0) & "|" & String.Join("|", a.Skip(1).Select(Function(m) FormatCurrency(CDec(m), 2))))
