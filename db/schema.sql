@@ -17,6 +17,85 @@ create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
 
 -- == issue 6: goods ==
+-- Stores, categories, suppliers, issuing units and the unit's name on bills.
+create table dbo.KFSZ (KFDM varchar(20) primary key, KFMC varchar(50), PY varchar(20), AreaID varchar(20));
+create table dbo.SPLB (LBDM varchar(20) primary key, LBMC varchar(50));
+create table dbo.GHDW (DWDM varchar(20) primary key, DWMC varchar(100), PY varchar(20), BZ varchar(200));
+create table dbo.CKDW (DWMC varchar(100) primary key);
+create table dbo.DWXX (DW varchar(100));
+create table dbo.Declarer (KFDM varchar(20), LX integer, XM varchar(50));
+-- Goods issue vouchers (head per voucher, lines by voucher number) for a bill period.
+create table dbo.SPCKMain (ID serial primary key, Nian integer, Yue integer, KFDM varchar(20), PZH varchar(30), RQ timestamp, CKDW varchar(100));
+create table dbo.SPCKInfo (PZH varchar(30), MC varchar(50), GG varchar(50), DW varchar(10), SL numeric(12,2), DJ numeric(12,2));
+-- Goods receipt vouchers, stock, materials catalogue.
+create table dbo.SPRKMain (ID serial primary key, KFDM varchar(20), PZH varchar(30), RQ timestamp, GHDW varchar(100));
+create table dbo.SPRKInfo (PZH varchar(30), MC varchar(50), GG varchar(50), DW varchar(10), PH varchar(30), SL numeric(12,2), JJ numeric(12,2), SJ numeric(12,2));
+create table dbo.SPKC (KFDM varchar(20), SPDM varchar(20), MC varchar(50), GG varchar(50), DW varchar(10), SL numeric(12,2));
+create table dbo.WZML (BM varchar(5) primary key, MC varchar(50), GG varchar(50), DW varchar(10), LB varchar(20));
+
+create function dbo.SelectShangPinOutMain(_nian text, _yue text, _kfdm text, _begin timestamp, _end timestamp, _pzh text)
+returns table (ID integer, RQ timestamp, PZH varchar, CKDW varchar) language sql stable as $$
+  select m.ID, m.RQ, m.PZH, m.CKDW from dbo.SPCKMain m
+  where m.Nian = $1::int and m.Yue = $2::int and m.KFDM = $3
+    and ($6 = '' and m.RQ::date between $4::date and $5::date or $6 <> '' and m.PZH = $6)
+  order by m.RQ, m.PZH $$;
+
+create function dbo.SelectShangPinOutInfo(_nian text, _yue text, _kfdm text)
+returns table (PZH varchar, MC varchar, GG varchar, DW varchar, SL numeric, DJ numeric, JE numeric) language sql stable as $$
+  select i.PZH, i.MC, i.GG, i.DW, i.SL, i.DJ, i.SL * i.DJ from dbo.SPCKInfo i join dbo.SPCKMain m on m.PZH = i.PZH
+  where m.Nian = $1::int and m.Yue = $2::int and m.KFDM = $3 order by i.PZH $$;
+
+create function dbo.DeclarerSelect(_kfdm text, _lx integer) returns table (XM varchar) language sql stable as $$
+  select XM from dbo.Declarer where KFDM = $1 and LX = $2 $$;
+
+-- Print data: voucher heads and lines in one shape (lines are copied into the heads' table by
+-- position); pzh is a quoted list 'A','B' in the InMain pair.
+create function dbo.PrintSelectShangPinOutInMainBill(_nian text, _yue text, _kfdm text, _pzh text)
+returns table (PZH varchar, RQ timestamp, CKDW varchar, MC varchar, GG varchar, DW varchar, SL numeric, DJ numeric, JE numeric)
+language plpgsql stable as $$ begin
+  return query execute 'select m.PZH, m.RQ, m.CKDW, null::varchar, null::varchar, null::varchar, null::numeric, null::numeric,
+      (select sum(i.SL * i.DJ) from dbo.SPCKInfo i where i.PZH = m.PZH)
+    from dbo.SPCKMain m where m.Nian = $1::int and m.Yue = $2::int and m.KFDM = $3 and m.PZH in (' || _pzh || ') order by m.PZH'
+    using _nian, _yue, _kfdm;
+end $$;
+
+create function dbo.PrintSelectShangPinOutInMainInfo(_nian text, _yue text, _kfdm text, _pzh text)
+returns table (PZH varchar, RQ timestamp, CKDW varchar, MC varchar, GG varchar, DW varchar, SL numeric, DJ numeric, JE numeric)
+language plpgsql stable as $$ begin
+  return query execute 'select i.PZH, m.RQ, m.CKDW, i.MC, i.GG, i.DW, i.SL, i.DJ, i.SL * i.DJ
+    from dbo.SPCKInfo i join dbo.SPCKMain m on m.PZH = i.PZH
+    where m.Nian = $1::int and m.Yue = $2::int and m.KFDM = $3 and m.PZH in (' || _pzh || ') order by i.PZH'
+    using _nian, _yue, _kfdm;
+end $$;
+
+-- One voucher (pzh is the plain voucher number).
+create function dbo.PrintSelectShangPinOutMainBill(_nian text, _yue text, _kfdm text, _pzh text)
+returns table (PZH varchar, RQ timestamp, CKDW varchar, MC varchar, GG varchar, DW varchar, SL numeric, DJ numeric, JE numeric)
+language sql stable as $$ select * from dbo.PrintSelectShangPinOutInMainBill($1, $2, $3, quote_literal($4)) $$;
+
+create function dbo.PrintSelectShangPinOutMainInfo(_nian text, _yue text, _kfdm text, _pzh text)
+returns table (PZH varchar, RQ timestamp, CKDW varchar, MC varchar, GG varchar, DW varchar, SL numeric, DJ numeric, JE numeric)
+language sql stable as $$ select * from dbo.PrintSelectShangPinOutInMainInfo($1, $2, $3, quote_literal($4)) $$;
+
+-- Every line the store issued in the period.
+create function dbo.PrintSelectShangPinOutBill(_nian text, _yue text, _kfdm text)
+returns table (PZH varchar, RQ timestamp, CKDW varchar, MC varchar, GG varchar, DW varchar, SL numeric, DJ numeric, JE numeric)
+language sql stable as $$
+  select i.PZH, m.RQ, m.CKDW, i.MC, i.GG, i.DW, i.SL, i.DJ, i.SL * i.DJ from dbo.SPCKInfo i join dbo.SPCKMain m on m.PZH = i.PZH
+  where m.Nian = $1::int and m.Yue = $2::int and m.KFDM = $3 order by m.RQ, i.PZH $$;
+
+-- Goods receipts of a store by date range, or by voucher number when pzh is not empty.
+create function dbo.SelectShangPinInMain(_kfdm text, _begin timestamp, _end timestamp, _pzh text)
+returns table (ID integer, RQ timestamp, PZH varchar, GHDW varchar) language sql stable as $$
+  select m.ID, m.RQ, m.PZH, m.GHDW from dbo.SPRKMain m
+  where m.KFDM = $1 and ($4 = '' and m.RQ::date between $2::date and $3::date or $4 <> '' and m.PZH = $4)
+  order by m.RQ, m.PZH $$;
+
+create function dbo.SelectShangPinInInfo(_kfdm text, _begin timestamp, _end timestamp, _pzh text)
+returns table (PZH varchar, MC varchar, GG varchar, DW varchar, PH varchar, SL numeric, JJ numeric, SJ numeric, JJJE numeric, SJJE numeric)
+language sql stable as $$
+  select i.PZH, i.MC, i.GG, i.DW, i.PH, i.SL, i.JJ, i.SJ, i.SL * i.JJ, i.SL * i.SJ
+  from dbo.SPRKInfo i join dbo.SelectShangPinInMain($1, $2, $3, $4) m on m.PZH = i.PZH order by i.PZH $$;
 
 
 -- == issue 7: 002 forms A-G ==

@@ -23,4 +23,20 @@ Partial Public Class FrmCKCX
     Private Sub RunFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         tsbFind_Click(Nothing, Nothing)
     End Sub
+
+    Private Sub FrmCKCX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        db = New Database
+        InitCombox(cboKF, cboLB)
+    End Sub
+
+    ''' <summary>
+    ''' 查询：按日期或凭证号查出库凭证及其明细
+    ''' </summary>
+    Private Sub tsbFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim dt As DataTable = getBillInfo()
+        Dim pzh As String = If(rdbPZH.Checked, tbBegin.Text, "")
+        dgvMX.DataSource = db.ExecuteDataTable("SelectShangPinOutMain", dt.Rows(0)("Nian").ToString, dt.Rows(0)("Yue").ToString, cboKF.SelectedValue, dtpBegin.Value, dtpEnd.Value, pzh)
+        dvInfo = db.ExecuteDataTable("SelectShangPinOutInfo", dt.Rows(0)("Nian").ToString, dt.Rows(0)("Yue").ToString, cboKF.SelectedValue).DefaultView
+        dgvInfo.DataSource = dvInfo
+    End Sub
 End Class

@@ -16,4 +16,24 @@ Public Class FrmCXDW
     Private Sub FrmCXDW_FormClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
 
     End Sub
+
+    Private Sub FrmCXDW_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        db = New Database
+        dvInfo = db.GetDataTable("select DWMC from CKDW order by DWMC").DefaultView
+        dgvName.DataSource = dvInfo
+    End Sub
+
+    Private Sub dgvName_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvName.CellClick
+        If e.RowIndex >= 0 Then txtQYDW.Text = dgvName.Rows(e.RowIndex).Cells("DWMC").Value.ToString
+    End Sub
+
+    '确定：记下所选单位并隐藏窗体（不关闭，关闭表示取消）
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        strQYDW = txtQYDW.Text
+        Me.Hide()
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
 End Class

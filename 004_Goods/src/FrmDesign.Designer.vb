@@ -14,4 +14,28 @@ Partial Class FrmDesign
     Friend WithEvents openFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents btnClose As System.Windows.Forms.Button
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.Text = "关闭"
+        AddHandler Me.btnClose.Click, AddressOf Me.btnReturn_Click
+        '
+        'FrmDesign
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmDesign"
+        Me.Text = "报表设计"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class

@@ -15,4 +15,23 @@ Public Class FrmKFSZ
     Private Sub dgvInfo_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
         Call btnEdit_Click(Nothing, Nothing)
     End Sub
+
+    Private Sub FrmKFSZ_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        DB = New Database
+        DV = DB.GetDataTable("select KFDM, KFMC, PY, AreaID from KFSZ order by KFDM").DefaultView
+        dgvInfo.DataSource = DV
+    End Sub
+
+    ''' <summary>
+    ''' 修改：把所选库房读入编辑框
+    ''' </summary>
+    Private Sub btnEdit_Click(sender As System.Object, e As System.EventArgs) Handles btnEdit.Click
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        Dim dr As DataRowView = dgvInfo.CurrentRow.DataBoundItem
+        KFID = dr("KFDM").ToString
+        AreaID = dr("AreaID").ToString
+        txtID.Text = KFID
+        txtName.Text = dr("KFMC").ToString
+        txtPY.Text = dr("PY").ToString
+    End Sub
 End Class

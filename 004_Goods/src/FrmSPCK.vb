@@ -28,4 +28,19 @@ Partial Public Class FrmSPCK
     Private Sub HideDgvYP(ByVal sender As System.Object, ByVal e As System.EventArgs)
         dgvYP.Visible = False
     End Sub
+
+    ''' <summary>
+    ''' 双击明细行：读入编辑框，改为修改该行
+    ''' </summary>
+    Private Sub O010lll0Olll(ByVal sender As Object, ByVal e As EventArgs)
+        If dgvInfo.CurrentRow Is Nothing Then Return
+        Dim row As DataGridViewRow = dgvInfo.CurrentRow
+        intRow = row.Index
+        txtName.Text = row.Cells("MC").Value.ToString
+        txtGG.Text = row.Cells("GG").Value.ToString
+        txtUnit.Text = row.Cells("DW").Value.ToString
+        txtNum.Text = row.Cells("SL").Value.ToString
+        txtSJ.Text = row.Cells("DJ").Value.ToString
+        blnEdit = True
+    End Sub
 End Class

@@ -122,6 +122,7 @@ Public Class FrmSPCKCX
         dtpBegin.Value = Now.AddDays(-Now.Day + 1).Date
         dtpEnd.Value = Now.Date
 
+        InitCombox(cboKF, cboLB)
         AddHandler cboKF.SelectedIndexChanged, AddressOf cboKF_SelectedIndexChanged
 
         initGridPPReport(_Report, IO.Path.Combine(BaseSetting.getApplicationPath, "xml\printKCCX.grf"))
@@ -147,7 +148,7 @@ Public Class FrmSPCKCX
     Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
         If OpenTemplate(_Report) = False Then Return
 
-        Dim PrintData As DataTable = Me.DB.ExecuteDataTable("PrintSelectShangPinOutBill", _DT.Rows(0).Item("Nian").ToString, _DT.Rows(0).Item("Yue").ToString, _CKDM)
+        Dim PrintData As DataTable = Me.DB.ExecuteDataTable("PrintSelectShangPinOutBill", _DT.Rows(0).Item("Nian").ToString, _DT.Rows(0).Item("Yue").ToString, _KFdm)
         ' Every row carries the same title: the store name plus the fixed suffix.
         PrintData.Columns.Add("SPMC", GetType(String))
         For i As Integer = 0 To PrintData.Rows.Count - 1
@@ -193,7 +194,7 @@ Public Class FrmSPCKCX
     Private Sub dgvMX_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvMX.RowPostPaint
         Dim grd As DataGridView = CType(sender, DataGridView)
         ' Row numbers start at 1 and are rewritten on every paint, so they follow sorting.
-        grd.Rows(e.RowIndex).HeaderCell.Value = e.RowIndex + 1
+        grd.Rows(e.RowIndex).HeaderCell.Value = (e.RowIndex + 1).ToString
     End Sub
 
     ''' <summary>
@@ -224,6 +225,30 @@ Public Class FrmSPCKCX
     Private Sub 显示明细ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示明细ToolStripMenuItem.Click
         ToolStripButton13_Click(Nothing, Nothing)
     End Sub
+
+    ''' <summary>
+    ''' 显示明细：预览所选凭证的明细单
+    ''' </summary>
+    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Printing(True)
+    End Sub
+
+    ''' <summary>
+    ''' 修改出库单位：在 FrmCXDW 中选定单位后写入该凭证；返回空串表示完成，否则为错误信息
+    ''' </summary>
+    ''' <param name="id">凭证 ID（主表第一列）</param>
+    Private Function UPdateHead(ByVal id As String) As String
+        Dim frm As New FrmCXDW
+        frm.ShowDialog(Me)
+        frm.Dispose()
+        If FrmCXDW.strQYDW = "" Then Return ""
+        Try
+            DB.ExecuteNonQuery("update SPCKMain set CKDW = '" & FrmCXDW.strQYDW.Replace("'", "''") & "' where ID = " & id)
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+        Return ""
+    End Function
 
     ''' <summary>
     ''' 明细打印

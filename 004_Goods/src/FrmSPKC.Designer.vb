@@ -30,4 +30,35 @@ Partial Class FrmSPKC
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
     Friend WithEvents tsbClose As ToolStripButton
     Friend WithEvents SaveFileDialog1 As SaveFileDialog
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ToolStrip1 = New ToolStrip()
+        Me.tsbClose = New ToolStripButton()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.ToolStrip1.Name = "ToolStrip1"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'FrmSPKC
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Name = "FrmSPKC"
+        Me.Text = "商品库存"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class

@@ -47,4 +47,31 @@ Partial Public Class FrmSPRK
         backinfo()
     End Sub
 
+    Private Sub FrmSPRK_Load(sender As Object, e As EventArgs) Handles Me.Load
+        bll = New Database
+        InitCombox(cboKF)
+        AddHandler FrmMain.UpdateStock, AddressOf UpdateStock
+    End Sub
+
+    ''' <summary>
+    ''' 新增：清空单据，录入新的入库单
+    ''' </summary>
+    Private Sub backinfo()
+        For Each txt As TextBox In New TextBox() {txtID, txtGHDW, txtTel, txtBM, txtName, txtGG, txtUnit, txtPH, txtNum, txtJJ, txtSJ, txtBZ}
+            txt.Text = ""
+        Next
+        dtpDate.Value = Now.Date
+        dgvInfo.DataSource = Nothing
+        tslZJE.Text = "0"
+        txtGHDW.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' 库存变动（FrmMain.UpdateStock）时重读本库房的商品库存
+    ''' </summary>
+    Private Sub UpdateStock()
+        dt = bll.GetDataTable("select SPDM, MC, GG, DW, SL from SPKC where KFDM = '" & cboKF.SelectedValue & "' order by SPDM")
+        dv = dt.DefaultView
+        dgvYP.DataSource = dv
+    End Sub
 End Class

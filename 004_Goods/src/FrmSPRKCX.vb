@@ -20,4 +20,20 @@ Partial Public Class FrmSPRKCX
         QueryData(Nothing, Nothing)
     End Sub
 
+    Private Sub FrmSPRKCX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        db = New Database
+        InitCombox(cboKF, cboLB)
+    End Sub
+
+    ''' <summary>
+    ''' 查询商品入库凭证及明细，合计进价金额
+    ''' </summary>
+    Private Sub QueryData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim pzh As String = If(rdbPZH.Checked, txtBegin.Text, "")
+        dtInfo = db.ExecuteDataTable("SelectShangPinInMain", cboKF.SelectedValue, dtpBegin.Value, dtpEnd.Value, pzh)
+        dtDetail = db.ExecuteDataTable("SelectShangPinInInfo", cboKF.SelectedValue, dtpBegin.Value, dtpEnd.Value, pzh)
+        dgvMX.DataSource = dtInfo
+        dgvInfo.DataSource = dtDetail
+        tslZJE.Text = "总金额：" & Format(Val(dtDetail.Compute("sum(JJJE)", "").ToString), "0.00")
+    End Sub
 End Class

@@ -49,4 +49,20 @@ Partial Public Class FrmWZCK
         dgvYP.Visible = False
     End Sub
 
+    '把所点查找表中的行读入：单位表填领用单位，物资表填物资信息
+    Private Sub LoadSelectedRow(ByVal sender As Object, ByVal e As EventArgs)
+        If dgvName.Visible AndAlso dgvName.CurrentRow IsNot Nothing Then
+            txtLYDW.Text = dgvName.CurrentRow.Cells("DWMC").Value.ToString
+            dgvName.Visible = False
+        ElseIf dgvYP.Visible AndAlso dgvYP.CurrentRow IsNot Nothing Then
+            Dim row As DataGridViewRow = dgvYP.CurrentRow
+            goodsId = row.Cells("SPDM").Value.ToString
+            goodsName = row.Cells("MC").Value.ToString
+            txtName.Text = goodsName
+            txtGG.Text = row.Cells("GG").Value.ToString
+            txtUnit.Text = row.Cells("DW").Value.ToString
+            txtKC.Text = row.Cells("SL").Value.ToString
+            dgvYP.Visible = False
+        End If
+    End Sub
 End Class

@@ -43,4 +43,54 @@ Partial Public Class FrmWZML
         tsbFind_Click(Nothing, Nothing)
     End Sub
 
+    Private Sub FrmWZML_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        db = New Database
+        dtInfo = db.GetDataTable("select BM, MC, GG, DW, LB from WZML order by BM")
+        dvInfo = dtInfo.DefaultView
+        dgvInfo.DataSource = dvInfo
+        dgvTemp.DataSource = dtInfo.Clone
+        isLoaded = True
+    End Sub
+
+    '保存：以表格内容重写物资目录
+    Private Sub tsbSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbSave.Click
+        dgvInfo.EndEdit()
+        Dim sql As String = "delete from WZML;"
+        For Each dr As DataRow In dtInfo.Select()
+            sql &= String.Format("insert into WZML values('{0}','{1}','{2}','{3}','{4}');", Array.ConvertAll(dr.ItemArray, Function(v) v.ToString.Replace("'", "''")))
+        Next
+        db.ExecuteNonQuery(sql)
+        dtInfo.AcceptChanges()
+    End Sub
+
+    '复制所选行到暂存表
+    Private Sub tsbCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbCopy.Click
+        Dim dt As DataTable = dtInfo.Clone
+        For Each row As DataGridViewRow In dgvInfo.SelectedRows
+            If row.DataBoundItem IsNot Nothing Then dt.ImportRow(CType(row.DataBoundItem, DataRowView).Row)
+        Next
+        dgvTemp.DataSource = dt
+    End Sub
+
+    Private Sub SelectAllRows(ByVal sender As Object, ByVal e As EventArgs)
+        dgvInfo.SelectAll()
+    End Sub
+
+    '粘贴：暂存的行作为新物资加入，编号为同类前两位加最大序号加一
+    Private Sub tsbPaste_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbPaste.Click
+        For Each dr As DataRow In CType(dgvTemp.DataSource, DataTable).Rows
+            codePrefix = dr("BM").ToString.Substring(0, 2)
+            codeSuffix = Format(Val(Mid(dtInfo.Compute("max(BM)", "BM like '" & codePrefix & "%'").ToString, 3)) + 1, "000")
+            currentCode = codePrefix & codeSuffix
+            Dim drNew As DataRow = dtInfo.NewRow
+            drNew.ItemArray = dr.ItemArray
+            drNew("BM") = currentCode
+            dtInfo.Rows.Add(drNew)
+        Next
+    End Sub
+
+    '按名称查找
+    Private Sub tsbFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbFind.Click
+        dvInfo.RowFilter = "MC like '%" & tstName.Text.Replace("'", "''") & "%'"
+    End Sub
 End Class

@@ -43,4 +43,44 @@ Partial Class FrmWZMXZ
     Friend WithEvents btnBegin As CCWin.SkinControl.SkinButton
     Friend WithEvents dgvInfo As CCWin.SkinControl.SkinDataGridView
     Friend WithEvents dgvYP As CCWin.SkinControl.SkinDataGridView
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.dgvYP = New CCWin.SkinControl.SkinDataGridView()
+        CType(Me.dgvYP, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.Text = "关闭"
+        AddHandler Me.btnClose.Click, AddressOf Me.btnClose_Click
+        '
+        'dgvYP
+        '
+        Me.dgvYP.Location = New System.Drawing.Point(12, 45)
+        Me.dgvYP.Name = "dgvYP"
+        Me.dgvYP.Size = New System.Drawing.Size(500, 200)
+        Me.dgvYP.AllowUserToAddRows = False
+        Me.dgvYP.ReadOnly = True
+        Me.dgvYP.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgvYP.Visible = False
+        AddHandler Me.dgvYP.Leave, AddressOf Me.HideYPGrid
+        '
+        'FrmWZMXZ
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.dgvYP)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmWZMXZ"
+        Me.Text = "物资明细账"
+        CType(Me.dgvYP, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class

@@ -70,4 +70,49 @@ Partial Class FrmWZRK
     Friend WithEvents tsbAdd As System.Windows.Forms.ToolStripButton
 
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.dgvName = New System.Windows.Forms.DataGridView()
+        Me.ToolStrip1.SuspendLayout()
+        CType(Me.dgvName, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.ToolStrip1.Name = "ToolStrip1"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'dgvName
+        '
+        Me.dgvName.Location = New System.Drawing.Point(12, 35)
+        Me.dgvName.Name = "dgvName"
+        Me.dgvName.Size = New System.Drawing.Size(300, 150)
+        Me.dgvName.AllowUserToAddRows = False
+        Me.dgvName.ReadOnly = True
+        Me.dgvName.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgvName.Visible = False
+        '
+        'FrmWZRK
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.dgvName)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Name = "FrmWZRK"
+        Me.Text = "物资入库"
+        CType(Me.dgvName, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
 End Class

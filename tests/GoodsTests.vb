@@ -1,0 +1,269 @@
+Imports System.Reflection
+
+''' <summary>Goods forms (004): issue and receipt queries, entry forms, catalogue.</summary>
+Public Class GoodsTests
+
+    ''' <summary>Store kf with two issue vouchers of this period: kf & "A" today, kf & "B" in ten days.</summary>
+    Private Shared Sub SeedIssues(ByVal kf As String)
+        TestDb.Exec($"insert into KFSZ values('{kf}','库{kf}','K{kf}','1');
+            insert into SPCKMain(Nian,Yue,KFDM,PZH,RQ,CKDW) values
+              (extract(year from now()), extract(month from now()), '{kf}', '{kf}A', now(), '小一班'),
+              (extract(year from now()), extract(month from now()), '{kf}', '{kf}B', now() + interval '10 day', '厨房');
+            insert into SPCKInfo values ('{kf}A','大米','10kg','袋',2,50), ('{kf}A','面粉','5kg','袋',1,30), ('{kf}B','毛巾','','条',10,5);")
+    End Sub
+
+    Private Shared Function OpenIssueQuery(ByVal kf As String) As Goods.FrmSPCKCX
+        Dim f = TestDb.Show(New Goods.FrmSPCKCX)
+        f.cboKF.SelectedValue = kf
+        Return f
+    End Function
+
+    Private Shared Function Col(ByVal dgv As DataGridView, ByVal name As String) As String()
+        Return dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(name).Value.ToString).ToArray
+    End Function
+
+    ''' <summary>Runs act on the next modal window once it shows (a message box or dialog would block).</summary>
+    Private Shared Sub OnDialog(ByVal act As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim dlg = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(x) x.Modal)
+                               If dlg Is Nothing Then Return
+                               t.Stop()
+                               act(dlg)
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Sub Raise(ByVal ctl As Control, ByVal evt As String, ByVal args As EventArgs)
+        ctl.GetType.GetMethod("On" & evt, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {args})
+    End Sub
+
+    <Fact>
+    Public Sub IssueQueryByDateRange()
+        SeedIssues("Q1")
+        Dim f = OpenIssueQuery("Q1")
+        f.dtpBegin.Value = Today
+        f.dtpEnd.Value = Today
+        f.tsbBegin.PerformClick()
+        Assert.Equal({"Q1A"}, Col(f.dgvMX, "PZH"))
+        Assert.Equal({"Q1A", "Q1A"}, Col(f.dgvInfo, "PZH"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IssueQueryByVoucherNumber()
+        SeedIssues("Q2")
+        Dim f = OpenIssueQuery("Q2")
+        f.rdbPZH.Checked = True
+        Assert.False(f.dtpBegin.Enabled)
+        f.txtBegin.Text = "Q2B"
+        f.tsbBegin.PerformClick()
+        Assert.Equal({"Q2B"}, Col(f.dgvMX, "PZH"))
+        Assert.Equal({"毛巾"}, Col(f.dgvInfo, "MC"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IssueQueryRefusesBeginAfterEnd()
+        SeedIssues("Q3")
+        Dim f = OpenIssueQuery("Q3")
+        f.dtpBegin.Value = Today.AddDays(1)
+        f.dtpEnd.Value = Today
+        Dim text As String = Nothing
+        OnDialog(Sub(d)
+                     text = d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
+                     d.Close()
+                 End Sub)
+        f.tsbBegin.PerformClick()
+        Assert.Equal("查询的起始日期不能大于终止日期，请重新输入。", text)
+        Assert.Null(f.dgvMX.DataSource)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IssueDetailFollowsSelectedVoucher()
+        SeedIssues("Q4")
+        Dim f = OpenIssueQuery("Q4")
+        f.dtpEnd.Value = Today.AddDays(20)
+        f.dtpBegin.Value = Today
+        f.tsbBegin.PerformClick()
+        Assert.Equal({"Q4A", "Q4B"}, Col(f.dgvMX, "PZH"))
+        f.dgvMX.CurrentCell = f.dgvMX.Rows(1).Cells(0)
+        Assert.Equal({"Q4B"}, Col(f.dgvInfo, "PZH"))
+        f.dgvMX.CurrentCell = f.dgvMX.Rows(0).Cells(0)
+        Assert.Equal({"大米", "面粉"}, Col(f.dgvInfo, "MC"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IssueUnitChangedThroughUnitDialog()
+        SeedIssues("Q5")
+        TestDb.Exec("insert into CKDW values ('大二班') on conflict do nothing")
+        Dim f = OpenIssueQuery("Q5")
+        f.tsbBegin.PerformClick()
+        f.dgvMX.CurrentCell = f.dgvMX.Rows(0).Cells(0)
+        OnDialog(Sub(d)
+                     Dim dw = DirectCast(d, Goods.FrmCXDW)
+                     dw.dgvName.CurrentCell = dw.dgvName.Rows(Col(dw.dgvName, "DWMC").ToList.IndexOf("大二班")).Cells(0)
+                     Raise(dw.dgvName, "CellClick", New DataGridViewCellEventArgs(0, dw.dgvName.CurrentRow.Index))
+                     dw.btnOK.PerformClick()
+                 End Sub)
+        f.修改出库单位ToolStripMenuItem.PerformClick()
+        Assert.Equal({"大二班"}, Col(f.dgvMX, "CKDW"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OutboundQueryFinds()
+        SeedIssues("C1")
+        Dim f = TestDb.Show(New Goods.FrmCKCX)
+        f.cboKF.SelectedValue = "C1"
+        f.dtpEnd.Value = Today.AddDays(20)
+        f.tsbFind.PerformClick()
+        Assert.Equal({"C1A", "C1B"}, Col(f.dgvMX, "PZH"))
+        Assert.Equal(3, f.dgvInfo.Rows.Count)
+        f.Close()
+    End Sub
+
+    Private Shared Sub SeedReceipt(ByVal kf As String)
+        TestDb.Exec($"insert into KFSZ values('{kf}','库{kf}','K{kf}','1');
+            insert into SPRKMain(KFDM,PZH,RQ,GHDW) values ('{kf}','{kf}A',now(),'粮油公司'), ('{kf}','{kf}B',now(),'文具店');
+            insert into SPRKInfo values ('{kf}A','大米','10kg','袋','P1',2,10,12), ('{kf}B','铅笔','','支','P2',10,1,1.5);")
+    End Sub
+
+    <Fact>
+    Public Sub InboundQueryTotals()
+        SeedReceipt("R1")
+        Dim f = TestDb.Show(New Goods.FrmRKCX)
+        f.cboKF.SelectedValue = "R1"
+        f.tsbFind.PerformClick()
+        Assert.Equal({"R1A", "R1B"}, Col(f.dgvMX, "PZH"))
+        Assert.Equal("进价金额：30.00", f.tslJJ.Text)
+        Assert.Equal("零售金额：39.00", f.tslLS.Text)
+        Assert.Equal("进销差价：9.00", f.tslJX.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GoodsReceiptQueryByVoucher()
+        SeedReceipt("R2")
+        Dim f = TestDb.Show(New Goods.FrmSPRKCX)
+        f.cboKF.SelectedValue = "R2"
+        f.rdbPZH.Checked = True
+        f.txtBegin.Text = "R2A"
+        f.tsbFind.PerformClick()
+        Assert.Equal({"R2A"}, Col(f.dgvMX, "PZH"))
+        Assert.Equal("总金额：20.00", f.tslZJE.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SupplierEditLoadsSelectedRow()
+        TestDb.Exec("insert into GHDW values ('G01','粮油公司','LYGS','送货上门'), ('G02','文具店','WJD','')")
+        Dim f = TestDb.Show(New Goods.FrmGHDW)
+        f.dgvInfo.CurrentCell = f.dgvInfo.Rows(Col(f.dgvInfo, "DWDM").ToList.IndexOf("G01")).Cells(0)
+        f.tsbEdit.PerformClick()
+        Assert.Equal({"G01", "粮油公司", "LYGS", "送货上门"}, {f.txtID.Text, f.txtName.Text, f.txtPY.Text, f.txtBZ.Text})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StoreEditLoadsSelectedRow()
+        TestDb.Exec("insert into KFSZ values ('S9','后勤库','HQK','2')")
+        Dim f = TestDb.Show(New Goods.FrmKFSZ)
+        f.dgvInfo.CurrentCell = f.dgvInfo.Rows(Col(f.dgvInfo, "KFDM").ToList.IndexOf("S9")).Cells(0)
+        Raise(f.dgvInfo, "CellDoubleClick", New DataGridViewCellEventArgs(0, f.dgvInfo.CurrentRow.Index))
+        Assert.Equal({"S9", "后勤库", "HQK"}, {f.txtID.Text, f.txtName.Text, f.txtPY.Text})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IssueEntryEditsDoubleClickedLine()
+        Dim f = TestDb.Show(New Goods.FrmSPCK)
+        Dim dt As New DataTable
+        For Each c In {"MC", "GG", "DW", "SL", "DJ"}
+            dt.Columns.Add(c)
+        Next
+        dt.Rows.Add("大米", "10kg", "袋", "2", "50")
+        dt.Rows.Add("毛巾", "", "条", "10", "5")
+        f.dgvInfo.DataSource = dt
+        f.dgvInfo.CurrentCell = f.dgvInfo.Rows(1).Cells(0)
+        Raise(f.dgvInfo, "CellDoubleClick", New DataGridViewCellEventArgs(0, 1))
+        Assert.Equal({"毛巾", "", "条", "10", "5"}, {f.txtName.Text, f.txtGG.Text, f.txtUnit.Text, f.txtNum.Text, f.txtSJ.Text})
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptEntryNewClearsAndStockFollowsEvent()
+        TestDb.Exec("insert into KFSZ values ('K7','七库','QK','1'); insert into SPKC values ('K7','001','大米','10kg','袋',5)")
+        Dim f = TestDb.Show(New Goods.FrmSPRK)
+        f.cboKF.SelectedValue = "K7"
+        f.txtName.Text = "旧"
+        f.txtGHDW.Text = "旧单位"
+        f.tsbAdd.PerformClick()
+        Assert.Equal("", f.txtName.Text & f.txtGHDW.Text)
+        Assert.Equal(Today, f.dtpDate.Value)
+        Goods.FrmMain.OnUpdateStock()
+        Assert.Equal({"大米"}, Col(f.dgvYP, "MC"))
+        Dim stock = f.dgvYP.DataSource
+        f.Close()
+        Goods.FrmMain.OnUpdateStock()
+        Assert.Same(stock, f.dgvYP.DataSource)
+    End Sub
+
+    <Fact>
+    Public Sub MaterialIssuePicksClickedItem()
+        Dim f = TestDb.Show(New Goods.FrmWZCK)
+        Dim dt As New DataTable
+        For Each c In {"SPDM", "MC", "GG", "DW", "SL"}
+            dt.Columns.Add(c)
+        Next
+        dt.Rows.Add("001", "铅笔", "HB", "支", "40")
+        f.dgvYP.DataSource = dt
+        f.dgvYP.Visible = True
+        f.dgvYP.CurrentCell = f.dgvYP.Rows(0).Cells(0)
+        Raise(f.dgvYP, "CellClick", New DataGridViewCellEventArgs(0, 0))
+        Assert.Equal({"铅笔", "HB", "支", "40"}, {f.txtName.Text, f.txtGG.Text, f.txtUnit.Text, f.txtKC.Text})
+        Assert.False(f.dgvYP.Visible)
+        f.Close()
+    End Sub
+
+    Private Shared Function OpenCatalogue() As Goods.FrmWZML
+        TestDb.Exec("insert into WZML values ('71001','铅笔','HB','支','文具'), ('71002','橡皮','','块','文具'), ('72001','胶水','','瓶','文具') on conflict do nothing")
+        Return TestDb.Show(New Goods.FrmWZML)
+    End Function
+
+    <Fact>
+    Public Sub CatalogueFindsByName()
+        Dim f = OpenCatalogue()
+        f.tstName.Text = "胶"
+        f.tsbFind.PerformClick()
+        Assert.Equal({"72001"}, Col(f.dgvInfo, "BM"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CatalogueSelectsAllRows()
+        Dim f = OpenCatalogue()
+        f.tsmAll.PerformClick()
+        Assert.Equal(Col(f.dgvInfo, "BM").Length, f.dgvInfo.SelectedRows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CataloguePastesCopiesUnderNewCodesAndSaves()
+        Dim f = OpenCatalogue()
+        f.dgvInfo.ClearSelection()
+        For Each r As DataGridViewRow In f.dgvInfo.Rows
+            r.Selected = Not r.IsNewRow AndAlso r.Cells("BM").Value.ToString Like "71*"
+        Next
+        f.tsmCopy.PerformClick()
+        f.tsmZT.PerformClick()
+        f.dgvInfo.Rows(Col(f.dgvInfo, "BM").ToList.IndexOf("71001")).Cells("MC").Value = "红铅笔"
+        f.tsmSave.PerformClick()
+        f.Close()
+        Dim saved = New Database().GetDataTable("select BM, MC from WZML where BM like '71%' order by BM")
+        Assert.Equal({"71001", "71002", "71003", "71004"}, saved.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray)
+        Assert.Equal({"橡皮", "橡皮", "红铅笔", "铅笔"}, saved.Rows.Cast(Of DataRow).Select(Function(r) r(1).ToString).OrderBy(Function(x) x).ToArray)
+    End Sub
+End Class
