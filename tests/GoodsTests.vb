@@ -69,13 +69,9 @@ Public Class GoodsTests
         Dim f = OpenIssueQuery("Q3")
         f.dtpBegin.Value = Today.AddDays(1)
         f.dtpEnd.Value = Today
-        Dim text As String = Nothing
-        OnDialog(Sub(d)
-                     text = d.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
-                     d.Close()
-                 End Sub)
+        Dim boxes = TestDb.AnswerBoxes(DialogResult.OK)
         f.tsbBegin.PerformClick()
-        Assert.Equal("查询的起始日期不能大于终止日期，请重新输入。", text)
+        Assert.Contains("查询的起始日期不能大于终止日期，请重新输入。", boxes.Single)
         Assert.Null(f.dgvMX.DataSource)
         f.Close()
     End Sub
@@ -93,6 +89,65 @@ Public Class GoodsTests
         f.dgvMX.CurrentCell = f.dgvMX.Rows(0).Cells(0)
         Assert.Equal({"大米", "面粉"}, Col(f.dgvInfo, "MC"))
         f.Close()
+    End Sub
+
+    ''' <summary>Runs act and returns the records of the print preview it opens, which is closed at once.</summary>
+    Private Shared Function Preview(ByVal act As Action) As DataTable
+        Dim shown As DataTable = Nothing
+        OnDialog(Sub(d)
+                     shown = d.Controls.OfType(Of DataGridView).Single.DataSource
+                     d.Close()
+                 End Sub)
+        act()
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub BillReprintHoldsTwoSelectedVouchers()
+        SeedIssues("Q6")
+        Dim f = OpenIssueQuery("Q6")
+        f.dtpEnd.Value = Today.AddDays(20)
+        f.tsbBegin.PerformClick()
+        f.dgvMX.SelectAll()
+        Dim bill = Preview(Sub() f.补打单据ToolStripMenuItem.PerformClick())
+        Assert.Equal({"Q6A", "Q6A", "Q6A", "Q6B", "Q6B"}, bill.Rows.Cast(Of DataRow).Select(Function(r) r("pzh").ToString).OrderBy(Function(x) x))
+        Assert.Equal(2, bill.Select("mc is null").Length)
+        Assert.All(bill.Rows.Cast(Of DataRow), Sub(r) Assert.Equal("库Q6领料单", r("SPMC")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ShowDetailPreviewsSelectedVoucher()
+        SeedIssues("Q7")
+        Dim f = OpenIssueQuery("Q7")
+        f.tsbBegin.PerformClick()
+        Dim bill = Preview(Sub() f.显示明细ToolStripMenuItem.PerformClick())
+        Assert.Equal({"Q7A", "Q7A", "Q7A"}, bill.Rows.Cast(Of DataRow).Select(Function(r) r("pzh").ToString))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintTakesTheSelectedStoresLines()
+        SeedIssues("Q8")
+        Dim f = OpenIssueQuery("Q8")
+        Dim bill = Preview(Sub() f.tsbPrint.PerformClick())
+        Assert.Equal({"大米", "面粉", "毛巾"}, bill.Rows.Cast(Of DataRow).Select(Function(r) r("mc").ToString))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheVouchersToExcel()
+        SeedIssues("Q9")
+        Dim f = OpenIssueQuery("Q9")
+        f.tsbBegin.PerformClick()
+        Dim since = Now.AddSeconds(-1)
+        TestDb.AnswerBoxes(DialogResult.OK)
+        f.tsbOut.PerformClick()
+        f.Close()
+        Dim file = New IO.DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)).GetFiles("商品出库查询*.xls").Single(Function(x) x.LastWriteTime >= since)
+        Dim html = IO.File.ReadAllText(file.FullName)
+        file.Delete()
+        Assert.Contains("<td>Q9A</td><td>小一班</td>", html)
     End Sub
 
     <Fact>
