@@ -20,6 +20,20 @@ create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
 
 -- == issue 7: 002 forms A-G ==
+-- Centres, parks, grades and classes (FrmBJSZ).
+create table dbo.center (center_id varchar(20) primary key, name varchar(50));
+create table dbo.park (id integer primary key, name varchar(50), centerid varchar(20));
+create table dbo.nj (id integer primary key, name varchar(20), number integer, centerid varchar(20), schoolid integer);
+create table dbo.bj (id serial primary key, centerid varchar(20), school_id integer, nj integer, j integer,
+  name varchar(50), tel varchar(30), name_py varchar(50), address varchar(100), flag integer);
+-- Departments, their classes (F_ParentID '000000000000' at the top) and students (FrmCJCX, FrmCJLR).
+create table dbo.ks (f_ksid varchar(12) primary key, ksmc varchar(50));
+create table dbo.bjxx (f_bjid varchar(12) primary key, f_name varchar(50), f_parentid varchar(12), f_ksid varchar(12));
+create table dbo.xsxx (f_xsid varchar(20) primary key, f_name varchar(50), f_bjid varchar(12));
+create view dbo.vie_BJ_info as
+  select b.f_name, b.f_bjid, b.f_parentid, b.f_ksid, k.ksmc from dbo.bjxx b join dbo.ks k on k.f_ksid = b.f_ksid;
+create view dbo.vie_XS_info as
+  select b.ksmc, b.f_ksid, x.f_bjid, x.f_xsid, x.f_name, x.f_name as f_xm from dbo.xsxx x join dbo.vie_BJ_info b on b.f_bjid = x.f_bjid;
 
 
 -- == issue 8: 002 forms J-R ==

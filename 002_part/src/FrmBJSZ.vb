@@ -114,10 +114,10 @@ Public Class FrmBJSZ
         dgvInfo.Columns(3).Visible = False
         dgvInfo.Columns(4).HeaderText = "班级"
 
-        dgvInfo.Columns(5).HeaderText = "班级名称"
-        dgvInfo.Columns(7).Visible = False
+        dgvInfo.Columns(6).HeaderText = "班级名称"
+        dgvInfo.Columns(5).HeaderText = "年级"
         dgvInfo.Columns(8).Visible = False
-        dgvInfo.Columns(6).HeaderText = "通知电话"
+        dgvInfo.Columns(7).HeaderText = "通知电话"
         dgvInfo.Columns(9).HeaderText = "通知地址"
 
         '没用grdes，默认有靠左排序
@@ -182,6 +182,11 @@ Public Class FrmBJSZ
             senddowm()
 
         End If
+    End Sub
+
+    ''' <summary>New class: a row with the next class number of the first grade.</summary>
+    Private Sub tsbNew_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        InitDataTable()
     End Sub
 
     '-----------------------------------------------init data------------------

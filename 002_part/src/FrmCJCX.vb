@@ -153,6 +153,11 @@ Public Class FrmCJCX
 #End Region
 
 #Region "初始化窗口"
+    Private Sub FrmCJCX_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        title = Me.Text
+        InitiForm()
+    End Sub
+
     Private Sub InitiForm()
         blnNJ = True
 
@@ -218,7 +223,7 @@ Public Class FrmCJCX
                 ' Quotes are doubled to keep the values inside their string literals. F_XSID+F_XM
                 ' lets the text match an ID or a name; empty text gives '%%' and matches every
                 ' student.
-                sql = "select KSMC,F_KSID,F_BJID,F_XSID,F_Name Xm from dbo.vie_XS_info " &
+                sql = "select KSMC,F_KSID,F_BJID,F_XSID,F_Name from dbo.vie_XS_info " &
                       "where F_BJID='" & Replace(CStr(Me.trvInfo.SelectedNode.Tag), "'", "''") & "' AND F_XSID+F_XM like '%' + '" & Replace(Me.tstName.Text, "'", "''") & "' + '%' " &
                       "order by F_BJID"
                 ' Once students are loaded the node has children, so later calls skip it.

@@ -4,6 +4,63 @@ Partial Class FrmCJLR
 
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.stsZT = New System.Windows.Forms.StatusStrip()
+        Me.tslZT = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.pnlLeft = New System.Windows.Forms.Panel()
+        Me.trvInfo = New System.Windows.Forms.TreeView()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.cboKS = New CCWin.SkinControl.SkinComboBox()
+        Me.cboNJ = New CCWin.SkinControl.SkinComboBox()
+        Me.cboBJ = New CCWin.SkinControl.SkinComboBox()
+        Me.dtpRQ = New System.Windows.Forms.DateTimePicker()
+        Me.SuspendLayout()
+        Me.tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tools.Name = "tools"
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        Me.stsZT.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tslZT})
+        Me.stsZT.Name = "stsZT"
+        Me.tslZT.Name = "tslZT"
+        Me.pnlLeft.Controls.Add(Me.trvInfo)
+        Me.pnlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pnlLeft.Name = "pnlLeft"
+        Me.pnlLeft.Size = New System.Drawing.Size(240, 400)
+        Me.trvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.trvInfo.Name = "trvInfo"
+        Me.Panel2.Controls.Add(Me.cboKS)
+        Me.Panel2.Controls.Add(Me.cboNJ)
+        Me.Panel2.Controls.Add(Me.cboBJ)
+        Me.Panel2.Controls.Add(Me.dtpRQ)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel2.Name = "Panel2"
+        Me.cboKS.Location = New System.Drawing.Point(12, 12)
+        Me.cboKS.Name = "cboKS"
+        Me.cboKS.Size = New System.Drawing.Size(120, 20)
+        Me.cboNJ.Location = New System.Drawing.Point(140, 12)
+        Me.cboNJ.Name = "cboNJ"
+        Me.cboNJ.Size = New System.Drawing.Size(120, 20)
+        Me.cboBJ.Location = New System.Drawing.Point(268, 12)
+        Me.cboBJ.Name = "cboBJ"
+        Me.cboBJ.Size = New System.Drawing.Size(120, 20)
+        Me.dtpRQ.Location = New System.Drawing.Point(12, 44)
+        Me.dtpRQ.Name = "dtpRQ"
+        Me.dtpRQ.Size = New System.Drawing.Size(120, 21)
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.pnlLeft)
+        Me.Controls.Add(Me.stsZT)
+        Me.Controls.Add(Me.tools)
+        Me.Name = "FrmCJLR"
+        Me.Text = "成绩录入"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+
     Friend WithEvents trvInfo As System.Windows.Forms.TreeView
     Friend WithEvents tss2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton

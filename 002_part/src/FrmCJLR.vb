@@ -20,6 +20,11 @@ Public Class FrmCJLR
 #End Region
 
 #Region "初始化窗口"
+    Private Sub FrmCJLR_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        title = Me.Text
+        InitiForm()
+    End Sub
+
     Private Sub InitiForm()
         Me.tslZT.Text = "[" & title & "]状态:查看"
 

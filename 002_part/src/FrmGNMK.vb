@@ -39,4 +39,16 @@ Public Class FrmGNMK
 	Private Sub chkWZGL_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		UpdateModuleState()
 	End Sub
+
+	''' <summary>
+	''' Saves the six switches to the config folder (ModuleOn reads them).
+	''' </summary>
+	Private Sub UpdateModuleState()
+		Dim x As New XElement("Module")
+		For Each chk In {chkSP, chkJK, chkPJ, chkJG, chkKQHS, chkWZGL}
+			x.Add(New XElement(chk.Name.Substring(3), chk.Checked))
+		Next
+		IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(ModulePath))
+		x.Save(ModulePath)
+	End Sub
 End Class

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The main window: its menu opens the forms of 幼儿园管理系统 (002), PublicDll (003) and
 ''' Goods (004), one menu a group. A form whose class is not in the build is left off.
+''' The menu of a module switched off (FrmGNMK) is hidden.
 ''' </summary>
 Public Class FrmMain
 
@@ -8,11 +9,11 @@ Public Class FrmMain
     Private Shared ReadOnly MenuItems As String(,) = {
         {"幼儿", "幼儿园管理系统.FrmYEGL", "幼儿管理"}, {"幼儿", "幼儿园管理系统.FrmYECX", "幼儿查询"},
         {"幼儿", "幼儿园管理系统.FrmXMCX", "幼儿明细查询"}, {"幼儿", "幼儿园管理系统.FrmYEJC", "幼儿奖惩"},
-        {"幼儿", "幼儿园管理系统.FrmYEKQ", "幼儿考勤"}, {"幼儿", "幼儿园管理系统.FrmYETJ", "幼儿体检"},
-        {"幼儿", "幼儿园管理系统.FrmTJJL", "体检记录"}, {"幼儿", "幼儿园管理系统.FrmXQKQ", "年级班级浏览"},
-        {"幼儿", "幼儿园管理系统.FrmCJCX", "成绩查询"}, {"幼儿", "幼儿园管理系统.FrmCJLR", "成绩录入"},
-        {"幼儿", "幼儿园管理系统.FrmKQJL", "考勤记录"}, {"幼儿", "幼儿园管理系统.FrmAttInput", "考勤录入"},
-        {"幼儿", "幼儿园管理系统.FrmQZSH", "缺勤结算"}, {"幼儿", "幼儿园管理系统.FrmDownCardInfo", "下载卡信息"},
+        {"考勤", "幼儿园管理系统.FrmYEKQ", "幼儿考勤"}, {"健康", "幼儿园管理系统.FrmYETJ", "幼儿体检"},
+        {"健康", "幼儿园管理系统.FrmTJJL", "体检记录"}, {"幼儿", "幼儿园管理系统.FrmXQKQ", "年级班级浏览"},
+        {"评价", "幼儿园管理系统.FrmCJCX", "成绩查询"}, {"评价", "幼儿园管理系统.FrmCJLR", "成绩录入"},
+        {"考勤", "幼儿园管理系统.FrmKQJL", "考勤记录"}, {"考勤", "幼儿园管理系统.FrmAttInput", "考勤录入"},
+        {"考勤", "幼儿园管理系统.FrmQZSH", "缺勤结算"}, {"考勤", "幼儿园管理系统.FrmDownCardInfo", "下载卡信息"},
         {"收费", "幼儿园管理系统.FrmSFGL", "收费登记"}, {"收费", "幼儿园管理系统.FrmSFCX", "收费查询"},
         {"收费", "幼儿园管理系统.FrmSFXM", "收费项目"}, {"收费", "幼儿园管理系统.FrmSFXMCX", "收费项目查询"},
         {"收费", "幼儿园管理系统.FrmWJFCX", "未缴费查询"}, {"收费", "幼儿园管理系统.FrmWJXMCX", "未缴项目查询"},
@@ -55,6 +56,10 @@ Public Class FrmMain
         {"物资", "Goods.FrmGHDW, Goods", "供货单位"}, {"物资", "Goods.FrmCXDW, Goods", "出库单位"},
         {"物资", "Goods.FrmDesign, Goods", "报表设计"}}
 
+    ' Module switch (FrmGNMK, ModuleOn) and the menu it shows or hides.
+    Private Shared ReadOnly Modules As String(,) = {
+        {"SP", "视频"}, {"JK", "健康"}, {"PJ", "评价"}, {"JG", "教工"}, {"KQHS", "考勤"}, {"WZGL", "物资"}}
+
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         For i = 0 To MenuItems.GetUpperBound(0)
             Dim t As Type = Type.GetType(MenuItems(i, 1))
@@ -67,6 +72,10 @@ Public Class FrmMain
             Dim item As New ToolStripMenuItem(MenuItems(i, 2)) With {.Tag = t}
             AddHandler item.Click, AddressOf OpenForm
             group.DropDownItems.Add(item)
+        Next
+        For i = 0 To Modules.GetUpperBound(0)
+            Dim group = mnuMain.Items.OfType(Of ToolStripMenuItem).FirstOrDefault(Function(m) m.Text = Modules(i, 1))
+            If group IsNot Nothing Then group.Visible = ModuleOn(Modules(i, 0))
         Next
     End Sub
 

@@ -23,6 +23,179 @@ Public Module PublicModule
 
 
     ' == issue 7: forms A-G ==
+    ' The last grid query and the user's rights: the names of the forms the user may edit,
+    ' "|"-separated.
+    Public cmdText, g_cmdText As String
+    Public g_hgt_power As String = ""
+    Public strPower As String = ""
+
+    ''' <summary>The current centre; the login sets it, until then the first centre.</summary>
+    Public Property g_CenterId As Object
+        Get
+            If centerId Is Nothing Then centerId = DB.ExecuteScalar("select min(center_id) from center")
+            Return centerId
+        End Get
+        Set(ByVal value As Object)
+            centerId = value
+        End Set
+    End Property
+    Private centerId, parkId As Object
+
+    ''' <summary>The current park; the login sets it, until then the centre's first park.</summary>
+    Public Property g_ParkId As Object
+        Get
+            If parkId Is Nothing Then parkId = DB.ExecuteScalar("select min(id) from park where centerid='" & g_CenterId & "'")
+            Return parkId
+        End Get
+        Set(ByVal value As Object)
+            parkId = value
+        End Set
+    End Property
+
+    ' The caption of the module that is open, its edit state ("100" view, "101" add, "201" edit)
+    ' and the current month.
+    Public title As String = ""
+    Public ZT As String = "100"
+    Public D As String = Format(Now, "yyyy-MM")
+
+    ''' <summary>The input controls the forms registered, with the type each is read as.</summary>
+    Public ReadOnly ListThing As New Dictionary(Of Control, Type)
+
+    Public Sub InitGrid(ByVal dgv As DataGridView)
+        dgv.RowHeadersVisible = False
+        dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+    End Sub
+
+    ''' <summary>Binds the grid to the rows of sql and returns them.</summary>
+    Public Function pdg_Init(ByVal dgv As DataGridView, ByVal sql As String) As DataTable
+        Dim dt = CreateDataTable(sql)
+        dgv.AutoGenerateColumns = True
+        dgv.DataSource = dt
+        Return dt
+    End Function
+
+    ''' <summary>Rebinds cbo to the rows of sql, showing name and keeping id; key names the list
+    ''' ("school", "gradename"), both have these columns.</summary>
+    Public Sub updateCBO(ByVal sql As String, ByVal cbo As ComboBox, ByVal key As String)
+        cbo.DisplayMember = "name"
+        cbo.ValueMember = "id"
+        cbo.DataSource = CreateDataTable(sql)
+    End Sub
+
+    ''' <summary>Fills cbo with the centres (kind 2), parks (3) or grades (4) that where
+    ''' (" and ...") picks. The callers pass 1 for the flags.</summary>
+    Public Sub pov_cboInit(ByVal kind As Integer, ByVal cbo As ComboBox, ByVal flag As Integer, ByVal where As String)
+        Dim sql = {"select center_id as id, name from center where 1=1",
+                   "select * from (select id, name, id as school_id from park) p where 1=1",
+                   "select id, name from nj where 1=1"}(kind - 2)
+        updateCBO(sql & where, cbo, "")
+    End Sub
+
+    Public Sub pov_cboInit(ByVal kind As Integer, ByVal cbo As ComboBox, ByVal flag As Integer, ByVal flag2 As Integer, ByVal where As String)
+        pov_cboInit(kind, cbo, flag, where)
+    End Sub
+
+    ''' <summary>Enables the toolbar's buttons if the user may edit the form (close always); in a
+    ''' state other than "load" only the buttons named in buttons.</summary>
+    Public Sub Tool_Power(ByVal frm As Form, ByVal tools As ToolStrip, ByVal power As String, Optional ByVal state As String = "load", Optional ByVal buttons() As String = Nothing)
+        Dim may = Split(power, "|").Contains(frm.Name)
+        For Each b As ToolStripItem In tools.Items
+            b.Enabled = b.Name = "tsbClose" OrElse may AndAlso (buttons Is Nothing OrElse buttons.Contains(b.Name))
+        Next
+    End Sub
+
+    ''' <summary>On Enter, moves the focus to ctl (to other when ctl is Nothing).</summary>
+    Public Sub setFocus(ByVal e As KeyPressEventArgs, ByVal ctl As Control, ByVal other As Control)
+        If e.KeyChar <> vbCr Then Return
+        e.Handled = True
+        Dim c = If(ctl, other)
+        If c IsNot Nothing Then c.Focus()
+    End Sub
+
+    ''' <summary>Lets only digits (and control keys) through.</summary>
+    Public Sub setFocus_AllowNum(ByVal e As KeyPressEventArgs, ByVal sender As Object)
+        If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
+    End Sub
+
+    ''' <summary>Moves down to the next row or item.</summary>
+    Public Sub senddowm()
+        SendKeys.Send("{DOWN}")
+    End Sub
+
+    ''' <summary>Pinyin initials of s ("1班" gives "1B"), by the GB2312 order of the first
+    ''' character of each initial.</summary>
+    Public Function getPY_header(ByVal s As String) As String
+        Const firsts = "啊芭擦搭蛾发噶哈击喀垃妈拿哦啪期然撒塌挖昔压匝", letters = "ABCDEFGHJKLMNOPQRSTWXYZ"
+        Dim gb = Text.Encoding.GetEncoding("GB2312")
+        Dim code = Function(c As Char) gb.GetBytes(CStr(c)).Aggregate(0, Function(n, b) n * 256 + b)
+        Dim py = ""
+        For Each c In s
+            Dim n = code(c)
+            py &= If(n < &HB0A1 OrElse n > &HD7F9, Char.ToUpper(c), letters(Enumerable.Range(0, 23).Last(Function(i) code(firsts(i)) <= n)))
+        Next
+        Return py
+    End Function
+
+    Public Sub SetToolBar(ByVal tools As ToolStrip, ByVal ParamArray enabled() As Boolean)
+        Dim buttons = tools.Items.OfType(Of ToolStripButton)().ToList()
+        For i = 0 To Math.Min(buttons.Count, enabled.Length) - 1
+            buttons(i).Enabled = enabled(i)
+        Next
+    End Sub
+
+    ''' <summary>Makes the text boxes in ctl editable or read-only.</summary>
+    Public Sub SetEdit(ByVal ctl As Control, ByVal edit As Boolean)
+        For Each c As Control In ctl.Controls
+            If TypeOf c Is TextBoxBase Then CType(c, TextBoxBase).ReadOnly = Not edit
+            SetEdit(c, edit)
+        Next
+    End Sub
+
+    Public Sub DisEnableChildControl(ByVal ctl As Control)
+        For Each c As Control In ctl.Controls
+            c.Enabled = False
+        Next
+    End Sub
+
+    Public Sub EnableChildControl(ByVal ctl As Control)
+        For Each c As Control In ctl.Controls
+            c.Enabled = True
+        Next
+    End Sub
+
+    ''' <summary>Empties the text boxes and combo boxes in ctl.</summary>
+    Public Sub ClearEdit(ByVal ctl As Control)
+        For Each c As Control In ctl.Controls
+            If TypeOf c Is TextBoxBase Then c.Text = ""
+            If TypeOf c Is ComboBox Then CType(c, ComboBox).SelectedIndex = -1
+            ClearEdit(c)
+        Next
+    End Sub
+
+    ''' <summary>A pick-only combo box.</summary>
+    Public Sub SetCBO(ByVal cbo As ComboBox)
+        cbo.DropDownStyle = ComboBoxStyle.DropDownList
+    End Sub
+
+    Public Sub AddListThing(ByVal ctl As Control, ByVal t As Type)
+        ListThing(ctl) = t
+        AddHandler ctl.Disposed, Sub() ListThing.Remove(ctl)
+    End Sub
+
+    Public Sub richErrorMsgBox(ByVal msg As String)
+        MessageBox.Show(msg, "错误", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
+    ''' <summary>The module switches (FrmGNMK) in the config folder.</summary>
+    Public ReadOnly ModulePath As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ConfigName, "Module.xml")
+
+    ''' <summary>Whether module key (SP, JK, PJ, JG, KQHS, WZGL) is on; one never switched is on.</summary>
+    Public Function ModuleOn(ByVal key As String) As Boolean
+        If Not IO.File.Exists(ModulePath) Then Return True
+        Dim x = XElement.Load(ModulePath).Element(key)
+        Return x Is Nothing OrElse CBool(x.Value)
+    End Function
+
 
 
     ' == issue 8: forms J-R ==
