@@ -5,6 +5,22 @@ Partial Class FrmBQCX
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.SuspendLayout()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmBQCX"
+        Me.Text = "报表查询"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents chkSum As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

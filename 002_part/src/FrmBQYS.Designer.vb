@@ -5,6 +5,22 @@ Partial Class FrmBQYS
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.SuspendLayout()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmBQYS"
+        Me.Text = "报表预算"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents lblZT As System.Windows.Forms.Label
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip

@@ -5,6 +5,22 @@ Partial Class FrmBankFlow
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New CCWin.SkinControl.SkinButton()
+        Me.SuspendLayout()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmBankFlow"
+        Me.Text = "银行流水"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents Label5 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents dtpEnd As DateTimePicker

@@ -27,6 +27,9 @@ Partial Class FrmCJCX
         Me.tslName.Name = "tslName"
         Me.tslName.Text = "姓名"
         Me.tstName.Name = "tstName"
+        Me.tstName.Size = New System.Drawing.Size(100, 25)
+        ' Mono gives an empty tool strip text box no width otherwise.
+        Me.tstName.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.tsbFind.Name = "tsbFind"
         Me.tsbFind.Text = "查询"
         Me.tsbClose.Name = "tsbClose"

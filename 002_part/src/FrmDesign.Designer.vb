@@ -5,6 +5,22 @@ Partial Class FrmDesign
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 25)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.btnClose)
+        Me.Name = "FrmDesign"
+        Me.Text = "报表设计"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents AxGRDesigner1 As Axgrdes6Lib.AxGRDesigner
     Friend WithEvents saveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents btnSaveas As System.Windows.Forms.Button

@@ -17,6 +17,24 @@ Partial Class FrmGZBZ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.SuspendLayout()
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.Tools.Name = "Tools"
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.Tools)
+        Me.Name = "FrmGZBZ"
+        Me.Text = "工资标准"
+        AddHandler Me.tsbClose.Click, AddressOf Me.tsbClose_Click
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
     Friend WithEvents dgvTemp As System.Windows.Forms.DataGridView
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
