@@ -249,7 +249,7 @@ Public Class GoodsTests
     End Sub
 
     <Fact>
-    Public Sub ReceiptEntryNewClearsAndStockFollowsEvent()
+    Public Sub ReceiptEntryNewClears()
         TestDb.Exec("insert into KFSZ values ('K7','七库','QK','1'); insert into SPKC values ('K7','001','大米','10kg','袋',5)")
         Dim f = TestDb.Show(New Goods.FrmSPRK)
         f.cboKF.SelectedValue = "K7"
@@ -258,12 +258,7 @@ Public Class GoodsTests
         f.tsbAdd.PerformClick()
         Assert.Equal("", f.txtName.Text & f.txtGHDW.Text)
         Assert.Equal(Today, f.dtpDate.Value)
-        Goods.FrmMain.OnUpdateStock()
-        Assert.Equal({"大米"}, Col(f.dgvYP, "MC"))
-        Dim stock = f.dgvYP.DataSource
         f.Close()
-        Goods.FrmMain.OnUpdateStock()
-        Assert.Same(stock, f.dgvYP.DataSource)
     End Sub
 
     <Fact>

@@ -33,9 +33,4 @@ End Module
 ''' </summary>
 Public Class FrmMain
     Public Shared Event UpdateStock()
-
-    ''' <summary>库存变动后调用，通知打开的窗体</summary>
-    Public Shared Sub OnUpdateStock()
-        RaiseEvent UpdateStock()
-    End Sub
 End Class
