@@ -123,12 +123,10 @@ create view dbo.vie_XS_info as
 
 
 -- == issue 8: 002 forms J-R ==
--- pupils, with their attendance, overtime, fees and settlements (FrmKQJL, FrmJBCX, FrmLRFY, FrmQZSH, FrmJZCX)
-create table dbo.T_YE (ID serial primary key, XM text, PY text, SFZH text, NJ text, BJ text);
-create table dbo.T_KQ (ID serial primary key, YEID int references dbo.T_YE, RQ date, ZT text);
-create table dbo.T_JB (ID serial primary key, YEID int references dbo.T_YE, RQ date, XS numeric(6,1), BZ text);
-create table dbo.T_JZ (LSH text primary key, YEID int references dbo.T_YE, RQ date, JE numeric(12,2), ZFFS text);
-create table dbo.T_FY (ID serial primary key, YEID int references dbo.T_YE, RQ date, XM text, JE numeric(12,2), LSH text references dbo.T_JZ);
+-- overtime and settlements of the pupils (FrmJBCX, FrmQZSH, FrmJZCX); pupils, attendance and fees are
+-- T_Student, T_Std_Attendance and T_Finance (issue 9)
+create table dbo.T_JB (ID serial primary key, PersonID text, RQ date, XS numeric(6,1), BZ text);
+create table dbo.T_JZ (LSH text primary key, PersonID text, RQ date, JE numeric(12,2), ZFFS text);
 -- staff archive, wage standards and wages (FrmJGDA, FrmJGGZ)
 create table dbo.T_Staff (ID serial primary key, BM text, XM text, XB text, CSRQ date, SFZH text, Dept text, ZW text,
   RYRQ date, ZT text, SJ text, BZ text, GRJJ text, LW text);
@@ -147,8 +145,8 @@ create table dbo.T_Student (PersonID text primary key, area text, OwnerID text, 
   ClassYear date, Std_Name text, Std_Sex text, Std_Birth date, Std_Nation text, Std_NativePlace text,
   Std_HomeAddress text, Std_FatherName text, Std_FatherTel text, Std_MotherName text, Std_MotherTel text,
   Std_ParentName text, Std_Grade text, Std_Class text, Std_State text,
-  Std_FeeItemTotal numeric(12,2), Std_FeeItemTotalYJ numeric(12,2));
-create table dbo.T_Finance (PersonID text, Fin_Date date, Fin_Item text, Fin_Money numeric(12,2));
+  Std_FeeItemTotal numeric(12,2), Std_FeeItemTotalYJ numeric(12,2), Std_Pinyin text, Std_IDCard text);
+create table dbo.T_Finance (PersonID text, Fin_Date date, Fin_Item text, Fin_Money numeric(12,2), Fin_SettleNo text references dbo.T_JZ);
 create table dbo.T_Branch_Area (BranchID text, area text);
 create table dbo.T_Dev_Std_Link (F_PID text, F_Channel text);
 create table dbo.T_Std_Check (PersonID text, Chk_Date date, Chk_Height numeric(5,1), Chk_Weight numeric(5,1), Chk_Result text);

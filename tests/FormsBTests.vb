@@ -5,13 +5,14 @@ Public Class FormsBTests
 
     Private Shared seeded As Boolean
 
-    ''' <summary>Two pupils in two classes and grades, with attendance, overtime and fees in May 2024.</summary>
+    ''' <summary>Two pupils in two classes and grades, with attendance, overtime and fees in May 2024; a deleted one with fees.</summary>
     Private Shared Sub Seed()
         If seeded Then Return
-        TestDb.Exec("insert into T_YE(ID,XM,PY,SFZH,NJ,BJ) values(901,'张小明','zxm','110101','小班','小一班'),(902,'李小红','lxh','110102','中班','中一班');" &
-            "insert into T_KQ(YEID,RQ,ZT) values(901,'2024-05-06','出勤'),(902,'2024-05-06','缺勤'),(902,'2024-06-03','出勤');" &
-            "insert into T_JB(YEID,RQ,XS) values(901,'2024-05-07',2),(902,'2024-05-08',1.5);" &
-            "insert into T_FY(YEID,RQ,XM,JE) values(901,'2024-05-01','保育费',800),(901,'2024-05-02','伙食费',300),(902,'2024-05-01','保育费',800)")
+        TestDb.Exec("insert into T_Student(PersonID,Std_Name,Std_Pinyin,Std_IDCard,Std_Grade,Std_Class,Std_IsDel) values('901','张小明','zxm','110101','小班','小一班',0)," &
+            "('902','李小红','lxh','110102','中班','中一班',0),('903','赵小雪','zxx','110103','小班','小一班',1);" &
+            "insert into T_Std_Attendance(PersonID,Att_Date,Att_Type) values('901','2024-05-06','出勤'),('902','2024-05-06','缺勤'),('902','2024-06-03','出勤');" &
+            "insert into T_JB(PersonID,RQ,XS) values('901','2024-05-07',2),('902','2024-05-08',1.5);" &
+            "insert into T_Finance(PersonID,Fin_Date,Fin_Item,Fin_Money) values('901','2024-05-01','保育费',800),('901','2024-05-02','伙食费',300),('902','2024-05-01','保育费',800),('903','2024-05-01','保育费',800)")
         seeded = True
     End Sub
 
@@ -85,7 +86,7 @@ Public Class FormsBTests
     <Fact>
     Public Sub OvertimeAndSettlementFilters()
         Seed()
-        TestDb.Exec("insert into T_JZ(LSH,YEID,RQ,JE,ZFFS) values('S0901',901,'2024-05-10',1100,'现金'),('S0902',902,'2024-05-11',800,'微信')")
+        TestDb.Exec("insert into T_JZ(LSH,PersonID,RQ,JE,ZFFS) values('S0901','901','2024-05-10',1100,'现金'),('S0902','902','2024-05-11',800,'微信')")
         Dim jb = TestDb.Show(New FrmJBCX)
         May(jb.dtpBegin, jb.dtpEnd)
         jb.cboBJ.SelectedItem = "中一班"
@@ -124,11 +125,12 @@ Public Class FormsBTests
         Dim frm = TestDb.Show(New FrmQZSH)
         May(frm.dtpBegin, frm.dtpEnd)
         frm.txtPY.Text = "ZX"
+        ' 赵小雪 (zxx) is deleted, so only 张小明 is found.
         Assert.Equal(1100D, CDec(frm.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("未结金额").Value))
         frm.cboZFFS.Text = "微信"
         frm.btnJZ.PerformClick()
         Assert.Equal(0, frm.dgvInfo.Rows.Count)
-        Dim jz = New Database().GetDataTable("select j.JE, j.ZFFS, (select count(*) from T_FY f where f.LSH=j.LSH) n from T_JZ j where j.YEID=901 and j.RQ=current_date").Rows(0)
+        Dim jz = New Database().GetDataTable("select j.JE, j.ZFFS, (select count(*) from T_Finance f where f.Fin_SettleNo=j.LSH) n from T_JZ j where j.PersonID='901' and j.RQ=current_date").Rows(0)
         Assert.Equal(1100D, CDec(jz("JE")))
         Assert.Equal("微信", jz("ZFFS"))
         Assert.Equal(2L, jz("n"))

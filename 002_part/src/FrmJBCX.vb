@@ -50,8 +50,8 @@ Partial Public Class FrmJBCX
         cboBJ.Enabled = rdbBJ.Checked
         cboNJ.Enabled = rdbNJ.Checked
         txtXM.Enabled = rdbXM.Checked
-        strSql = "select y.XM as 姓名, y.NJ as 年级, y.BJ as 班级, j.RQ as 日期, j.XS as 时数, j.BZ as 备注 from T_JB j join T_YE y on y.ID=j.YEID" &
-            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by j.RQ, y.XM"
+        strSql = "select y.Std_Name as 姓名, y.Std_Grade as 年级, y.Std_Class as 班级, j.RQ as 日期, j.XS as 时数, j.BZ as 备注 from T_JB j join T_Student y on y.PersonID=j.PersonID" &
+            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by j.RQ, y.Std_Name"
         dtInfo = DB.GetDataTable(strSql)
         dgvInfo.DataSource = dtInfo
     End Sub

@@ -79,8 +79,8 @@ Public Class FrmLRFY
     ''' Lists the fee entries of the pupils found by name and, when chosen, class.
     ''' </summary>
     Private Sub btnFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFind.Click
-        dtTable1 = DB.GetDataTable("select y.XM as 姓名, y.BJ as 班级, f.RQ as 日期, f.XM as 项目, f.JE as 金额, f.LSH as 流水号 from T_FY f join T_YE y on y.ID=f.YEID" &
-            " where y.XM like '%" & Replace(txtName.Text, "'", "''") & "%'" & If(cboBJ.Text = "", "", " and y.BJ='" & Replace(cboBJ.Text, "'", "''") & "'") & " order by y.XM, f.RQ")
+        dtTable1 = DB.GetDataTable("select y.Std_Name as 姓名, y.Std_Class as 班级, f.Fin_Date as 日期, f.Fin_Item as 项目, f.Fin_Money as 金额, f.Fin_SettleNo as 流水号 from T_Finance f join T_Student y on y.PersonID=f.PersonID" &
+            " where y.Std_Name like '%" & Replace(txtName.Text, "'", "''") & "%'" & If(cboBJ.Text = "", "", " and y.Std_Class='" & Replace(cboBJ.Text, "'", "''") & "'") & " order by y.Std_Name, f.Fin_Date")
         dgvInfo.DataSource = dtTable1
     End Sub
 

@@ -35,7 +35,7 @@ Public Class FrmQZSH
     ''' Condition on the fees f within the dates that are not settled yet.
     ''' </summary>
     Private Function strOpen() As String
-        Return " f.LSH is null and f.RQ between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
+        Return " f.Fin_SettleNo is null and f.Fin_Date between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
     End Function
 
     ''' <summary>
@@ -44,8 +44,8 @@ Public Class FrmQZSH
     ''' </summary>
     Private Sub txtPY_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPY.TextChanged
         strPYSFZH = Replace(txtPY.Text.Trim, "'", "''")
-        dtFound = DB.GetDataTable("select y.ID, y.XM as 姓名, y.PY as 拼音, y.BJ as 班级, sum(f.JE) as 未结金额 from T_YE y join T_FY f on f.YEID=y.ID and" & strOpen() &
-            " where y.PY ilike '" & strPYSFZH & "%' or y.SFZH like '" & strPYSFZH & "%' group by y.ID, y.XM, y.PY, y.BJ order by y.PY")
+        dtFound = DB.GetDataTable("select y.PersonID as ID, y.Std_Name as 姓名, y.Std_Pinyin as 拼音, y.Std_Class as 班级, sum(f.Fin_Money) as 未结金额 from T_Student y join T_Finance f on f.PersonID=y.PersonID and" & strOpen() &
+            " where y.Std_IsDel=0 and (y.Std_Pinyin ilike '" & strPYSFZH & "%' or y.Std_IDCard like '" & strPYSFZH & "%') group by y.PersonID, y.Std_Name, y.Std_Pinyin, y.Std_Class order by y.Std_Pinyin")
         dtFound.Columns("ID").ColumnMapping = MappingType.Hidden
         dgvInfo.DataSource = dtFound
     End Sub
@@ -54,7 +54,7 @@ Public Class FrmQZSH
     ''' Shows the pupil list over the grid: mode 1 every pupil, otherwise the pupils found.
     ''' </summary>
     Private Sub FillGrid(ByVal intMode As Integer)
-        dgvET.DataSource = If(intMode = 1, DB.GetDataTable("select XM as 姓名, PY as 拼音, NJ as 年级, BJ as 班级 from T_YE order by PY"), dtFound)
+        dgvET.DataSource = If(intMode = 1, DB.GetDataTable("select Std_Name as 姓名, Std_Pinyin as 拼音, Std_Grade as 年级, Std_Class as 班级 from T_Student where Std_IsDel=0 order by Std_Pinyin"), dtFound)
         dgvET.Visible = True
         dgvET.BringToFront()
     End Sub
@@ -66,9 +66,9 @@ Public Class FrmQZSH
         If dgvInfo.CurrentRow Is Nothing Then Return
         drSelected = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row
         strSelectedLSH = "JZ" & Now.ToString("yyyyMMddHHmmssfff")
-        Dim strWhere As String = " where f.YEID=" & drSelected("ID").ToString & " and" & strOpen()
-        DB.ExecuteNonQuery("insert into T_JZ(LSH,YEID,RQ,JE,ZFFS) select '" & strSelectedLSH & "', f.YEID, current_date, sum(f.JE), '" & Replace(cboZFFS.Text, "'", "''") &
-            "' from T_FY f" & strWhere & " group by f.YEID; update T_FY f set LSH='" & strSelectedLSH & "'" & strWhere)
+        Dim strWhere As String = " where f.PersonID='" & Replace(drSelected("ID").ToString, "'", "''") & "' and" & strOpen()
+        DB.ExecuteNonQuery("insert into T_JZ(LSH,PersonID,RQ,JE,ZFFS) select '" & strSelectedLSH & "', f.PersonID, current_date, sum(f.Fin_Money), '" & Replace(cboZFFS.Text, "'", "''") &
+            "' from T_Finance f" & strWhere & " group by f.PersonID; update T_Finance f set Fin_SettleNo='" & strSelectedLSH & "'" & strWhere)
         tslZT.Text = "已结账, 流水号 " & strSelectedLSH
         txtPY_TextChanged(Nothing, Nothing)
     End Sub

@@ -227,10 +227,10 @@ Public Module PublicModule
     ' == issue 8: forms J-R ==
     ''' <summary>Fills the grade and class lists with the grades and classes of the pupils.</summary>
     Public Sub FillNJBJ(ByVal cboNJ As ComboBox, ByVal cboBJ As ComboBox)
-        For Each dr As DataRow In DB.GetDataTable("select distinct NJ from T_YE where NJ is not null order by NJ").Rows
+        For Each dr As DataRow In DB.GetDataTable("select distinct Std_Grade from T_Student where Std_Grade is not null order by Std_Grade").Rows
             cboNJ.Items.Add(dr(0))
         Next
-        For Each dr As DataRow In DB.GetDataTable("select distinct BJ from T_YE where BJ is not null order by BJ").Rows
+        For Each dr As DataRow In DB.GetDataTable("select distinct Std_Class from T_Student where Std_Class is not null order by Std_Class").Rows
             cboBJ.Items.Add(dr(0))
         Next
     End Sub
@@ -242,9 +242,9 @@ Public Module PublicModule
     Public Function QueryWhere(ByVal strDate As String, ByVal dtpBegin As DateTimePicker, ByVal dtpEnd As DateTimePicker, ByVal rdbNJ As RadioButton,
                                ByVal cboNJ As ComboBox, ByVal rdbBJ As RadioButton, ByVal cboBJ As ComboBox, ByVal txtXM As TextBox) As String
         Dim strWhere As String = " where " & strDate & " between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
-        If rdbNJ.Checked Then Return strWhere & " and y.NJ='" & Replace(cboNJ.Text, "'", "''") & "'"
-        If rdbBJ.Checked Then Return strWhere & " and y.BJ='" & Replace(cboBJ.Text, "'", "''") & "'"
-        Return strWhere & " and y.XM like '%" & Replace(txtXM.Text, "'", "''") & "%'"
+        If rdbNJ.Checked Then Return strWhere & " and y.Std_Grade='" & Replace(cboNJ.Text, "'", "''") & "'"
+        If rdbBJ.Checked Then Return strWhere & " and y.Std_Class='" & Replace(cboBJ.Text, "'", "''") & "'"
+        Return strWhere & " and y.Std_Name like '%" & Replace(txtXM.Text, "'", "''") & "%'"
     End Function
 
 
