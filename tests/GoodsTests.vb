@@ -250,9 +250,7 @@ Public Class GoodsTests
 
     <Fact>
     Public Sub ReceiptEntryNewClears()
-        TestDb.Exec("insert into KFSZ values ('K7','七库','QK','1'); insert into SPKC values ('K7','001','大米','10kg','袋',5)")
         Dim f = TestDb.Show(New Goods.FrmSPRK)
-        f.cboKF.SelectedValue = "K7"
         f.txtName.Text = "旧"
         f.txtGHDW.Text = "旧单位"
         f.tsbAdd.PerformClick()

@@ -55,7 +55,7 @@ Public Module PublicModule
     Public g_hgt_power As String = ""
     Public strPower As String = ""
 
-    ''' <summary>The current centre; the login sets it, until then the first centre.</summary>
+    ''' <summary>The current centre; the first centre until one is chosen.</summary>
     Public Property g_CenterId As Object
         Get
             If centerId Is Nothing Then centerId = DB.ExecuteScalar("select min(center_id) from center")
@@ -67,7 +67,7 @@ Public Module PublicModule
     End Property
     Private centerId, parkId As Object
 
-    ''' <summary>The current park; the login sets it, until then the centre's first park.</summary>
+    ''' <summary>The current park; the centre's first park until one is chosen.</summary>
     Public Property g_ParkId As Object
         Get
             If parkId Is Nothing Then parkId = DB.ExecuteScalar("select min(id) from park where centerid='" & g_CenterId & "'")
@@ -205,7 +205,6 @@ Public Module PublicModule
 
     Public Sub AddListThing(ByVal ctl As Control, ByVal t As Type)
         ListThing(ctl) = t
-        AddHandler ctl.Disposed, Sub() ListThing.Remove(ctl)
     End Sub
 
     Public Sub richErrorMsgBox(ByVal msg As String)

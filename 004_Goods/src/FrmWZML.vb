@@ -49,7 +49,6 @@ Partial Public Class FrmWZML
         dvInfo = dtInfo.DefaultView
         dgvInfo.DataSource = dvInfo
         dgvTemp.DataSource = dtInfo.Clone
-        isLoaded = True
     End Sub
 
     '保存：以表格内容重写物资目录
