@@ -131,7 +131,7 @@ create table dbo.T_JZ (LSH text primary key, PersonID text, RQ date, JE numeric(
 create table dbo.T_Staff (ID serial primary key, BM text, XM text, XB text, CSRQ date, SFZH text, Dept text, ZW text,
   RYRQ date, ZT text, SJ text, BZ text, GRJJ text, LW text);
 create table dbo.T_WageStd (ID serial primary key, MC text, JE numeric(12,2));
-create table dbo.T_Wage (ID serial primary key, StaffID int references dbo.T_Staff on delete cascade, RQ date, GZBZ text, JE numeric(12,2), BZ text);
+create table dbo.T_Wage (ID serial primary key, StaffID int, RQ date, GZBZ text, JE numeric(12,2), BZ text);
 -- income and expense items, LB 收入 or 支出 (FrmQTSZ)
 create table dbo.T_SZXM (ID serial primary key, MC text, LB text);
 -- diaries (FrmRJGL)
@@ -146,7 +146,7 @@ create table dbo.T_Student (PersonID text primary key, area text, OwnerID text, 
   Std_HomeAddress text, Std_FatherName text, Std_FatherTel text, Std_MotherName text, Std_MotherTel text,
   Std_ParentName text, Std_Grade text, Std_Class text, Std_State text,
   Std_FeeItemTotal numeric(12,2), Std_FeeItemTotalYJ numeric(12,2), Std_Pinyin text, Std_IDCard text);
-create table dbo.T_Finance (PersonID text, Fin_Date date, Fin_Item text, Fin_Money numeric(12,2), Fin_SettleNo text references dbo.T_JZ);
+create table dbo.T_Finance (PersonID text, Fin_Date date, Fin_Item text, Fin_Money numeric(12,2), Fin_SettleNo text);
 create table dbo.T_Branch_Area (BranchID text, area text);
 create table dbo.T_Dev_Std_Link (F_PID text, F_Channel text);
 create table dbo.T_Std_Check (PersonID text, Chk_Date date, Chk_Height numeric(5,1), Chk_Weight numeric(5,1), Chk_Result text);
