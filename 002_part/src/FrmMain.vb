@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The main window: its menu opens the forms of 幼儿园管理系统 (002), PublicDll (003) and
-''' Goods (004), one menu a group. A form whose class is not in the build is left off.
+''' Goods (004), one menu a group.
 ''' The menu of a module switched off (FrmGNMK) is hidden.
 ''' </summary>
 Public Class FrmMain
@@ -63,10 +63,10 @@ Public Class FrmMain
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         For i = 0 To MenuItems.GetUpperBound(0)
             Dim t As Type = Type.GetType(MenuItems(i, 1))
-            If t Is Nothing Then Continue For
-            Dim group = mnuMain.Items.OfType(Of ToolStripMenuItem).FirstOrDefault(Function(m) m.Text = MenuItems(i, 0))
+            Dim title = MenuItems(i, 0)
+            Dim group = mnuMain.Items.OfType(Of ToolStripMenuItem).FirstOrDefault(Function(m) m.Text = title)
             If group Is Nothing Then
-                group = New ToolStripMenuItem(MenuItems(i, 0))
+                group = New ToolStripMenuItem(title)
                 mnuMain.Items.Add(group)
             End If
             Dim item As New ToolStripMenuItem(MenuItems(i, 2)) With {.Tag = t}
@@ -74,7 +74,8 @@ Public Class FrmMain
             group.DropDownItems.Add(item)
         Next
         For i = 0 To Modules.GetUpperBound(0)
-            Dim group = mnuMain.Items.OfType(Of ToolStripMenuItem).FirstOrDefault(Function(m) m.Text = Modules(i, 1))
+            Dim title = Modules(i, 1)
+            Dim group = mnuMain.Items.OfType(Of ToolStripMenuItem).FirstOrDefault(Function(m) m.Text = title)
             If group IsNot Nothing Then group.Visible = ModuleOn(Modules(i, 0))
         Next
     End Sub
