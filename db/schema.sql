@@ -5,9 +5,7 @@ set search_path = dbo, public;
 do $$ begin execute format('alter database %I set search_path = dbo, public', current_database()); end $$;
 
 -- SQL-Server-named helpers the forms' T-SQL calls.
-create function dbo.isnull(anyelement, anyelement) returns anyelement language sql immutable as 'select coalesce($1, $2)';
 create function dbo.getdate() returns timestamp language sql stable as 'select localtimestamp';
-create function dbo.len(text) returns integer language sql immutable as 'select length(rtrim($1))';
 create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
 -- == issue 3: data layer ==

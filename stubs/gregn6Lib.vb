@@ -3,7 +3,6 @@
 Namespace Global.gregn6Lib
     ''' <summary>A field of the report's records; Value is the field of the record being appended.</summary>
     Public Interface IGRField
-        ReadOnly Property Name As String
         Property Value As Object
     End Interface
 
@@ -83,7 +82,7 @@ Namespace Global.gregn6Lib
                 Me.Name = name
             End Sub
 
-            Public ReadOnly Property Name As String Implements IGRField.Name
+            Private ReadOnly Name As String
 
             Public Property Value As Object Implements IGRField.Value
                 Get

@@ -49,6 +49,25 @@ Public Class PublicDllTests
     End Sub
 
     <Fact>
+    Public Sub LogCopyPutsSelectedRowsOnClipboard()
+        Dim frm = OpenLog(#3/1/2024#, #3/31/2024#)
+        frm.dgvInfo.SelectAll()
+        frm.btnCopy.PerformClick()
+        Assert.Contains("新增用户", Clipboard.GetText())
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LogClearEmptiesTheLogAfterConfirm()
+        Dim frm = OpenLog(#3/1/2024#, #4/30/2024#)
+        TestDb.AnswerBoxes(DialogResult.Yes)
+        frm.btnClear.PerformClick()
+        Assert.Equal(0, frm.dgvInfo.Rows.Count)
+        Assert.Equal(0L, New Database().ExecuteScalar("select count(*) from T_Log"))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub UserDoubleClickFillsFields()
         TestDb.Exec("delete from T_User; insert into T_User values ('001', '张三', 'ZS', '总园', '大一班', '教师', '在职', '13800000001', 'zs01'), " &
                     "('002', '李四', 'LS', '分园', '小二班', '保育员', '离职', '13800000002', 'ls02')")
@@ -60,6 +79,23 @@ Public Class PublicDllTests
                      {frm.txtID.Text, frm.txtName.Text, frm.txtPY.Text, frm.cboPark.Text, frm.cboClass.Text,
                       frm.cboPost.Text, frm.cboStatus.Text, frm.txtPhone.Text, frm.txtWechat.Text})
         frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PasswordFormClosesByItsButton()
+        Dim frm = TestDb.Show(New FrmXGMM)
+        frm.btnClose.PerformClick()
+        Assert.True(frm.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub LoginAndRegistrationCloseEndTheProgram()
+        Dim other = TestDb.Show(New Form)
+        TestDb.Show(New FrmLogin).btnClose.PerformClick()
+        Assert.True(other.IsDisposed)
+        other = TestDb.Show(New Form)
+        TestDb.Show(New FrmReg).btnClose.PerformClick()
+        Assert.True(other.IsDisposed)
     End Sub
 
     <Fact>

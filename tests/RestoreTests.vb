@@ -19,15 +19,33 @@ Public Class RestoreTests
     Public Sub RestoresTheNamedDatabaseFromTheFile()
         Dim frm = TestDb.Show(New 数据库还原工具.FrmMain)
         frm.txtPath.Text = Dump()
-        frm.cboDbName.Text = "kt_restored"
+        Dim s = ReadSetXML(), name = s("DbName") & "_restored"
+        frm.cboDbName.Text = name
         Dim boxes = TestDb.AnswerBoxes(DialogResult.Yes)
         frm.btnHF.PerformClick()
         Assert.Contains("数据库还原成功", String.Join(",", boxes))
-        Dim s = ReadSetXML()
-        Using c As New NpgsqlConnection(ConnString(s("IP"), s("Server"), "kt_restored", s("User"), s("Pwd"))), cmd As New NpgsqlCommand("select a from dbo.restore_probe", c)
+        Using c As New NpgsqlConnection(ConnString(s("IP"), s("Server"), name, s("User"), s("Pwd"))), cmd As New NpgsqlCommand("select a from dbo.restore_probe", c)
             c.Open()
             Assert.Equal("还原", cmd.ExecuteScalar())
         End Using
+        TestDb.Exec("drop database " & name & " with (force)")
+    End Sub
+
+    <Fact>
+    Public Sub FileNotADumpReportsAnError()
+        Dim frm = TestDb.Show(New 数据库还原工具.FrmMain)
+        Dim file = Path.GetTempFileName(), name = ReadSetXML()("DbName") & "_bad"
+        IO.File.WriteAllText(file, "这不是备份文件")
+        frm.txtPath.Text = file
+        frm.cboDbName.Text = name
+        Dim boxes = TestDb.AnswerBoxes(DialogResult.Yes)
+        frm.btnHF.PerformClick()
+        Assert.Equal(2, boxes.Count)
+        Assert.DoesNotContain("数据库还原成功", boxes(1))
+        Assert.False(frm.IsDisposed)
+        frm.Dispose()
+        IO.File.Delete(file)
+        TestDb.Exec("drop database if exists " & name & " with (force)")
     End Sub
 
     <Fact>

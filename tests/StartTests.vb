@@ -9,7 +9,8 @@ Public Class StartTests
         item.PerformClick()
         Dim opened = Application.OpenForms.OfType(Of PublicDll.FrmBakUp).Single()
         Assert.Equal("数据备份", opened.Text)
-        opened.Close()
+        opened.btnClose.PerformClick()
+        Assert.True(opened.IsDisposed)
         main.Close()
     End Sub
 

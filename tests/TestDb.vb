@@ -33,14 +33,14 @@ Public Module TestDb
         Return New Database().ExecuteNonQuery(sql)
     End Function
 
-    ''' <summary>
-    ''' Answers the message boxes that open from now on with the given result, and keeps their
-    ''' texts in the list it returns, so a job that asks or tells can run in a test.
-    ''' </summary>
     Private boxTimer As Timer
     Private boxAnswer As DialogResult
     Private boxTexts As List(Of String)
 
+    ''' <summary>
+    ''' Answers the message boxes that open from now on with the given result, and keeps their
+    ''' texts in the list it returns, so a job that asks or tells can run in a test.
+    ''' </summary>
     Public Function AnswerBoxes(ByVal answer As DialogResult) As List(Of String)
         boxAnswer = answer
         boxTexts = New List(Of String)
