@@ -12,6 +12,7 @@ PORT=54329
 PGBIN=$(ls -d /usr/lib/postgresql/*/bin | tail -1)
 DATA=$ROOT/.pgdata
 export PGHOST=127.0.0.1 PGPORT=$PORT PGUSER=postgres PGPASSWORD=postgres
+# MONO_IOMAP: the forms build paths with "\" (StartupPath & "\" & ConfigName)
 export COMPUTERNAME=${COMPUTERNAME:-$(hostname)} MONO_IOMAP=all
 psql_() { psql -v ON_ERROR_STOP=1 -q "$@"; }
 
