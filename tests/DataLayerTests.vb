@@ -13,21 +13,6 @@ Public Class DataLayerTests
         Return TestDb.Show(New PublicDll.FrmDataSet)
     End Function
 
-    ''' <summary>Runs act; a modal window it opens goes to deal, then is closed (from a timer).</summary>
-    Private Shared Sub WithDialog(ByVal act As Action, Optional ByVal deal As Action(Of Form) = Nothing)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
-                               If d Is Nothing Then Return
-                               t.Stop()
-                               If deal IsNot Nothing Then deal(d)
-                               d.Close()
-                           End Sub
-        t.Start()
-        act()
-        t.Dispose()
-    End Sub
-
     <Fact>
     Public Sub ExecuteDataTablePassesValuesInOrder()
         TestDb.Exec("create function public.kt_echo(a integer, b text, c timestamp, d numeric, e boolean) " &
@@ -90,13 +75,14 @@ Public Class DataLayerTests
         Dim f = TestDb.Show(New 幼儿园管理系统.FrmDataSet)
         Dim s = ReadSetXML(), name = s("DbName") & "_new", info As String = Nothing
         TestDb.Exec("drop database if exists " & name & " with (force)")
-        WithDialog(Sub() f.btnCreat.PerformClick(),
-                   Sub(d)
-                       Dim c = DirectCast(d, 幼儿园管理系统.FrmCreatDb)
-                       c.txtDbName.Text = name
-                       c.btnCreat.PerformClick()
-                       info = c.lblInfo.Text
-                   End Sub)
+        TestDb.OnDialog(Sub(d)
+                            Dim c = DirectCast(d, 幼儿园管理系统.FrmCreatDb)
+                            c.txtDbName.Text = name
+                            c.btnCreat.PerformClick()
+                            info = c.lblInfo.Text
+                            c.Close()
+                        End Sub)
+        f.btnCreat.PerformClick()
         f.Dispose()
         Assert.Equal("创建成功！", info)
         Const q = "select (select coalesce(string_agg(table_name, ',' order by table_name), '') from information_schema.tables where table_schema = 'dbo') || '|' || " &

@@ -22,18 +22,6 @@ Public Class GoodsTests
         Return dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(name).Value.ToString).ToArray
     End Function
 
-    ''' <summary>Runs act on the next modal window once it shows (a message box or dialog would block).</summary>
-    Private Shared Sub OnDialog(ByVal act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim dlg = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(x) x.Modal)
-                               If dlg Is Nothing Then Return
-                               t.Stop()
-                               act(dlg)
-                           End Sub
-        t.Start()
-    End Sub
-
     Private Shared Sub Raise(ByVal ctl As Control, ByVal evt As String, ByVal args As EventArgs)
         ctl.GetType.GetMethod("On" & evt, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {args})
     End Sub
@@ -94,7 +82,7 @@ Public Class GoodsTests
     ''' <summary>Runs act and returns the records of the print preview it opens, which is closed at once.</summary>
     Private Shared Function Preview(ByVal act As Action) As DataTable
         Dim shown As DataTable = Nothing
-        OnDialog(Sub(d)
+        TestDb.OnDialog(Sub(d)
                      shown = d.Controls.OfType(Of DataGridView).Single.DataSource
                      d.Close()
                  End Sub)
@@ -157,7 +145,7 @@ Public Class GoodsTests
         Dim f = OpenIssueQuery("Q5")
         f.tsbBegin.PerformClick()
         f.dgvMX.CurrentCell = f.dgvMX.Rows(0).Cells(0)
-        OnDialog(Sub(d)
+        TestDb.OnDialog(Sub(d)
                      Dim dw = DirectCast(d, Goods.FrmCXDW)
                      dw.dgvName.CurrentCell = dw.dgvName.Rows(Col(dw.dgvName, "DWMC").ToList.IndexOf("大二班")).Cells(0)
                      Raise(dw.dgvName, "CellClick", New DataGridViewCellEventArgs(0, dw.dgvName.CurrentRow.Index))

@@ -58,6 +58,18 @@ Public Module TestDb
         Return boxTexts
     End Function
 
+    ''' <summary>Runs act on the next modal window once it shows (a dialog would block).</summary>
+    Public Sub OnDialog(ByVal act As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim dlg = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(x) x.Modal)
+                               If dlg Is Nothing Then Return
+                               t.Dispose()
+                               act(dlg)
+                           End Sub
+        t.Start()
+    End Sub
+
     Public Function Show(Of T As Form)(ByVal frm As T) As T
         Init()
         frm.Show()

@@ -35,15 +35,13 @@ Public Module PublicModule
         report.PrintPreview(True)
     End Sub
 
+    ' FrmKQJL's export, through the goods part's.
     Public Function Encode(ByVal value As Object) As String
-        Return Convert.ToString(value).Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
+        Return Goods.Encode(value)
     End Function
 
-    ''' <summary>Saves the HTML table as an .xls file, which Excel opens, and says where.</summary>
     Public Sub Excel(ByVal html As String)
-        Dim file As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), Now.ToString("yyyyMMddHHmmss") & ".xls")
-        IO.File.WriteAllText(file, "<html><head><meta charset=""utf-8""></head><body>" & html & "</body></html>", Text.Encoding.UTF8)
-        MsgBox("已导出到：" & file, MsgBoxStyle.Information, "导出Excel")
+        Goods.Excel(html)
     End Sub
 
 
@@ -262,11 +260,6 @@ Public Module PublicModule
         For i = 0 To boxes.Length - 1
             boxes(i).Checked = Mid(flags.ToString, i + 1, 1) = "1"
         Next
-    End Sub
-
-    <System.Runtime.CompilerServices.Extension>
-    Public Sub JJDataGridView(ByVal dgv As DataGridView)
-        ZalneVio.InitDataGridViewEx.JJDataGridView(dgv)
     End Sub
 
     ''' <summary>

@@ -27,7 +27,7 @@ Public Module PrintModule
 
     ''' <summary>Writes the grid, under its title, as an HTML table to an .xls file, which Excel opens, and says where.</summary>
     Public Sub PrintExcel(ByVal dgv As DataGridView, ByVal title As String)
-        Dim html As New Text.StringBuilder("<html><head><meta charset=""utf-8""></head><body><table border=1><caption>" & Encode(title) & "</caption><tr>")
+        Dim html As New Text.StringBuilder("<table border=1><caption>" & Encode(title) & "</caption><tr>")
         For Each c As DataGridViewColumn In dgv.Columns
             If c.Visible Then html.Append("<th>" & Encode(c.HeaderText) & "</th>")
         Next
@@ -38,13 +38,18 @@ Public Module PrintModule
                 If c.Visible Then html.Append("<td>" & Encode(r.Cells(c.Index).Value) & "</td>")
             Next
         Next
-        html.Append("</tr></table></body></html>")
-        Dim file As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), title & Now.ToString("yyyyMMddHHmmss") & ".xls")
-        IO.File.WriteAllText(file, html.ToString, Text.Encoding.UTF8)
+        html.Append("</tr></table>")
+        Excel(html.ToString, title)
+    End Sub
+
+    ''' <summary>Saves the HTML table as an .xls file (name and a time stamp), which Excel opens, and says where.</summary>
+    Public Sub Excel(ByVal html As String, Optional ByVal name As String = "")
+        Dim file As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), name & Now.ToString("yyyyMMddHHmmss") & ".xls")
+        IO.File.WriteAllText(file, "<html><head><meta charset=""utf-8""></head><body>" & html & "</body></html>", Text.Encoding.UTF8)
         MsgBox("已导出到：" & file, MsgBoxStyle.Information, "导出Excel")
     End Sub
 
-    Private Function Encode(ByVal value As Object) As String
+    Public Function Encode(ByVal value As Object) As String
         Return Convert.ToString(value).Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
     End Function
 
