@@ -8,13 +8,13 @@ Public Module PublicModule
     Public ReadOnly DB As New Database
     Public ReadOnly OperateSql As Database = DB
 
-    Public Function CreateDataTable(ByVal sql As String) As DataTable
-        Return DB.GetDataTable(sql)
+    Public Function CreateDataTable(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Return DB.GetDataTable(sql, values)
     End Function
 
     Public Class PublicDbImp
-        Public Shared Function GetSingleInfo(ByVal sql As String) As DataTable
-            Return DB.GetDataTable(sql)
+        Public Shared Function GetSingleInfo(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+            Return DB.GetDataTable(sql, values)
         End Function
     End Class
 

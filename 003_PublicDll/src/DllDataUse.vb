@@ -18,38 +18,39 @@ Namespace DllDataUse
 
         ''' <summary>Calls the function procName with the values in order, e.g. name(@p1, @p2).</summary>
         Public Function ExecuteDataTable(ByVal procName As String, ByVal ParamArray values() As Object) As DataTable
-            Dim names As New List(Of String)
-            For i = 1 To values.Length
-                names.Add("@p" & i)
-            Next
-            Using conn = Connect(), cmd As New NpgsqlCommand("select * from " & procName & "(" & String.Join(",", names) & ")", conn)
-                For i = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue(names(i), If(values(i), DBNull.Value))
-                Next
-                Return Fill(cmd).Tables(0)
-            End Using
+            Dim names = Enumerable.Range(1, values.Length).Select(Function(i) "@p" & i)
+            Return GetDataTable("select * from " & procName & "(" & String.Join(",", names) & ")", values)
         End Function
 
-        Public Function GetDataTable(ByVal sql As String) As DataTable
-            Return GetDataSet(sql).Tables(0)
+        ''' <summary>The SQL texts below take their values in order as @p1, @p2 …</summary>
+        Public Function GetDataTable(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+            Return GetDataSet(sql, values).Tables(0)
         End Function
 
-        Public Function GetDataSet(ByVal sql As String) As DataSet
-            Using conn = Connect(), cmd As New NpgsqlCommand(sql, conn)
+        Public Function GetDataSet(ByVal sql As String, ByVal ParamArray values() As Object) As DataSet
+            Using conn = Connect(), cmd = Command(sql, conn, values)
                 Return Fill(cmd)
             End Using
         End Function
 
-        Public Function ExecuteNonQuery(ByVal sql As String) As Integer
-            Using conn = Connect(), cmd As New NpgsqlCommand(sql, conn)
+        Public Function ExecuteNonQuery(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+            Using conn = Connect(), cmd = Command(sql, conn, values)
                 Return cmd.ExecuteNonQuery()
             End Using
         End Function
 
-        Public Function ExecuteScalar(ByVal sql As String) As Object
-            Using conn = Connect(), cmd As New NpgsqlCommand(sql, conn)
+        Public Function ExecuteScalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+            Using conn = Connect(), cmd = Command(sql, conn, values)
                 Return cmd.ExecuteScalar()
             End Using
+        End Function
+
+        Private Shared Function Command(ByVal sql As String, ByVal conn As NpgsqlConnection, ByVal values() As Object) As NpgsqlCommand
+            Dim cmd As New NpgsqlCommand(sql, conn)
+            For i = 0 To If(values, {}).Length - 1
+                cmd.Parameters.AddWithValue("@p" & (i + 1), If(values(i), DBNull.Value))
+            Next
+            Return cmd
         End Function
 
         Private Shared Function Fill(ByVal cmd As NpgsqlCommand) As DataSet
