@@ -2,8 +2,8 @@
 ' 数据库还原工具 only. It hands on to the local PostgreSQL through Npgsql. The server named in the
 ' connection string maps to a PostgreSQL connection by the program's appSettings (key = server).
 ' ExecuteNonQuery carries out the statements the restore sends: RESTORE DATABASE [name] FROM DISK
-' = @path drops the database, creates it and loads the pg_dump file at @path; USE and SET ONLINE
-' have nothing to do on PostgreSQL.
+' = @path checks that the file at @path is a pg_dump file, then drops the database, creates it and
+' loads the file; USE and SET ONLINE have nothing to do on PostgreSQL.
 Imports System.Configuration
 Imports System.IO
 Imports System.Text
@@ -54,6 +54,10 @@ Namespace Global.System.Data.SqlClient
         End Function
 
         Private Sub Restore(ByVal name As String, ByVal dumpFile As String)
+            ' As RESTORE refuses a file that is not a backup, a file that is not a dump changes nothing.
+            If Not File.ReadLines(dumpFile).Take(3).Contains("-- PostgreSQL database dump") Then
+                Throw New InvalidDataException(dumpFile & " is not a pg_dump file")
+            End If
             Dim c = Connection.Conn
             Dim quoted = """" & name.Replace("""", """""") & """"
             Run(c, "drop database if exists " & quoted & " with (force)")

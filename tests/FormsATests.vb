@@ -33,6 +33,16 @@ Public Class FormsATests
     End Sub
 
     <Fact>
+    Public Sub ParkChoiceListsItsClassesAndGrades()
+        Dim frm = OpenBJSZ()
+        frm.cboPark.SelectedIndex = 1
+        Assert.Equal({"西小一班"}, frm.dgvInfo.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(6).Value)))
+        Assert.Equal({"小班"}, Texts(frm.cboNJ))
+        Assert.Equal({"小班"}, Texts(frm.cboNJ_C))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub CentreChangeRefillsParksAndGrades()
         Dim frm = OpenBJSZ()
         Assert.Equal({"东园", "西园"}, Texts(frm.cboPark))
@@ -53,13 +63,13 @@ Public Class FormsATests
             insert into ks values ('K1','大班部'), ('K2','小班部');
             insert into bjxx values ('B1','大一班','000000000000','K1'), ('B2','大二班','000000000000','K1'),
               ('B3','小一班','000000000000','K2'), ('B4','小二班','000000000000','K2');
-            insert into xsxx values ('S1','张三','B2'), ('S2','李四','B2'), ('S3','王五','B4')")
+            insert into xsxx values ('S1','张三','B1'), ('S2','李四','B1'), ('S3','王五','B4')")
         Dim frm = TestDb.Show(New FrmCJCX)
         Dim root = frm.trvInfo.Nodes(0)
         Assert.Equal({"大班部:大一班,大二班", "小班部:小一班,小二班"},
                      root.Nodes.Cast(Of TreeNode).Select(Function(k) k.Text & ":" & String.Join(",", k.Nodes.Cast(Of TreeNode).Select(Function(b) b.Text))))
-        ' Selecting a class arms the lookup, 查询 then lists its students.
-        Dim cls = root.Nodes(0).Nodes(1)
+        ' Selecting a department's first class arms the lookup, 查询 then lists its students.
+        Dim cls = root.Nodes(0).Nodes(0)
         frm.trvInfo.SelectedNode = cls
         frm.tsbFind.PerformClick()
         Assert.Equal({"S1:张三", "S2:李四"}, cls.Nodes.Cast(Of TreeNode).Select(Function(n) n.Tag & ":" & n.Text).OrderBy(Function(t) t))

@@ -153,7 +153,9 @@ Public Class GoodsTests
                  End Sub)
         f.修改出库单位ToolStripMenuItem.PerformClick()
         Assert.Equal({"大二班"}, Col(f.dgvMX, "CKDW"))
-        f.Close()
+        Assert.True(f.Enabled)
+        f.tsbClose.PerformClick()
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>

@@ -32,20 +32,22 @@ Public Class RestoreTests
     End Sub
 
     <Fact>
-    Public Sub FileNotADumpReportsAnError()
+    Public Sub FileNotADumpLeavesTheDatabaseAsItWas()
+        TestDb.Exec("create table restore_probe(a text); insert into restore_probe values ('留')")
         Dim frm = TestDb.Show(New 数据库还原工具.FrmMain)
-        Dim file = Path.GetTempFileName(), name = ReadSetXML()("DbName") & "_bad"
+        Dim file = Path.GetTempFileName()
         IO.File.WriteAllText(file, "这不是备份文件")
         frm.txtPath.Text = file
-        frm.cboDbName.Text = name
+        frm.cboDbName.Text = ReadSetXML()("DbName")
         Dim boxes = TestDb.AnswerBoxes(DialogResult.Yes)
         frm.btnHF.PerformClick()
         Assert.Equal(2, boxes.Count)
         Assert.DoesNotContain("数据库还原成功", boxes(1))
         Assert.False(frm.IsDisposed)
+        Assert.Equal("留", New Database().ExecuteScalar("select a from restore_probe"))
+        TestDb.Exec("drop table restore_probe")
         frm.Dispose()
         IO.File.Delete(file)
-        TestDb.Exec("drop database if exists " & name & " with (force)")
     End Sub
 
     <Fact>

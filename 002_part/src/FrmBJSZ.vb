@@ -45,6 +45,10 @@ Public Class FrmBJSZ
     End Sub
 
     Private Sub cboPark_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        g_ParkId = cboPark.SelectedValue
+        cmdText = "select * from nj where centerid=@p1 and SchoolId=@p2"
+        updateCBO(cmdText, cboNJ, "gradename", g_CenterId, g_ParkId)
+        updateCBO(cmdText, cboNJ_C, "gradename", g_CenterId, g_ParkId)
         BJInit()
     End Sub
 

@@ -204,7 +204,7 @@ Public Class FrmCJCX
 #Region "TreeView选取后"
     Private Sub trvInfo_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles trvInfo.AfterSelect
         '如果是第一阶点
-        If Me.trvInfo.SelectedNode.Index = 0 Then Exit Sub
+        If Me.trvInfo.SelectedNode.Level = 0 Then Exit Sub
 
         '加入幼儿子节点
         If Me.trvInfo.SelectedNode.Nodes.Count = 0 Then

@@ -100,10 +100,10 @@ Public Module PublicModule
 
     ''' <summary>Rebinds cbo to the rows of sql, showing name and keeping id; key names the list
     ''' ("school", "gradename"), both have these columns.</summary>
-    Public Sub updateCBO(ByVal sql As String, ByVal cbo As ComboBox, ByVal key As String)
+    Public Sub updateCBO(ByVal sql As String, ByVal cbo As ComboBox, ByVal key As String, ByVal ParamArray values() As Object)
         cbo.DisplayMember = "name"
         cbo.ValueMember = "id"
-        cbo.DataSource = CreateDataTable(sql)
+        cbo.DataSource = CreateDataTable(sql, values)
     End Sub
 
     ''' <summary>Fills cbo with the centres (kind 2), parks (3) or grades (4) that where

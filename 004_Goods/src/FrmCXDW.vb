@@ -27,10 +27,11 @@ Public Class FrmCXDW
         If e.RowIndex >= 0 Then txtQYDW.Text = dgvName.Rows(e.RowIndex).Cells("DWMC").Value.ToString
     End Sub
 
-    '确定：记下所选单位并隐藏窗体（不关闭，关闭表示取消）
+    '确定：记下所选单位，以 OK 结束对话框；此时的关闭不是取消，不清空所选单位
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         strQYDW = txtQYDW.Text
-        Me.Hide()
+        RemoveHandler Me.FormClosed, AddressOf FrmCXDW_FormClosed
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
