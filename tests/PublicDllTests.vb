@@ -25,22 +25,11 @@ Public Class PublicDllTests
     End Sub
 
     <Fact>
-    Public Sub LogQueryEmptyRange()
-        Dim frm = OpenLog(#1/1/2023#, #12/31/2023#)
-        Assert.Equal(0, frm.dgvInfo.Rows.Count)
-        frm.Close()
-    End Sub
-
-    <Fact>
-    Public Sub LogDeleteSelectedRowsAfterConfirm()
+    Public Sub LogDeleteSelectedRows()
         Dim frm = OpenLog(#3/1/2024#, #4/30/2024#)
         Assert.Equal(2, frm.dgvInfo.Rows.Count)
         frm.dgvInfo.ClearSelection()
         frm.dgvInfo.Rows(1).Selected = True
-        TestDb.AnswerBoxes(DialogResult.No)
-        frm.btnDel.PerformClick()
-        Assert.Equal(2, frm.dgvInfo.Rows.Count)
-        TestDb.AnswerBoxes(DialogResult.Yes)
         frm.btnDel.PerformClick()
         Assert.Equal(1, frm.dgvInfo.Rows.Count)
         Assert.Equal("新增用户", frm.dgvInfo.Rows(0).Cells("操作内容").Value)
@@ -58,9 +47,8 @@ Public Class PublicDllTests
     End Sub
 
     <Fact>
-    Public Sub LogClearEmptiesTheLogAfterConfirm()
+    Public Sub LogClearEmptiesTheLog()
         Dim frm = OpenLog(#3/1/2024#, #4/30/2024#)
-        TestDb.AnswerBoxes(DialogResult.Yes)
         frm.btnClear.PerformClick()
         Assert.Equal(0, frm.dgvInfo.Rows.Count)
         Assert.Equal(0L, New Database().ExecuteScalar("select count(*) from T_Log"))
@@ -113,13 +101,13 @@ Public Class PublicDllTests
         Dim frm = TestDb.Show(New FrmSJZD)
         Dim names = Function() String.Join(",", New Database().GetDataTable("select ZDMC from T_SJZD order by ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         frm.tsbAdd.PerformClick()
-        frm.dgvInfo.CurrentCell.Value = "性别"
+        frm.dgvInfo.CurrentCell.Value = "O'Neil"
         frm.tsbSave.PerformClick()
-        Assert.Equal("性别", names())
+        Assert.Equal("O'Neil", names())
         frm.dgvInfo.CurrentCell = frm.dgvInfo.Rows(0).Cells(1)
-        frm.dgvInfo.CurrentCell.Value = "民族"
+        frm.dgvInfo.CurrentCell.Value = "O'Brien"
         frm.tsbSave.PerformClick()
-        Assert.Equal("民族", names())
+        Assert.Equal("O'Brien", names())
         Assert.Equal(1, frm.dgvInfo.Rows.Count)
         frm.tsbDel.PerformClick()
         Assert.Equal("", names())

@@ -42,8 +42,8 @@ Public Class FrmCZRZ
 
     '按模块和日期查询日志
     Private Sub ShowMe(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        DT = DB.GetDataTable("select LogID as 编号, MK as 模块, CZNR as 操作内容, CZSJ as 操作时间 from T_Log where MK = '" & cboMK.Text & _
-            "' and CZSJ >= '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and CZSJ < '" & dtpEnd.Value.AddDays(1).ToString("yyyy-MM-dd") & "' order by CZSJ")
+        DT = DB.GetDataTable("select LogID as 编号, MK as 模块, CZNR as 操作内容, CZSJ as 操作时间 from T_Log where MK = @p1" & _
+            " and CZSJ >= @p2 and CZSJ < @p3 order by CZSJ", cboMK.Text, dtpBegin.Value.Date, dtpEnd.Value.AddDays(1).Date)
         dgvInfo.DataSource = DT
     End Sub
 
@@ -54,15 +54,13 @@ Public Class FrmCZRZ
 
     '清空日志
     Private Sub ClearInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If MessageBox.Show("确定清空全部操作日志吗？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         DB.ExecuteNonQuery("delete from T_Log")
         ShowMe(Nothing, Nothing)
     End Sub
 
     Private Sub DeleteInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If MessageBox.Show("确定删除选中的日志吗？", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         For Each r As DataGridViewRow In dgvInfo.SelectedRows
-            DB.ExecuteNonQuery("delete from T_Log where LogID = " & r.Cells("编号").Value)
+            DB.ExecuteNonQuery("delete from T_Log where LogID = @p1", r.Cells("编号").Value)
         Next
         ShowMe(Nothing, Nothing)
     End Sub

@@ -56,7 +56,7 @@ Partial Public Class FrmSJZD
     Private Sub O0lO0l0l1000(ByVal sender As Object, ByVal e As EventArgs)
         If dgvInfo.CurrentRow Is Nothing Then Exit Sub
         Dim dr As DataRow = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row
-        If Not IsDBNull(dr("编号")) Then db.ExecuteNonQuery("delete from T_SJZD where ID = " & dr("编号"))
+        If Not IsDBNull(dr("编号")) Then db.ExecuteNonQuery("delete from T_SJZD where ID = @p1", dr("编号"))
         dgvInfo.Rows.Remove(dgvInfo.CurrentRow)
     End Sub
 
@@ -66,9 +66,9 @@ Partial Public Class FrmSJZD
         Me.BindingContext(dtInfo).EndCurrentEdit()
         For Each dr As DataRow In dtInfo.Rows
             If dr.RowState = DataRowState.Added Then
-                db.ExecuteNonQuery("insert into T_SJZD(ZDMC) values('" & dr("字典名称") & "')")
+                db.ExecuteNonQuery("insert into T_SJZD(ZDMC) values(@p1)", dr("字典名称").ToString)
             ElseIf dr.RowState = DataRowState.Modified Then
-                db.ExecuteNonQuery("update T_SJZD set ZDMC = '" & dr("字典名称") & "' where ID = " & dr("编号"))
+                db.ExecuteNonQuery("update T_SJZD set ZDMC = @p1 where ID = @p2", dr("字典名称").ToString, dr("编号"))
             End If
         Next
         FrmSJZD_Load(Nothing, Nothing)

@@ -243,7 +243,7 @@ Public Class FrmSPCKCX
         frm.Dispose()
         If FrmCXDW.strQYDW = "" Then Return ""
         Try
-            DB.ExecuteNonQuery("update SPCKMain set CKDW = '" & FrmCXDW.strQYDW.Replace("'", "''") & "' where ID = " & id)
+            DB.ExecuteNonQuery("update SPCKMain set CKDW = @p1 where ID = @p2", FrmCXDW.strQYDW, CInt(id))
         Catch ex As Exception
             Return ex.Message
         End Try

@@ -70,7 +70,7 @@ Partial Public Class FrmSPRK
     ''' 库存变动（FrmMain.UpdateStock）时重读本库房的商品库存
     ''' </summary>
     Private Sub UpdateStock()
-        dt = bll.GetDataTable("select SPDM, MC, GG, DW, SL from SPKC where KFDM = '" & cboKF.SelectedValue & "' order by SPDM")
+        dt = bll.GetDataTable("select SPDM, MC, GG, DW, SL from SPKC where KFDM = @p1 order by SPDM", cboKF.SelectedValue)
         dv = dt.DefaultView
         dgvYP.DataSource = dv
     End Sub

@@ -55,10 +55,12 @@ Partial Public Class FrmWZML
     Private Sub tsbSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbSave.Click
         dgvInfo.EndEdit()
         Dim sql As String = "delete from WZML;"
+        Dim values As New List(Of Object)
         For Each dr As DataRow In dtInfo.Select()
-            sql &= String.Format("insert into WZML values('{0}','{1}','{2}','{3}','{4}');", Array.ConvertAll(dr.ItemArray, Function(v) v.ToString.Replace("'", "''")))
+            sql &= String.Format("insert into WZML values(@p{0},@p{1},@p{2},@p{3},@p{4});", values.Count + 1, values.Count + 2, values.Count + 3, values.Count + 4, values.Count + 5)
+            values.AddRange(Array.ConvertAll(dr.ItemArray, Function(v) v.ToString))
         Next
-        db.ExecuteNonQuery(sql)
+        db.ExecuteNonQuery(sql, values.ToArray)
         dtInfo.AcceptChanges()
     End Sub
 
