@@ -8,10 +8,6 @@ do $$ begin execute format('alter database %I set search_path = dbo, public', cu
 create function dbo.getdate() returns timestamp language sql stable as 'select localtimestamp';
 create operator dbo.+ (leftarg = text, rightarg = text, function = textcat);
 
--- == issue 3: data layer ==
-
-
--- == issue 5: 003 forms ==
 -- operation log (FrmCZRZ)
 create table dbo.T_Log (LogID serial primary key, MK text, CZNR text, CZSJ timestamp);
 -- users (FrmUser)
@@ -21,7 +17,6 @@ create table dbo.T_User (UserID text primary key, UserName text, PY text, ParkNa
 create table dbo.T_SJZD (ID serial primary key, ZDMC text);
 
 
--- == issue 6: goods ==
 -- Stores, categories, suppliers, issuing units and the unit's name on bills.
 create table dbo.KFSZ (KFDM varchar(20) primary key, KFMC varchar(50), PY varchar(20), AreaID varchar(20));
 create table dbo.SPLB (LBDM varchar(20) primary key, LBMC varchar(50));
@@ -103,7 +98,6 @@ language sql stable as $$
   from dbo.SPRKInfo i join dbo.SelectShangPinInMain($1, $2, $3, $4) m on m.PZH = i.PZH order by i.PZH $$;
 
 
--- == issue 7: 002 forms A-G ==
 -- Centres, parks, grades and classes (FrmBJSZ).
 create table dbo.center (center_id varchar(20) primary key, name varchar(50));
 create table dbo.park (id integer primary key, name varchar(50), centerid varchar(20));
@@ -120,9 +114,8 @@ create view dbo.vie_XS_info as
   select b.ksmc, b.f_ksid, x.f_bjid, x.f_xsid, x.f_name, x.f_name as f_xm from dbo.xsxx x join dbo.vie_BJ_info b on b.f_bjid = x.f_bjid;
 
 
--- == issue 8: 002 forms J-R ==
 -- overtime and settlements of the pupils (FrmJBCX, FrmQZSH, FrmJZCX); pupils, attendance and fees are
--- T_Student, T_Std_Attendance and T_Finance (issue 9)
+-- T_Student, T_Std_Attendance and T_Finance
 create table dbo.T_JB (ID serial primary key, PersonID text, RQ date, XS numeric(6,1), BZ text);
 create table dbo.T_JZ (LSH text primary key, PersonID text, RQ date, JE numeric(12,2), ZFFS text);
 -- staff archive, wage standards and wages (FrmJGDA, FrmJGGZ)
@@ -137,7 +130,6 @@ create table dbo.T_RJ (ID serial primary key, Park text, LB text, RQ date, BT te
 
 
 
--- == issue 9: 002 forms S-Z ==
 -- Pupils (幼儿): ClassYear is the enrolment date; FrmXMCX/FrmXMHZ compare it with long-date text.
 create table dbo.T_Student (PersonID text primary key, area text, OwnerID text, Std_IsDel int not null default 0,
   ClassYear date, Std_Name text, Std_Sex text, Std_Birth date, Std_Nation text, Std_NativePlace text,
@@ -157,6 +149,3 @@ create table dbo.TD_BJZT (ID text primary key, MC text);
 create table dbo.TD_XSBJ (PKID serial primary key, BJID text, BJMC text, NJID text, NJMC text, ZWH text, RSXZ int,
   BZRID text, HJZT text, YJKSSJ date, YJJSSJ date, EJKSSJ date, EJJSSJ date, ZT text, BJJS text default '0', TSZY text);
 create table dbo.TD_JXRWPZB (NJID text);
-
-
--- == issue 10: device ==

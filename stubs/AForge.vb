@@ -1,5 +1,5 @@
 ' Stand-in for AForge.NET (AForge.Video, AForge.Video.DirectShow, AForge.Controls; DirectShow
-' cameras), which can't be had here: one stand-in camera that draws its own test picture.
+' cameras), which can't be had here: one stand-in camera that makes plain frames.
 Namespace Global.AForge.Video
     Public Class VideoSourceErrorEventArgs
         Inherits EventArgs
@@ -42,13 +42,12 @@ Namespace Global.AForge.Video.DirectShow
         End Sub
     End Class
 
-    ''' <summary>Makes a drawn test picture ten times a second while started.</summary>
+    ''' <summary>Makes a plain grey frame ten times a second while started.</summary>
     Public Class VideoCaptureDevice
         Public Event NewFrame(ByVal sender As Object, ByVal eventArgs As AForge.Video.NewFrameEventArgs)
         Public Event VideoSourceError(ByVal sender As Object, ByVal eventArgs As AForge.Video.VideoSourceErrorEventArgs)
         Private ReadOnly moniker As String
         Private WithEvents tmr As New Timer With {.Interval = 100}
-        Private frames As Integer
 
         Public Sub New(ByVal deviceMoniker As String)
             moniker = deviceMoniker
@@ -74,17 +73,9 @@ Namespace Global.AForge.Video.DirectShow
                 RaiseEvent VideoSourceError(Me, New AForge.Video.VideoSourceErrorEventArgs("没有这个视频设备：" & moniker))
                 Return
             End If
-            frames += 1
             Dim bmp As New Bitmap(320, 240)
             Using g = Graphics.FromImage(bmp)
-                Dim bars = {Color.White, Color.Yellow, Color.Cyan, Color.Lime, Color.Magenta, Color.Red, Color.Blue}
-                For i = 0 To bars.Length - 1
-                    Using b As New SolidBrush(bars(i))
-                        g.FillRectangle(b, i * 320 \ bars.Length, 0, 320 \ bars.Length + 1, 240)
-                    End Using
-                Next
-                g.FillRectangle(Brushes.Black, 0, 200, 320, 40)
-                g.DrawString(Now.ToString("HH:mm:ss") & "  #" & frames, SystemFonts.DefaultFont, Brushes.White, 8, 212)
+                g.Clear(Color.DimGray)
             End Using
             RaiseEvent NewFrame(Me, New AForge.Video.NewFrameEventArgs(bmp))
         End Sub

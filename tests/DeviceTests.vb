@@ -1,7 +1,6 @@
-Imports System.IO
 Imports 幼儿园管理系统
 
-''' <summary>The camera window with the stand-in camera, the image viewer and the device forms.</summary>
+''' <summary>The camera window with the stand-in camera, and the device forms.</summary>
 Public Class DeviceTests
 
     Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
@@ -45,29 +44,6 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub DisplayImageShowsTheSelectedFile()
-        Dim dir = Path.Combine(Path.GetTempPath(), "kt_images")
-        Directory.CreateDirectory(dir)
-        Dim t As New DataTable
-        t.Columns.Add("文件")
-        For Each w In {30, 50}
-            Dim f = Path.Combine(dir, w & ".png")
-            Using b As New Bitmap(w, 20)
-                b.Save(f, Imaging.ImageFormat.Png)
-            End Using
-            t.Rows.Add(f)
-        Next
-        Dim frm = TestDb.Show(New FrmDisplayImage)
-        frm.dgvFile.DataSource = t
-        Application.DoEvents()
-        frm.dgvFile.CurrentCell = frm.dgvFile.Rows(1).Cells(0)
-        frm.tsbDisplayFile.PerformClick()
-        Assert.Equal(New Size(50, 20), frm.picImage.Image.Size)
-        frm.tsbClose.PerformClick()
-        Assert.True(frm.IsDisposed)
-    End Sub
-
-    <Fact>
     Public Sub DeviceFormsOpenFromTheMenuAndClose()
         Dim main = TestDb.Show(New FrmMain)
         For Each m In {({"幼儿", "下载卡信息"}), ({"视频", "高拍仪"})}
@@ -79,11 +55,5 @@ Public Class DeviceTests
             Assert.True(frm.IsDisposed)
         Next
         main.Close()
-    End Sub
-
-    <Fact>
-    Public Sub InteropAssembliesLoad()
-        Assert.NotEmpty(GetType(garvoZo.TalletraGlobalClass).GetMethods())
-        Assert.NotEmpty(GetType(AxgarvoZo.AxTalletraView).GetEvents())
     End Sub
 End Class

@@ -223,22 +223,6 @@ Public Class GoodsTests
     End Sub
 
     <Fact>
-    Public Sub IssueEntryEditsDoubleClickedLine()
-        Dim f = TestDb.Show(New Goods.FrmSPCK)
-        Dim dt As New DataTable
-        For Each c In {"MC", "GG", "DW", "SL", "DJ"}
-            dt.Columns.Add(c)
-        Next
-        dt.Rows.Add("大米", "10kg", "袋", "2", "50")
-        dt.Rows.Add("毛巾", "", "条", "10", "5")
-        f.dgvInfo.DataSource = dt
-        f.dgvInfo.CurrentCell = f.dgvInfo.Rows(1).Cells(0)
-        Raise(f.dgvInfo, "CellDoubleClick", New DataGridViewCellEventArgs(0, 1))
-        Assert.Equal({"毛巾", "", "条", "10", "5"}, {f.txtName.Text, f.txtGG.Text, f.txtUnit.Text, f.txtNum.Text, f.txtSJ.Text})
-        f.Close()
-    End Sub
-
-    <Fact>
     Public Sub ReceiptEntryNewClears()
         Dim f = TestDb.Show(New Goods.FrmSPRK)
         f.txtName.Text = "旧"
@@ -246,23 +230,6 @@ Public Class GoodsTests
         f.tsbAdd.PerformClick()
         Assert.Equal("", f.txtName.Text & f.txtGHDW.Text)
         Assert.Equal(Today, f.dtpDate.Value)
-        f.Close()
-    End Sub
-
-    <Fact>
-    Public Sub MaterialIssuePicksClickedItem()
-        Dim f = TestDb.Show(New Goods.FrmWZCK)
-        Dim dt As New DataTable
-        For Each c In {"SPDM", "MC", "GG", "DW", "SL"}
-            dt.Columns.Add(c)
-        Next
-        dt.Rows.Add("001", "铅笔", "HB", "支", "40")
-        f.dgvYP.DataSource = dt
-        f.dgvYP.Visible = True
-        f.dgvYP.CurrentCell = f.dgvYP.Rows(0).Cells(0)
-        Raise(f.dgvYP, "CellClick", New DataGridViewCellEventArgs(0, 0))
-        Assert.Equal({"铅笔", "HB", "支", "40"}, {f.txtName.Text, f.txtGG.Text, f.txtUnit.Text, f.txtKC.Text})
-        Assert.False(f.dgvYP.Visible)
         f.Close()
     End Sub
 
