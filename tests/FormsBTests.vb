@@ -64,11 +64,11 @@ Public Class FormsBTests
         Dim frm = TestDb.Show(New FrmJGDA)
         frm.tsbAdd.PerformClick()
         frm.txtBM.Text = "T01"
-        frm.txtXM.Text = "王老师"
+        frm.txtXM.Text = "O'Neil"
         frm.cboZT.Text = "在职"
         frm.tsbSave.PerformClick()
         Assert.False(frm.pnlInfo.Enabled)
-        Assert.Equal("王老师", frm.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("姓名").Value)
+        Assert.Equal("O'Neil", frm.dgvInfo.Rows.Cast(Of DataGridViewRow).Single().Cells("姓名").Value)
         frm.tsbEdit.PerformClick()
         Assert.Equal("T01", frm.txtBM.Text)
         frm.txtZW.Text = "园长"
@@ -76,7 +76,7 @@ Public Class FormsBTests
         Assert.Equal("园长", New Database().ExecuteScalar("select ZW from T_Staff where BM='T01'"))
         frm.txtCXXM.Text = "无此人"
         Assert.Equal(0, frm.dgvInfo.Rows.Count)
-        frm.txtCXXM.Text = "王"
+        frm.txtCXXM.Text = "O'N"
         frm.tsbDel.PerformClick()
         Assert.Equal(0, frm.dgvInfo.Rows.Count)
         Assert.Equal(0L, New Database().ExecuteScalar("select count(*) from T_Staff"))

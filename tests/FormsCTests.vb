@@ -92,11 +92,11 @@ Public Class FormsCTests
     <Fact>
     Public Sub YEGLSavesANewPupil()
         Dim frm = OpenYEGL()
-        frm.txtXH.Text = "S9" : frm.txtXM.Text = "孙小美" : frm.cboXB.Text = "女" : frm.dtpCSRQ.Value = #4/2/2020#
+        frm.txtXH.Text = "S9" : frm.txtXM.Text = "O'Neil" : frm.cboXB.Text = "女" : frm.dtpCSRQ.Value = #4/2/2020#
         frm.dtpRYRQ.Value = #9/1/2024# : frm.cboPark.Text = "东园" : frm.cboBJ_add.Text = "小一班" : frm.cboZT.Text = "在园"
         frm.btnSave.PerformClick()
         Dim dr = New Database().GetDataTable("select * from T_Student where PersonID='S9'").Rows(0)
-        Assert.Equal({"孙小美", "女", "东园", "小一班", "0"}, {dr("Std_Name"), dr("Std_Sex"), dr("area"), dr("Std_Class"), dr("Std_IsDel").ToString})
+        Assert.Equal({"O'Neil", "女", "东园", "小一班", "0"}, {dr("Std_Name"), dr("Std_Sex"), dr("area"), dr("Std_Class"), dr("Std_IsDel").ToString})
         Assert.Equal({#4/2/2020#, #9/1/2024#}, {dr("Std_Birth"), dr("ClassYear")})
         Assert.Contains("S9", Col(frm.dgvInfo, 0))
         frm.Close()

@@ -50,9 +50,10 @@ Partial Public Class FrmJBCX
         cboBJ.Enabled = rdbBJ.Checked
         cboNJ.Enabled = rdbNJ.Checked
         txtXM.Enabled = rdbXM.Checked
+        Dim values() As Object = Nothing
         strSql = "select y.Std_Name as 姓名, y.Std_Grade as 年级, y.Std_Class as 班级, j.RQ as 日期, j.XS as 时数, j.BZ as 备注 from T_JB j join T_Student y on y.PersonID=j.PersonID" &
-            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by j.RQ, y.Std_Name"
-        dtInfo = DB.GetDataTable(strSql)
+            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM, values) & " order by j.RQ, y.Std_Name"
+        dtInfo = DB.GetDataTable(strSql, values)
         dgvInfo.DataSource = dtInfo
     End Sub
 End Class

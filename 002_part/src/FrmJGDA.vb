@@ -147,10 +147,10 @@ Public Class FrmJGDA
     ''' </summary>
     Private Sub QueryInfo()
         Dim strWhere As String = ""
-        If rdbZT.Checked Then strWhere = " where ZT='" & Replace(cboCXZT.Text, "'", "''") & "'"
-        If rdbXM.Checked Then strWhere = " where XM like '%" & Replace(txtCXXM.Text, "'", "''") & "%'"
-        If rdbBM.Checked Then strWhere = " where BM like '%" & Replace(txtCXXM.Text, "'", "''") & "%'"
-        dtInfo = DB.GetDataTable("select ID, BM as 编号, XM as 姓名, XB as 性别, Dept as 部门, ZW as 职务, ZT as 状态 from T_Staff" & strWhere & " order by BM")
+        If rdbZT.Checked Then strWhere = " where ZT=@p1"
+        If rdbXM.Checked Then strWhere = " where XM like @p1"
+        If rdbBM.Checked Then strWhere = " where BM like @p1"
+        dtInfo = DB.GetDataTable("select ID, BM as 编号, XM as 姓名, XB as 性别, Dept as 部门, ZW as 职务, ZT as 状态 from T_Staff" & strWhere & " order by BM", If(rdbXM.Checked OrElse rdbBM.Checked, "%" & txtCXXM.Text & "%", cboCXZT.Text))
         dtInfo.Columns("ID").ColumnMapping = MappingType.Hidden
         dgvInfo.DataSource = dtInfo
     End Sub
@@ -174,7 +174,7 @@ Public Class FrmJGDA
         If dgvInfo.CurrentRow Is Nothing Then Return
         blnState = False
         strID = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView)("ID").ToString
-        Dim dr As DataRow = DB.GetDataTable("select * from T_Staff where ID=" & strID).Rows(0)
+        Dim dr As DataRow = DB.GetDataTable("select * from T_Staff where ID=@p1", CInt(strID)).Rows(0)
         Dim ctls() As Control = Fields()
         For i As Integer = 0 To ctls.Length - 1
             If TypeOf ctls(i) Is DateTimePicker Then
@@ -191,7 +191,7 @@ Public Class FrmJGDA
     ''' </summary>
     Private Sub DeleteInfo(ByVal sender As Object, ByVal e As EventArgs)
         If dgvInfo.CurrentRow Is Nothing Then Return
-        DB.ExecuteNonQuery("delete from T_Staff where ID=" & CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView)("ID").ToString)
+        DB.ExecuteNonQuery("delete from T_Staff where ID=@p1", CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView)("ID"))
         QueryInfo()
     End Sub
 
@@ -200,14 +200,14 @@ Public Class FrmJGDA
     ''' </summary>
     Private Sub SaveInfo(ByVal sender As Object, ByVal e As EventArgs)
         Dim ctls() As Control = Fields()
-        Dim vals(ctls.Length - 1) As String
+        Dim vals(ctls.Length - 1) As Object
         For i As Integer = 0 To ctls.Length - 1
-            vals(i) = "'" & Replace(If(TypeOf ctls(i) Is DateTimePicker, CType(ctls(i), DateTimePicker).Value.ToString("yyyy-MM-dd"), ctls(i).Text), "'", "''") & "'"
+            vals(i) = If(TypeOf ctls(i) Is DateTimePicker, CType(ctls(i), DateTimePicker).Value.Date, ctls(i).Text)
         Next
         If blnState Then
-            DB.ExecuteNonQuery("insert into T_Staff(" & String.Join(",", strCols) & ") values(" & String.Join(",", vals) & ")")
+            DB.ExecuteNonQuery("insert into T_Staff(" & String.Join(",", strCols) & ") values(" & String.Join(",", strCols.Select(Function(c, i) "@p" & (i + 1))) & ")", vals)
         Else
-            DB.ExecuteNonQuery("update T_Staff set " & String.Join(",", strCols.Select(Function(c, i) c & "=" & vals(i))) & " where ID=" & strID)
+            DB.ExecuteNonQuery("update T_Staff set " & String.Join(",", strCols.Select(Function(c, i) c & "=@p" & (i + 1))) & " where ID=@p" & (vals.Length + 1), vals.Concat({CInt(strID)}).ToArray)
         End If
         pnlInfo.Enabled = False
         QueryInfo()

@@ -40,8 +40,9 @@ Public Class FrmJZCX
     ''' Lists the settlements of the pupils that the chosen filter picks within the dates.
     ''' </summary>
     Private Sub RefreshList()
+        Dim values() As Object = Nothing
         Dt = DB.GetDataTable("select j.LSH as 流水号, y.Std_Name as 姓名, y.Std_Grade as 年级, y.Std_Class as 班级, j.RQ as 结账日期, j.JE as 金额, j.ZFFS as 支付方式 from T_JZ j join T_Student y on y.PersonID=j.PersonID" &
-            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by j.RQ, j.LSH")
+            QueryWhere("j.RQ", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM, values) & " order by j.RQ, j.LSH", values)
         dgvInfo.DataSource = Dt
     End Sub
 End Class

@@ -115,8 +115,9 @@ Partial Public Class FrmKQJL
     ''' Attendance of the chosen class, grade or name within the dates.
     ''' </summary>
     Private Sub QueryInfo()
+        Dim values() As Object = Nothing
         dtZqInfo = DB.GetDataTable("select y.Std_Name as 姓名, y.Std_Grade as 年级, y.Std_Class as 班级, k.Att_Date as 日期, k.Att_Type as 考勤 from T_Std_Attendance k join T_Student y on y.PersonID=k.PersonID" &
-            QueryWhere("k.Att_Date", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM) & " order by k.Att_Date, y.Std_Name")
+            QueryWhere("k.Att_Date", dtpBegin, dtpEnd, rdbNJ, cboNJ, rdbBJ, cboBJ, txtXM, values) & " order by k.Att_Date, y.Std_Name", values)
         dgvInfo.DataSource = dtZqInfo
     End Sub
 End Class

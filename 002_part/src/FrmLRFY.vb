@@ -80,7 +80,7 @@ Public Class FrmLRFY
     ''' </summary>
     Private Sub btnFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFind.Click
         dtTable1 = DB.GetDataTable("select y.Std_Name as 姓名, y.Std_Class as 班级, f.Fin_Date as 日期, f.Fin_Item as 项目, f.Fin_Money as 金额, f.Fin_SettleNo as 流水号 from T_Finance f join T_Student y on y.PersonID=f.PersonID" &
-            " where y.Std_Name like '%" & Replace(txtName.Text, "'", "''") & "%'" & If(cboBJ.Text = "", "", " and y.Std_Class='" & Replace(cboBJ.Text, "'", "''") & "'") & " order by y.Std_Name, f.Fin_Date")
+            " where y.Std_Name like @p1" & If(cboBJ.Text = "", "", " and y.Std_Class=@p2") & " order by y.Std_Name, f.Fin_Date", "%" & txtName.Text & "%", cboBJ.Text)
         dgvInfo.DataSource = dtTable1
     End Sub
 

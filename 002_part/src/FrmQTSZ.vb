@@ -36,7 +36,7 @@ Partial Public Class FrmQTSZ
     ''' Lists the income items (收入) or the expense items (支出), as the chosen kind says.
     ''' </summary>
     Private Sub OO01Ol0()
-        infoKind = DB.GetDataTable("select MC from T_SZXM where LB='" & If(rdbSR.Checked, "收入", "支出") & "' order by ID")
+        infoKind = DB.GetDataTable("select MC from T_SZXM where LB=@p1 order by ID", If(rdbSR.Checked, "收入", "支出"))
         cboSZ.Items.Clear()
         For Each dr As DataRow In infoKind.Rows
             cboSZ.Items.Add(dr("MC"))

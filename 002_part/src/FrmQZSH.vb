@@ -35,7 +35,7 @@ Public Class FrmQZSH
     ''' Condition on the fees f within the dates that are not settled yet.
     ''' </summary>
     Private Function strOpen() As String
-        Return " f.Fin_SettleNo is null and f.Fin_Date between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
+        Return " f.Fin_SettleNo is null and f.Fin_Date between @p1 and @p2"
     End Function
 
     ''' <summary>
@@ -43,9 +43,10 @@ Public Class FrmQZSH
     ''' fees still to settle.
     ''' </summary>
     Private Sub txtPY_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPY.TextChanged
-        strPYSFZH = Replace(txtPY.Text.Trim, "'", "''")
+        strPYSFZH = txtPY.Text.Trim
         dtFound = DB.GetDataTable("select y.PersonID as ID, y.Std_Name as 姓名, y.Std_Pinyin as 拼音, y.Std_Class as 班级, sum(f.Fin_Money) as 未结金额 from T_Student y join T_Finance f on f.PersonID=y.PersonID and" & strOpen() &
-            " where y.Std_IsDel=0 and (y.Std_Pinyin ilike '" & strPYSFZH & "%' or y.Std_IDCard like '" & strPYSFZH & "%') group by y.PersonID, y.Std_Name, y.Std_Pinyin, y.Std_Class order by y.Std_Pinyin")
+            " where y.Std_IsDel=0 and (y.Std_Pinyin ilike @p3 or y.Std_IDCard like @p3) group by y.PersonID, y.Std_Name, y.Std_Pinyin, y.Std_Class order by y.Std_Pinyin",
+            dtpBegin.Value.Date, dtpEnd.Value.Date, strPYSFZH & "%")
         dtFound.Columns("ID").ColumnMapping = MappingType.Hidden
         dgvInfo.DataSource = dtFound
     End Sub
@@ -66,9 +67,10 @@ Public Class FrmQZSH
         If dgvInfo.CurrentRow Is Nothing Then Return
         drSelected = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row
         strSelectedLSH = "JZ" & Now.ToString("yyyyMMddHHmmssfff")
-        Dim strWhere As String = " where f.PersonID='" & Replace(drSelected("ID").ToString, "'", "''") & "' and" & strOpen()
-        DB.ExecuteNonQuery("insert into T_JZ(LSH,PersonID,RQ,JE,ZFFS) select '" & strSelectedLSH & "', f.PersonID, current_date, sum(f.Fin_Money), '" & Replace(cboZFFS.Text, "'", "''") &
-            "' from T_Finance f" & strWhere & " group by f.PersonID; update T_Finance f set Fin_SettleNo='" & strSelectedLSH & "'" & strWhere)
+        Dim strWhere As String = " where f.PersonID=@p3 and" & strOpen()
+        DB.ExecuteNonQuery("insert into T_JZ(LSH,PersonID,RQ,JE,ZFFS) select @p4, f.PersonID, current_date, sum(f.Fin_Money), @p5" &
+            " from T_Finance f" & strWhere & " group by f.PersonID; update T_Finance f set Fin_SettleNo=@p4" & strWhere,
+            dtpBegin.Value.Date, dtpEnd.Value.Date, drSelected("ID"), strSelectedLSH, cboZFFS.Text)
         tslZT.Text = "已结账, 流水号 " & strSelectedLSH
         txtPY_TextChanged(Nothing, Nothing)
     End Sub

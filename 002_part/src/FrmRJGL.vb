@@ -75,8 +75,8 @@ Public Class FrmRJGL
     ''' Lists the diaries of this kind (strLB) of the chosen park, or of every park.
     ''' </summary>
     Private Sub RefreshDgv()
-        dtInfo = DB.GetDataTable("select ID, RQ as 日期, BT as 标题, SXR as 书写人, Park as 园区, ZW from T_RJ where LB='" & strLB & "'" &
-            If(cboPark.Text = "", "", " and Park='" & Replace(cboPark.Text, "'", "''") & "'") & " order by RQ desc, ID desc")
+        dtInfo = DB.GetDataTable("select ID, RQ as 日期, BT as 标题, SXR as 书写人, Park as 园区, ZW from T_RJ where LB=@p1" &
+            If(cboPark.Text = "", "", " and Park=@p2") & " order by RQ desc, ID desc", strLB, cboPark.Text)
         dtInfo.Columns("ID").ColumnMapping = MappingType.Hidden
         dtInfo.Columns("ZW").ColumnMapping = MappingType.Hidden
         dgvInfo.DataSource = dtInfo

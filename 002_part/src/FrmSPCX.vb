@@ -22,8 +22,7 @@ Public Class FrmSPCX
         begintime = dtpBegin.Value.Date
         endtime = dtpEnd.Value.Date
         tab = CreateDataTable("select PersonID AS 学号,Std_Name AS 姓名,area AS 园区 from T_Student where Std_IsDel=0" & _
-            " and area like '%" & Replace(cboPark.Text, "'", "''") & "%' and ClassYear between '" & begintime.ToString("yyyy-MM-dd") & _
-            "' and '" & endtime.ToString("yyyy-MM-dd") & "' order by PersonID")
+            " and area like @p1 and ClassYear between @p2 and @p3 order by PersonID", "%" & cboPark.Text & "%", begintime, endtime)
         dgvInfo.DataSource = tab
         tslZT.Text = "共 " & tab.Rows.Count & " 人"
     End Sub
@@ -32,8 +31,8 @@ Public Class FrmSPCX
     Private Sub btnVideo_Click(sender As Object, e As EventArgs) Handles btnVideo.Click
         Dim channels As String = ":"
         If dgvInfo.CurrentRow Is Nothing Then Return
-        For Each dr As DataRow In CreateDataTable("select F_Channel from T_Dev_Std_Link Where F_PID='" & _
-                Replace(dgvInfo.CurrentRow.Cells(0).Value.ToString, "'", "''") & "'").Rows
+        For Each dr As DataRow In CreateDataTable("select F_Channel from T_Dev_Std_Link Where F_PID=@p1", _
+                dgvInfo.CurrentRow.Cells(0).Value).Rows
             channels = channels & If(channels = ":", "", ";") & "[Video" & dr("F_Channel").ToString & "]"
         Next
         Utils.Utility.ShowPopupWindow(InputMode:=0, LinkChannel:=channels)

@@ -38,15 +38,19 @@ Public Class FrmTJJL
     Private Sub FindData()
         strSQL = "select a.PersonID AS 学号,b.Std_Name AS 姓名,b.Std_Grade AS 年级,b.Std_Class AS 班级,a.Chk_Date AS 体检日期," & _
             "a.Chk_Height AS 身高,a.Chk_Weight AS 体重,a.Chk_Result AS 体检结果 from T_Std_Check a join T_Student b on a.PersonID=b.PersonID" & _
-            " where a.Chk_Date between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
+            " where a.Chk_Date between @p1 and @p2"
+        Dim sValue As String = ""
         If rdbXM.Checked Then
-            strSQL = strSQL & " and b.Std_Name like '%" & Replace(txtXM.Text, "'", "''") & "%'"
+            strSQL = strSQL & " and b.Std_Name like @p3"
+            sValue = "%" & txtXM.Text & "%"
         ElseIf rdbNJ.Checked Then
-            strSQL = strSQL & " and b.Std_Grade='" & Replace(cboNJ.Text, "'", "''") & "'"
+            strSQL = strSQL & " and b.Std_Grade=@p3"
+            sValue = cboNJ.Text
         ElseIf rdbBJ.Checked Then
-            strSQL = strSQL & " and b.Std_Class='" & Replace(cboBJ.Text, "'", "''") & "'"
+            strSQL = strSQL & " and b.Std_Class=@p3"
+            sValue = cboBJ.Text
         End If
-        Jldt = CreateDataTable(strSQL & " order by a.Chk_Date,a.PersonID")
+        Jldt = CreateDataTable(strSQL & " order by a.Chk_Date,a.PersonID", dtpBegin.Value.Date, dtpEnd.Value.Date, sValue)
         dgvInfo.DataSource = Jldt
     End Sub
 End Class

@@ -31,15 +31,18 @@ Public Class FrmXMHZ
 
         Dim Sql, strSum, strYJ, TotalSum As String
         Dim dirName As String
+        Dim dirValue As String
         Dim drv, dr, drMx As DataRow
 
 
         ' For a principal ("园长") the "全部" query filters by OwnerID. Otherwise it filters by
         ' BranchID.
         If Utility.GetUserType = "园长" Then
-            dirName = "OwnerID ='" & Replace(Utility.OwnerID, "'", "''") & "'"
+            dirName = "OwnerID =@p1"
+            dirValue = Utility.OwnerID
         Else
-            dirName = "area in(select area from T_Branch_Area where BranchID='" & Replace(Utility.BranchID, "'", "''") & "')"
+            dirName = "area in(select area from T_Branch_Area where BranchID=@p1)"
+            dirValue = Utility.BranchID
         End If
         If cboPark.Text = "全部" Then
             Sql = "select distinct area from T_Student where Std_IsDel=0" & _
@@ -55,7 +58,7 @@ Public Class FrmXMHZ
         If MessageBox.Show(Utility.sStr, Utility.caption, MessageBoxButtons.OKCancel) = DialogResult.Cancel Then
             Exit Sub
         Else
-            dt = [Select](Sql)
+            dt = [Select](Sql, dirValue)
 
             ' Every column is String, so the currency text is shown, exported and printed as
             ' formatted.

@@ -126,7 +126,7 @@ Public Class FrmXQKQ
     Private Sub DeleteInfo()
         If dgvInfo.CurrentRow Is Nothing Then Exit Sub
         Dim drv As DataRowView = dgvInfo.CurrentRow.DataBoundItem
-        DB.ExecuteNonQuery("DELETE FROM TD_XSBJ WHERE PKID=" & CInt(drv("PKID")))
+        DB.ExecuteNonQuery("DELETE FROM TD_XSBJ WHERE PKID=@p1", drv("PKID"))
         drv.Delete()
     End Sub
 

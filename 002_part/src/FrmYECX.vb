@@ -37,23 +37,30 @@ Partial Public Class FrmYECX
 
     '按选中的条件查询幼儿
     Private Sub Query()
+        Dim sValue As String
         If rdbNJ.Checked Then
-            sWhere = "Std_Grade='" & Replace(cboNJ.Text, "'", "''") & "'"
+            sWhere = "Std_Grade=@p1"
+            sValue = cboNJ.Text
         ElseIf rdbBJ.Checked Then
-            sWhere = "Std_Class='" & Replace(cboBJ.Text, "'", "''") & "'"
+            sWhere = "Std_Class=@p1"
+            sValue = cboBJ.Text
         ElseIf rdbZT.Checked Then
-            sWhere = "Std_State='" & Replace(cboZT.Text, "'", "''") & "'"
+            sWhere = "Std_State=@p1"
+            sValue = cboZT.Text
         ElseIf rdbXM.Checked Then
-            sWhere = "Std_Name like '%" & Replace(txtXM.Text, "'", "''") & "%'"
+            sWhere = "Std_Name like @p1"
+            sValue = "%" & txtXM.Text & "%"
         ElseIf rdbMQDH.Checked Then
-            sWhere = "Std_MotherTel like '%" & Replace(txtMQDH.Text, "'", "''") & "%'"
+            sWhere = "Std_MotherTel like @p1"
+            sValue = "%" & txtMQDH.Text & "%"
         ElseIf rdbFQDH.Checked Then
-            sWhere = "Std_FatherTel like '%" & Replace(txtFQDH.Text, "'", "''") & "%'"
+            sWhere = "Std_FatherTel like @p1"
+            sValue = "%" & txtFQDH.Text & "%"
         Else
             Exit Sub
         End If
         dtbANL = CreateDataTable("select PersonID AS 学号,Std_Name AS 姓名,Std_Sex AS 性别,Std_Grade AS 年级,Std_Class AS 班级," & _
-            "Std_State AS 状态,Std_FatherTel AS 父亲电话,Std_MotherTel AS 母亲电话 from T_Student where Std_IsDel=0 and " & sWhere & " order by PersonID")
+            "Std_State AS 状态,Std_FatherTel AS 父亲电话,Std_MotherTel AS 母亲电话 from T_Student where Std_IsDel=0 and " & sWhere & " order by PersonID", sValue)
         dgvInfo.DataSource = dtbANL
     End Sub
 End Class

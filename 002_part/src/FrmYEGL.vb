@@ -150,9 +150,8 @@ Public Class FrmYEGL
 
     '按姓名或学号查询
     Private Sub QueryInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim key As String = Replace(tstName.Text, "'", "''")
-        dtInfo = CreateDataTable("select " & LIST & " from T_Student where Std_IsDel=0 and (Std_Name like '%" & key & _
-            "%' or PersonID like '%" & key & "%') order by PersonID")
+        dtInfo = CreateDataTable("select " & LIST & " from T_Student where Std_IsDel=0 and (Std_Name like @p1" & _
+            " or PersonID like @p1) order by PersonID", "%" & tstName.Text & "%")
         dvInfo = dtInfo.DefaultView
         dgvInfo.DataSource = dvInfo
     End Sub
@@ -167,7 +166,7 @@ Public Class FrmYEGL
     Private Sub EditInfo()
         If dgvInfo.CurrentRow Is Nothing Then Exit Sub
         editId = dgvInfo.CurrentRow.Cells(0).Value.ToString
-        drCurrent = CreateDataTable("select " & FIELDS & " from T_Student where PersonID='" & Replace(editId, "'", "''") & "'").Rows(0)
+        drCurrent = CreateDataTable("select " & FIELDS & " from T_Student where PersonID=@p1", editId).Rows(0)
         Dim c() As Control = Inputs()
         For i = 0 To c.Length - 1
             If TypeOf c(i) IsNot DateTimePicker Then
@@ -189,15 +188,17 @@ Public Class FrmYEGL
     Private Sub SaveInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim c() As Control = Inputs()
         Dim f() As String = FIELDS.Split(","c)
-        Dim v(c.Length - 1) As String
+        Dim v(c.Length - 1) As Object
+        Dim p(c.Length - 1) As String
         For i = 0 To c.Length - 1
-            v(i) = "'" & Replace(c(i).Text, "'", "''") & "'"
-            f(i) = f(i) & "=" & v(i)
+            v(i) = If(TypeOf c(i) Is DateTimePicker, CType(c(i), DateTimePicker).Value.Date, c(i).Text)
+            p(i) = "@p" & (i + 1)
+            f(i) = f(i) & "=" & p(i)
         Next
         If editId = "" Then
-            DB.ExecuteNonQuery("insert into T_Student(" & FIELDS & ") values(" & String.Join(",", v) & ")")
+            DB.ExecuteNonQuery("insert into T_Student(" & FIELDS & ") values(" & String.Join(",", p) & ")", v)
         Else
-            DB.ExecuteNonQuery("update T_Student set " & String.Join(",", f) & " where PersonID='" & Replace(editId, "'", "''") & "'")
+            DB.ExecuteNonQuery("update T_Student set " & String.Join(",", f) & " where PersonID=@p" & (c.Length + 1), v.Concat({editId}).ToArray)
         End If
         editId = txtXH.Text
         QueryInfo(sender, e)
@@ -211,10 +212,10 @@ Public Class FrmYEGL
             If dr.RowState = DataRowState.Modified Then
                 Dim s As New List(Of String)
                 For i = 0 To f.Length - 1
-                    s.Add(f(i).Split(" "c)(0) & "='" & Replace(dr(i).ToString, "'", "''") & "'")
+                    s.Add(f(i).Split(" "c)(0) & "=@p" & (i + 1))
                 Next
-                DB.ExecuteNonQuery("update T_Student set " & String.Join(",", s) & " where PersonID='" & _
-                    Replace(dr(0, DataRowVersion.Original).ToString, "'", "''") & "'")
+                DB.ExecuteNonQuery("update T_Student set " & String.Join(",", s) & " where PersonID=@p" & (f.Length + 1), _
+                    dr.ItemArray.Concat({dr(0, DataRowVersion.Original)}).ToArray)
             End If
         Next
         dtInfo.AcceptChanges()
@@ -223,7 +224,7 @@ Public Class FrmYEGL
     '删除当前行的幼儿(标为已删除)
     Private Sub DeleteInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If dgvInfo.CurrentRow Is Nothing Then Exit Sub
-        DB.ExecuteNonQuery("update T_Student set Std_IsDel=1 where PersonID='" & Replace(dgvInfo.CurrentRow.Cells(0).Value.ToString, "'", "''") & "'")
+        DB.ExecuteNonQuery("update T_Student set Std_IsDel=1 where PersonID=@p1", dgvInfo.CurrentRow.Cells(0).Value)
         QueryInfo(sender, e)
     End Sub
 

@@ -38,8 +38,8 @@ Public Class FrmYEKQ
     '按姓名查询考勤
     Private Sub QueryInfo()
         MyTable = CreateDataTable("select a.PersonID AS 学号,b.Std_Name AS 姓名,b.Std_Class AS 班级,a.Att_Date AS 日期,a.Att_Type AS 考勤类型" & _
-            " from T_Std_Attendance a join T_Student b on a.PersonID=b.PersonID where b.Std_Name like '%" & _
-            Replace(tstName.Text, "'", "''") & "%' order by a.Att_Date,a.PersonID")
+            " from T_Std_Attendance a join T_Student b on a.PersonID=b.PersonID where b.Std_Name like @p1" & _
+            " order by a.Att_Date,a.PersonID", "%" & tstName.Text & "%")
         MyView = MyTable.DefaultView
         dgvInfo.DataSource = MyView
     End Sub

@@ -3,7 +3,6 @@
 ''' </summary>
 Public Module PublicModule
 
-    ' == issue 3: data layer ==
     ' The data layer under the names the forms use for SQL text.
     Public ReadOnly DB As New Database
     Public ReadOnly OperateSql As Database = DB
@@ -18,8 +17,6 @@ Public Module PublicModule
         End Function
     End Class
 
-
-    ' == issue 4: reports ==
     ''' <summary>Prints the grid as shown (visible columns under their headers) in a report under the title.</summary>
     Public Sub PrintDataGridView(ByVal dgv As DataGridView, ByVal title As String)
         Dim cols = dgv.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).ToList
@@ -44,9 +41,6 @@ Public Module PublicModule
         Goods.Excel(html)
     End Sub
 
-
-
-    ' == issue 7: forms A-G ==
     ' The last grid query and the user's rights: the names of the forms the user may edit,
     ' "|"-separated.
     Public cmdText, g_cmdText As String
@@ -68,7 +62,7 @@ Public Module PublicModule
     ''' <summary>The current park; the centre's first park until one is chosen.</summary>
     Public Property g_ParkId As Object
         Get
-            If parkId Is Nothing Then parkId = DB.ExecuteScalar("select min(id) from park where centerid='" & g_CenterId & "'")
+            If parkId Is Nothing Then parkId = DB.ExecuteScalar("select min(id) from park where centerid=@p1", g_CenterId)
             Return parkId
         End Get
         Set(ByVal value As Object)
@@ -219,9 +213,6 @@ Public Module PublicModule
         Return x Is Nothing OrElse CBool(x.Value)
     End Function
 
-
-
-    ' == issue 8: forms J-R ==
     ''' <summary>Fills the grade and class lists with the grades and classes of the pupils.</summary>
     Public Sub FillNJBJ(ByVal cboNJ As ComboBox, ByVal cboBJ As ComboBox)
         For Each dr As DataRow In DB.GetDataTable("select distinct Std_Grade from T_Student where Std_Grade is not null order by Std_Grade").Rows
@@ -234,18 +225,17 @@ Public Module PublicModule
 
     ''' <summary>
     ''' Where clause of the pupil queries (pupils as y): the date column strDate within the two dates,
-    ''' and the chosen grade, class, or else a part of the name.
+    ''' and the chosen grade, class, or else a part of the name; values gets their values (@p1, @p2, @p3).
     ''' </summary>
     Public Function QueryWhere(ByVal strDate As String, ByVal dtpBegin As DateTimePicker, ByVal dtpEnd As DateTimePicker, ByVal rdbNJ As RadioButton,
-                               ByVal cboNJ As ComboBox, ByVal rdbBJ As RadioButton, ByVal cboBJ As ComboBox, ByVal txtXM As TextBox) As String
-        Dim strWhere As String = " where " & strDate & " between '" & dtpBegin.Value.ToString("yyyy-MM-dd") & "' and '" & dtpEnd.Value.ToString("yyyy-MM-dd") & "'"
-        If rdbNJ.Checked Then Return strWhere & " and y.Std_Grade='" & Replace(cboNJ.Text, "'", "''") & "'"
-        If rdbBJ.Checked Then Return strWhere & " and y.Std_Class='" & Replace(cboBJ.Text, "'", "''") & "'"
-        Return strWhere & " and y.Std_Name like '%" & Replace(txtXM.Text, "'", "''") & "%'"
+                               ByVal cboNJ As ComboBox, ByVal rdbBJ As RadioButton, ByVal cboBJ As ComboBox, ByVal txtXM As TextBox, ByRef values() As Object) As String
+        Dim strWhere As String = " where " & strDate & " between @p1 and @p2"
+        values = {dtpBegin.Value.Date, dtpEnd.Value.Date, If(rdbNJ.Checked, cboNJ.Text, If(rdbBJ.Checked, cboBJ.Text, "%" & txtXM.Text & "%"))}
+        If rdbNJ.Checked Then Return strWhere & " and y.Std_Grade=@p3"
+        If rdbBJ.Checked Then Return strWhere & " and y.Std_Class=@p3"
+        Return strWhere & " and y.Std_Name like @p3"
     End Function
 
-
-    ' == issue 9: forms S-Z ==
     ''' <summary>The code entered at FrmXQKQ's authorisation prompt.</summary>
     Public mstrDengJi As String
     ''' <summary>The school-year file beside the program; its text is the school year, e.g. 2025-2026学年.</summary>
@@ -294,7 +284,7 @@ Public Module PublicModule
         ''' <summary>The parks (areas) of the current branch.</summary>
         Public Shared ReadOnly Property Ds As DataSet
             Get
-                Return DB.GetDataSet("select area from T_Branch_Area where BranchID='" & Replace(BranchID, "'", "''") & "' order by area")
+                Return DB.GetDataSet("select area from T_Branch_Area where BranchID=@p1 order by area", BranchID)
             End Get
         End Property
 
@@ -309,8 +299,6 @@ Public Module PublicModule
         End Sub
     End Class
 
-
-    ' == issue 10: device ==
     ' Whether a camera window is open, and which, for the parts that reach the camera.
     Public Class NetSrv
         Public Shared IsCameraOpen As Boolean
