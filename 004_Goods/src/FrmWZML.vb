@@ -57,7 +57,7 @@ Partial Public Class FrmWZML
         Dim sql As String = "delete from WZML;"
         Dim values As New List(Of Object)
         For Each dr As DataRow In dtInfo.Select()
-            sql &= String.Format("insert into WZML values(@p{0},@p{1},@p{2},@p{3},@p{4});", values.Count + 1, values.Count + 2, values.Count + 3, values.Count + 4, values.Count + 5)
+            sql &= "insert into WZML values(" & String.Join(",", dr.ItemArray.Select(Function(v, i) "@p" & (values.Count + i + 1))) & ");"
             values.AddRange(Array.ConvertAll(dr.ItemArray, Function(v) v.ToString))
         Next
         db.ExecuteNonQuery(sql, values.ToArray)
