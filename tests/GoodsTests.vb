@@ -156,6 +156,11 @@ Public Class GoodsTests
         Assert.True(f.Enabled)
         f.tsbClose.PerformClick()
         Assert.True(f.IsDisposed)
+        Dim menuForm = TestDb.Show(New Goods.FrmCXDW)
+        Raise(menuForm.dgvName, "CellClick", New DataGridViewCellEventArgs(0, Col(menuForm.dgvName, "DWMC").ToList.IndexOf("大二班")))
+        menuForm.btnOK.PerformClick()
+        Assert.True(menuForm.IsDisposed)
+        Assert.Equal("大二班", Goods.FrmCXDW.strQYDW)
     End Sub
 
     <Fact>

@@ -97,21 +97,21 @@ Public Class PublicDllTests
 
     <Fact>
     Public Sub DictionaryAddSaveDelete()
-        TestDb.Exec("delete from T_SJZD")
+        TestDb.Exec("delete from T_SJZD; insert into T_SJZD(ZDMC) values ('民族')")
         Dim frm = TestDb.Show(New FrmSJZD)
         Dim names = Function() String.Join(",", New Database().GetDataTable("select ZDMC from T_SJZD order by ID").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         frm.tsbAdd.PerformClick()
         frm.dgvInfo.CurrentCell.Value = "O'Neil"
         frm.tsbSave.PerformClick()
-        Assert.Equal("O'Neil", names())
-        frm.dgvInfo.CurrentCell = frm.dgvInfo.Rows(0).Cells(1)
+        Assert.Equal("民族,O'Neil", names())
+        frm.dgvInfo.CurrentCell = frm.dgvInfo.Rows(1).Cells(1)
         frm.dgvInfo.CurrentCell.Value = "O'Brien"
         frm.tsbSave.PerformClick()
-        Assert.Equal("O'Brien", names())
-        Assert.Equal(1, frm.dgvInfo.Rows.Count)
+        Assert.Equal("民族,O'Brien", names())
+        frm.dgvInfo.CurrentCell = frm.dgvInfo.Rows(0).Cells(1)
         frm.tsbDel.PerformClick()
-        Assert.Equal("", names())
-        Assert.Equal(0, frm.dgvInfo.Rows.Count)
+        Assert.Equal("O'Brien", names())
+        Assert.Equal({"O'Brien"}, frm.dgvInfo.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString))
         frm.Close()
     End Sub
 End Class

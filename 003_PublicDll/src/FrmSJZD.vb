@@ -57,7 +57,7 @@ Partial Public Class FrmSJZD
         If dgvInfo.CurrentRow Is Nothing Then Exit Sub
         Dim dr As DataRow = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row
         If Not IsDBNull(dr("编号")) Then db.ExecuteNonQuery("delete from T_SJZD where ID = @p1", dr("编号"))
-        dgvInfo.Rows.Remove(dgvInfo.CurrentRow)
+        dtInfo.Rows.Remove(dr)
     End Sub
 
     '保存

@@ -27,11 +27,12 @@ Public Class FrmCXDW
         If e.RowIndex >= 0 Then txtQYDW.Text = dgvName.Rows(e.RowIndex).Cells("DWMC").Value.ToString
     End Sub
 
-    '确定：记下所选单位，以 OK 结束对话框；此时的关闭不是取消，不清空所选单位
+    '确定：记下所选单位，以 OK 结束对话框（从菜单打开时关闭窗体）；此时的关闭不是取消，不清空所选单位
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         strQYDW = txtQYDW.Text
         RemoveHandler Me.FormClosed, AddressOf FrmCXDW_FormClosed
         Me.DialogResult = DialogResult.OK
+        If Not Me.Modal Then Me.Close()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
