@@ -174,15 +174,7 @@ Public Class FrmJGDA
         If dgvInfo.CurrentRow Is Nothing Then Return
         blnState = False
         strID = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView)("ID").ToString
-        Dim dr As DataRow = DB.GetDataTable("select * from T_Staff where ID=@p1", CInt(strID)).Rows(0)
-        Dim ctls() As Control = Fields()
-        For i As Integer = 0 To ctls.Length - 1
-            If TypeOf ctls(i) Is DateTimePicker Then
-                If Not IsDBNull(dr(strCols(i))) Then CType(ctls(i), DateTimePicker).Value = dr(strCols(i))
-            Else
-                ctls(i).Text = dr(strCols(i)).ToString
-            End If
-        Next
+        ShowValues(Fields(), DB.GetDataTable("select " & String.Join(",", strCols) & " from T_Staff where ID=@p1", CInt(strID)).Rows(0).ItemArray)
         pnlInfo.Enabled = True
     End Sub
 
@@ -199,16 +191,7 @@ Public Class FrmJGDA
     ''' 保存: 新增插入, 修改更新
     ''' </summary>
     Private Sub SaveInfo(ByVal sender As Object, ByVal e As EventArgs)
-        Dim ctls() As Control = Fields()
-        Dim vals(ctls.Length - 1) As Object
-        For i As Integer = 0 To ctls.Length - 1
-            vals(i) = If(TypeOf ctls(i) Is DateTimePicker, CType(ctls(i), DateTimePicker).Value.Date, ctls(i).Text)
-        Next
-        If blnState Then
-            DB.ExecuteNonQuery("insert into T_Staff(" & String.Join(",", strCols) & ") values(" & String.Join(",", strCols.Select(Function(c, i) "@p" & (i + 1))) & ")", vals)
-        Else
-            DB.ExecuteNonQuery("update T_Staff set " & String.Join(",", strCols.Select(Function(c, i) c & "=@p" & (i + 1))) & " where ID=@p" & (vals.Length + 1), vals.Concat({CInt(strID)}).ToArray)
-        End If
+        SaveRow("T_Staff", strCols, InputValues(Fields()), "ID", If(blnState, Nothing, CObj(CInt(strID))))
         pnlInfo.Enabled = False
         QueryInfo()
     End Sub

@@ -167,14 +167,7 @@ Public Class FrmYEGL
         If dgvInfo.CurrentRow Is Nothing Then Exit Sub
         editId = dgvInfo.CurrentRow.Cells(0).Value.ToString
         drCurrent = CreateDataTable("select " & FIELDS & " from T_Student where PersonID=@p1", editId).Rows(0)
-        Dim c() As Control = Inputs()
-        For i = 0 To c.Length - 1
-            If TypeOf c(i) IsNot DateTimePicker Then
-                c(i).Text = drCurrent(i).ToString
-            ElseIf Not IsDBNull(drCurrent(i)) Then
-                CType(c(i), DateTimePicker).Value = drCurrent(i)
-            End If
-        Next
+        ShowValues(Inputs(), drCurrent.ItemArray)
     End Sub
 
     '快速复制: the current pupil's details as a new pupil
@@ -186,37 +179,17 @@ Public Class FrmYEGL
 
     '保存编辑区: a new pupil, or the one being edited
     Private Sub SaveInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim c() As Control = Inputs()
-        Dim f() As String = FIELDS.Split(","c)
-        Dim v(c.Length - 1) As Object
-        Dim p(c.Length - 1) As String
-        For i = 0 To c.Length - 1
-            v(i) = If(TypeOf c(i) Is DateTimePicker, CType(c(i), DateTimePicker).Value.Date, c(i).Text)
-            p(i) = "@p" & (i + 1)
-            f(i) = f(i) & "=" & p(i)
-        Next
-        If editId = "" Then
-            DB.ExecuteNonQuery("insert into T_Student(" & FIELDS & ") values(" & String.Join(",", p) & ")", v)
-        Else
-            DB.ExecuteNonQuery("update T_Student set " & String.Join(",", f) & " where PersonID=@p" & (c.Length + 1), v.Concat({editId}).ToArray)
-        End If
+        SaveRow("T_Student", FIELDS.Split(","c), InputValues(Inputs()), "PersonID", If(editId = "", Nothing, editId))
         editId = txtXH.Text
         QueryInfo(sender, e)
     End Sub
 
     '保存列表里改过的行
     Private Sub SaveRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim f() As String = LIST.Split(","c)
+        Dim cols() As String = LIST.Split(","c).Select(Function(f) f.Split(" "c)(0)).ToArray
         dgvInfo.EndEdit()
         For Each dr As DataRow In dtInfo.Rows
-            If dr.RowState = DataRowState.Modified Then
-                Dim s As New List(Of String)
-                For i = 0 To f.Length - 1
-                    s.Add(f(i).Split(" "c)(0) & "=@p" & (i + 1))
-                Next
-                DB.ExecuteNonQuery("update T_Student set " & String.Join(",", s) & " where PersonID=@p" & (f.Length + 1), _
-                    dr.ItemArray.Concat({dr(0, DataRowVersion.Original)}).ToArray)
-            End If
+            If dr.RowState = DataRowState.Modified Then SaveRow("T_Student", cols, dr.ItemArray, "PersonID", dr(0, DataRowVersion.Original))
         Next
         dtInfo.AcceptChanges()
     End Sub

@@ -190,6 +190,33 @@ Public Module PublicModule
         Next
     End Sub
 
+    ''' <summary>The values of the input controls: a date picker's date, otherwise the text.</summary>
+    Public Function InputValues(ByVal ctls() As Control) As Object()
+        Return ctls.Select(Function(c) If(TypeOf c Is DateTimePicker, CObj(CType(c, DateTimePicker).Value.Date), c.Text)).ToArray
+    End Function
+
+    ''' <summary>Shows the values in the input controls, in order; a date picker keeps its date for a null.</summary>
+    Public Sub ShowValues(ByVal ctls() As Control, ByVal values() As Object)
+        For i = 0 To ctls.Length - 1
+            If TypeOf ctls(i) IsNot DateTimePicker Then
+                ctls(i).Text = values(i).ToString
+            ElseIf Not IsDBNull(values(i)) Then
+                CType(ctls(i), DateTimePicker).Value = values(i)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Inserts the values into the columns of table or, given a key, updates the row whose keyCol is key.</summary>
+    Public Sub SaveRow(ByVal table As String, ByVal cols() As String, ByVal values() As Object, ByVal keyCol As String, ByVal key As Object)
+        Dim marks = cols.Select(Function(c, i) "@p" & (i + 1)).ToArray
+        If key Is Nothing Then
+            DB.ExecuteNonQuery("insert into " & table & "(" & String.Join(",", cols) & ") values(" & String.Join(",", marks) & ")", values)
+        Else
+            DB.ExecuteNonQuery("update " & table & " set " & String.Join(",", cols.Select(Function(c, i) c & "=" & marks(i))) &
+                " where " & keyCol & "=@p" & (cols.Length + 1), values.Concat({key}).ToArray)
+        End If
+    End Sub
+
     ''' <summary>A pick-only combo box.</summary>
     Public Sub SetCBO(ByVal cbo As ComboBox)
         cbo.DropDownStyle = ComboBoxStyle.DropDownList
