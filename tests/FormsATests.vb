@@ -30,6 +30,11 @@ Public Class FormsATests
         Assert.Equal("5552", g.Rows(0).Cells(7).Value)
         Assert.Equal({"一中心"}, Texts(frm.cboCenter))
         frm.Close()
+        ' A park with no grades opens with empty grade lists.
+        TestDb.Exec("delete from nj where schoolid=1")
+        frm = TestDb.Show(New FrmBJSZ)
+        Assert.Empty(Texts(frm.cboNJ))
+        frm.Close()
     End Sub
 
     <Fact>

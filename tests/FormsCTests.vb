@@ -75,6 +75,10 @@ Public Class FormsCTests
         Dim got = frm.dgvInfo.Rows.Cast(Of DataGridViewRow).
             Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).OrderBy(Function(s) s)
         Assert.Equal(want, got)
+        ' A search that finds no area empties the grid.
+        frm.dtpEnd.Value = #5/2/2024#
+        frm.btnFind.PerformClick()
+        Assert.Equal(0, frm.dgvInfo.Rows.Count)
         frm.Close()
         Utility.UserType = ""
     End Sub
@@ -174,6 +178,12 @@ Public Class FormsCTests
         Dim root = frm.trvInfo.Nodes(0)
         Assert.Equal("年级", root.Text)
         Assert.Equal({"NJ3:2024级小班", "NJ2:2024级大班", "NJ1:2023级"}, root.Nodes.Cast(Of TreeNode).Select(Function(n) n.Name & ":" & n.Text))
+        ' 查询 with typed text and no grade picked matches the text.
+        Dim dv = New Database().GetDataTable("select BJID, NJID from TD_XSBJ").DefaultView
+        frm.GetType.GetField("dvInfo", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, dv)
+        frm.tstName.Text = "NJ3"
+        frm.tsbFind.PerformClick()
+        Assert.Equal({"BJ4"}, dv.Cast(Of DataRowView).Select(Function(r) r("BJID")))
         frm.Dispose()
     End Sub
 

@@ -78,6 +78,9 @@ Public Class FrmBJSZ
             ' Drops the trailing comma, so grade ids 3 and 5 become "3,5" for the id in(...)
             ' filter below.
             strwhere = Strings.Left(strwhere, strwhere.Length - 1)
+        Else
+            ' No grades: "id in(null)" lists none.
+            strwhere = "null"
         End If
 
         cboNJ.Items.Clear()

@@ -39,9 +39,11 @@ Partial Public Class FrmCamera
                 FilterCategory.VideoInputDevice _
         )
 
-        ' Returning here skips the list refresh and the Stop-button disable below.
+        ' Returning here skips the list refresh; with no camera to index, the buttons that open
+        ' one are disabled.
         If inputDeviceCollection.Count < 1 Then
             MsgBox("没有找到视频捕获设备！")
+            btnConnect.Enabled = False : btnPreview.Enabled = False : btnStop.Enabled = False
             Return
         End If
 
@@ -137,13 +139,12 @@ Partial Public Class FrmCamera
 
     Private Sub btnPreview_Click(sender As Object, e As EventArgs) Handles btnPreview.Click
 
-        ' Preview is re-enabled only on the start path; after stopping, both Preview and Stop stay
-        ' disabled.
         btnPreview.Enabled = False
 
         If VideoSourcePlayer1.IsRunning Then
             VideoSourcePlayer1.Stop()
-            btnPreview.Enabled = False
+            ' Stopped: Preview starts the camera again.
+            btnPreview.Enabled = True
             Me.btnStop.Enabled = False
 
         Else

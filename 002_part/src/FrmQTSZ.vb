@@ -15,6 +15,7 @@ Partial Public Class FrmQTSZ
     Private Sub btnSZ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSZ.Click
         Dim frm As New FrmSZSZ()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub dgvFile_CellContentClick(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -74,7 +74,7 @@ Public Class FrmXMHZ
 
         End If
 
-        ' If no area matches, the grid keeps its previous result.
+        ' If no area matches, the grid shows the empty table.
         If dt.Rows.Count > 0 Then
             ' This first pass makes one zeroed row per area. The loop below fills in the sums.
             For Each drv In dt.Rows
@@ -123,8 +123,8 @@ Public Class FrmXMHZ
                 sumTable.Rows(j)(3) = TotalSum
             Next
 
-            dgvInfo.DataSource = sumTable
         End If
+        dgvInfo.DataSource = sumTable
 
 
     End Sub

@@ -243,9 +243,10 @@ Public Class FrmXQKQ
         strFilter = ""
         If Not MyTrim(tstName.Text) = "" Then
             CurNode = trvInfo.SelectedNode
-            ' A child count of zero means a single grade was picked, so the typed text is matched
-            ' with LIKE. Otherwise the root was picked, and every child grade is joined with OR.
-            iChildCount = CurNode.GetNodeCount(False)   '不深入搜索子节点
+            ' A child count of zero means a single grade (or no node) was picked, so the typed text
+            ' is matched with LIKE. Otherwise the root was picked, and every child grade is joined
+            ' with OR.
+            iChildCount = If(CurNode Is Nothing, 0, CurNode.GetNodeCount(False))   '不深入搜索子节点
             If iChildCount = 0 Then     '说明选择的是次级节点
                 strFilter = strFilter & "NJID LIKE '%" & MyTrim(tstName.Text) & "%'" _
                                        & " or BJID LIKE '%" & MyTrim(tstName.Text) & "%'"
@@ -272,7 +273,7 @@ Public Class FrmXQKQ
         strFilter = "SELECT PKID,BJID,BJMC,NJID,ZWH,RSXZ,BZRID,HJZT,NJMC,YJKSSJ,YJJSSJ,EJKSSJ,EJJSSJ,TSZY FROM TD_XSBJ"
         If Not MyTrim(tstName.Text) = "" Then
             CurNode = trvInfo.SelectedNode
-            iChildCount = CurNode.GetNodeCount(False)   '不深入搜索子节点
+            iChildCount = If(CurNode Is Nothing, 0, CurNode.GetNodeCount(False))   '不深入搜索子节点
             If iChildCount = 0 Then     '说明选择的是次级节点
                 ' Single quotes are doubled so the typed text stays inside the SQL string literal.
                 strFilter = strFilter & " WHERE NJID LIKE '%" & Replace(MyTrim(tstName.Text), "'", "''") & "%'" _
