@@ -56,6 +56,23 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub MissingConfigFolderRefusesToSaveAndCloses()
+        OpenSettings().Close()
+        Dim cfg = Path.Combine(Application.StartupPath, ConfigName)
+        Directory.Move(cfg, cfg & ".kept")
+        Try
+            Dim boxes = TestDb.AnswerBoxes(DialogResult.OK)
+            Dim f = TestDb.Show(New PublicDll.FrmDataSet)
+            Assert.Contains("需要放置配置文件到文件目录！", boxes.Single)
+            Assert.False(f.btnSave.Enabled)
+            f.Close()
+            Assert.False(Directory.Exists(cfg))
+        Finally
+            Directory.Move(cfg & ".kept", cfg)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub OtherComputerNameRefusesToSave()
         Dim f = OpenSettings()
         Dim before = File.ReadAllText(SetXMLPath())

@@ -13,6 +13,8 @@ Public Class FrmDataSet
     ''' equals this machine's COMPUTERNAME, so a name typed for another machine is never saved.
     ''' </summary>
     Private Sub FrmDataSet_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Load found no config folder (no CPF) and refused to save: nothing is written.
+        If CPF Is Nothing Then Exit Sub
         If txtComputer.Text.Trim = Nothing Then
 
             MessageBox.Show("请填写用户计算机名！", "提示")
@@ -112,9 +114,7 @@ Public Class FrmDataSet
 
             Else
 
-                ' Uses CurrentDirectory while the check above used StartupPath. These differ when
-                ' the program is started from another working folder.
-                CPF = New BaudrateList(System.Environment.CurrentDirectory & "\" & ConfigName)
+                CPF = New BaudrateList(Application.StartupPath & "\" & ConfigName)
                 ' A machine code is generated and saved only while Label3 is still empty.
                 If Label3.Text = "" Then
                     Label3.Text = CPF.Ycjx
@@ -164,9 +164,11 @@ Public Class FrmDataSet
 
     ''' <summary>
     ''' Closing fires before FormClosed, so these four fields are saved before the computer-name
-    ''' check runs.
+    ''' check runs. SaveSetting refuses an empty name, so nothing is saved while the user, password
+    ''' or port is empty (as when Load stopped without the config folder).
     ''' </summary>
     Private Sub FrmDataSet_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        If txtUser.Text = "" OrElse txtPwd.Text = "" OrElse txtServer.Text = "" Then Exit Sub
         saveSetting(txtUser.Text, txtPwd.Text, txtServer.Text, txtDbName.Text)
     End Sub
 
