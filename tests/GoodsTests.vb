@@ -96,6 +96,9 @@ Public Class GoodsTests
         Dim f = OpenIssueQuery("Q6")
         f.dtpEnd.Value = Today.AddDays(20)
         f.tsbBegin.PerformClick()
+        ' A second grid row of voucher Q6A adds no lines.
+        Dim mx As DataTable = f.dgvMX.DataSource
+        mx.ImportRow(mx.Rows(0))
         f.dgvMX.SelectAll()
         Dim bill = Preview(Sub() f.补打单据ToolStripMenuItem.PerformClick())
         Assert.Equal({"Q6A", "Q6A", "Q6A", "Q6B", "Q6B"}, bill.Rows.Cast(Of DataRow).Select(Function(r) r("pzh").ToString).OrderBy(Function(x) x))
@@ -261,7 +264,7 @@ Public Class GoodsTests
     End Sub
 
     <Fact>
-    Public Sub CataloguePastesCopiesUnderNewCodesAndSaves()
+    Public Sub CataloguePastesCopiesUnderNewCodesDeletesAndSaves()
         Dim f = OpenCatalogue()
         f.dgvInfo.ClearSelection()
         For Each r As DataGridViewRow In f.dgvInfo.Rows
@@ -270,8 +273,12 @@ Public Class GoodsTests
         f.tsmCopy.PerformClick()
         f.tsmZT.PerformClick()
         f.dgvInfo.Rows(Col(f.dgvInfo, "BM").ToList.IndexOf("71001")).Cells("MC").Value = "红铅笔"
+        f.dgvInfo.ClearSelection()
+        f.dgvInfo.Rows(Col(f.dgvInfo, "BM").ToList.IndexOf("72001")).Selected = True
+        f.tsmDel.PerformClick()
         f.tsmSave.PerformClick()
         f.Close()
+        Assert.Empty(New Database().GetDataTable("select BM from WZML where BM = '72001'").Rows)
         Dim saved = New Database().GetDataTable("select BM, MC from WZML where BM like '71%' order by BM")
         Assert.Equal({"71001", "71002", "71003", "71004"}, saved.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray)
         Assert.Equal({"橡皮", "橡皮", "红铅笔", "铅笔"}, saved.Rows.Cast(Of DataRow).Select(Function(r) r(1).ToString).OrderBy(Function(x) x).ToArray)

@@ -300,11 +300,11 @@ Public Class FrmSPCKCX
             SetPrintDataColumn(printDt, 10)
 
             Dim dt1 As DataTable = DB.ExecuteDataTable("PrintSelectShangPinOutInMainInfo", _DT.Rows(0).Item("Nian").ToString, _DT.Rows(0).Item("Yue").ToString, _KFdm, strPZH)
-            ' Lines are appended grouped by selected row, in SelectedRows order. A line belongs to
-            ' a voucher when its first column equals that row's third cell.
-            For i As Integer = 0 To dgv.SelectedRows.Count - 1
+            ' Lines are appended grouped by voucher, once for each voucher number in lst. A line
+            ' belongs to a voucher when its first column equals that number.
+            For i As Integer = 0 To lst.Count - 1
                 For Each dr As DataRow In dt1.Rows
-                    If dr.Item(0).ToString <> dgv.SelectedRows(i).Cells(2).Value.ToString Then
+                    If dr.Item(0).ToString <> lst(i) Then
                         Continue For
                     End If
 

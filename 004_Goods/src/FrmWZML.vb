@@ -17,6 +17,13 @@ Partial Public Class FrmWZML
 
     Private Sub tsmDel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmDel.Click
         cboLB_C.Visible = False
+        ' The selected rows leave the table (the current cell is let go first, so that none stays
+        ' on a deleted row); 保存 then writes the catalogue without them.
+        Dim rows = dgvInfo.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) r.DataBoundItem IsNot Nothing).Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).ToList
+        dgvInfo.CurrentCell = Nothing
+        For Each dr In rows
+            dr.Delete()
+        Next
     End Sub
 
     Private Sub tsmSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmSave.Click
@@ -38,8 +45,9 @@ Partial Public Class FrmWZML
         tsbPaste_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub tstName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstName.KeyDown
-        ' Every key press in the name box, not only Enter, runs the search.
+    Private Sub tstName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tstName.KeyUp
+        ' Every key in the name box, not only Enter, runs the search, once the box holds the key's
+        ' character.
         tsbFind_Click(Nothing, Nothing)
     End Sub
 
