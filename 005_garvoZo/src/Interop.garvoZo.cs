@@ -221,10 +221,23 @@ namespace garvoZo
         }
         
         /// <summary>
-        /// Only suppresses finalization. Sinks are disconnected through the remove accessors.
+        /// Unadvises the sinks still attached and releases the connection point.
         /// </summary>
         public void Dispose()
         {
+            lock(this)
+            {
+                if ((this.m_ConnectionPoint != null))
+                {
+                    foreach (_ITalletraViewEvents_SinkHelper tempSinkHelper in this.m_aEventSinkHelpers)
+                    {
+                        this.m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
             System.GC.SuppressFinalize(this);
         }
     }

@@ -692,8 +692,20 @@ remove
       m_ConnectionPointContainer = (IConnectionPointContainer)obj;
     }
 
+	/// <summary>Unadvises the sinks still attached and releases the connection point.</summary>
 	public void Dispose()
 	{
+		lock( this )
+		{
+			if ( null != m_ConnectionPoint )
+			{
+				foreach ( _ITalletraGlobalEvents_SinkHelper eventSink in m_aEventSinkHelpers )
+					m_ConnectionPoint.Unadvise( eventSink.m_dwCookie );
+				Marshal.ReleaseComObject( m_ConnectionPoint );
+				m_ConnectionPoint = null;
+				m_aEventSinkHelpers = null;
+			}
+		}
 		GC.SuppressFinalize( this );
 	}
 } // _ITalletraGlobalEvents_EventProvider
