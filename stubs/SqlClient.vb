@@ -26,6 +26,10 @@ Namespace Global.System.Data.SqlClient
         Public Sub Open()
             Conn.Open()
         End Sub
+
+        Public Sub Close()
+            Conn.Close()
+        End Sub
     End Class
 
     Public Class SqlParameterCollection

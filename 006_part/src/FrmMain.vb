@@ -64,6 +64,8 @@ Public Class FrmMain
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If sqlConn IsNot Nothing Then sqlConn.Close()
         End Try
     End Sub
 
