@@ -14,7 +14,7 @@ Partial Public Class FrmQXFP
 
     '控件事件
     Private Sub DoSelectAll(ByVal sender As Object, ByVal e As EventArgs)
-        O1lOl0ll()
+        SelectAll()
     End Sub
 
     Private Sub DoClose(ByVal sender As Object, ByVal e As EventArgs)
@@ -26,7 +26,7 @@ Partial Public Class FrmQXFP
     End Sub
 
     '全选
-    Private Sub O1lOl0ll()
+    Private Sub SelectAll()
         For i As Integer = 0 To List.Items.Count - 1
             List.SetItemChecked(i, True)
         Next

@@ -18,15 +18,15 @@ Partial Public Class FrmSJZD
     ''' argument.
     ''' </summary>
     Private Sub AddRecord(ByVal sender As Object, ByVal e As EventArgs)
-        Ol00Olll10lO(Nothing, Nothing)
+        AddRow(Nothing, Nothing)
     End Sub
 
     Private Sub DeleteRecord(ByVal sender As Object, ByVal e As EventArgs)
-        O0lO0l0l1000(Nothing, Nothing)
+        DeleteRow(Nothing, Nothing)
     End Sub
 
     Private Sub SaveRecord(ByVal sender As Object, ByVal e As EventArgs)
-        OO0OlOO100lOO(Nothing, Nothing)
+        SaveRows(Nothing, Nothing)
     End Sub
 
     '数据字典
@@ -47,13 +47,13 @@ Partial Public Class FrmSJZD
     End Sub
 
     '添加
-    Private Sub Ol00Olll10lO(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AddRow(ByVal sender As Object, ByVal e As EventArgs)
         dtInfo.Rows.Add()
         dgvInfo.CurrentCell = dgvInfo.Rows(dgvInfo.Rows.Count - 1).Cells(1)
     End Sub
 
     '删除
-    Private Sub O0lO0l0l1000(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DeleteRow(ByVal sender As Object, ByVal e As EventArgs)
         If dgvInfo.CurrentRow Is Nothing Then Exit Sub
         Dim dr As DataRow = CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row
         If Not IsDBNull(dr("编号")) Then db.ExecuteNonQuery("delete from T_SJZD where ID = @p1", dr("编号"))
@@ -61,7 +61,7 @@ Partial Public Class FrmSJZD
     End Sub
 
     '保存
-    Private Sub OO0OlOO100lOO(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveRows(ByVal sender As Object, ByVal e As EventArgs)
         dgvInfo.EndEdit()
         Me.BindingContext(dtInfo).EndCurrentEdit()
         For Each dr As DataRow In dtInfo.Rows
