@@ -55,7 +55,7 @@ Public Class FrmDataSet
 
     End Sub
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Close()
     End Sub
 
@@ -63,7 +63,7 @@ Public Class FrmDataSet
     ''' Same computer-name check as on close, but here the save is refused before anything is
     ''' written.
     ''' </summary>
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             If txtComputer.Text.Trim = Nothing Then
 
