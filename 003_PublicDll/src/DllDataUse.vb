@@ -127,17 +127,6 @@ Namespace DllDataUse
         Public Sub txtsave(ByVal key As String, ByVal value As String)
             Call New BaudrateList(Path.GetDirectoryName(SetXMLPath())).txtsave(key, value)
         End Sub
-
-        ''' <summary>The baud rates offered for a serial port.</summary>
-        Public Function GetBaudate() As Integer()
-            Return {1200, 2400, 4800, 9600, 19200, 38400, 57600, 115200}
-        End Function
-
-        ''' <summary>Indexes into GetBaudate of the two ports' rates (9600).</summary>
-        Public Sub BaudIndex(ByRef baud1 As Integer, ByRef baud2 As Integer)
-            baud1 = Array.IndexOf(GetBaudate(), 9600)
-            baud2 = baud1
-        End Sub
     End Module
 
     ''' <summary>key=value lines in a text file of the config folder (machine code, saved passwords).</summary>

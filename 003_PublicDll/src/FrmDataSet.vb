@@ -21,7 +21,7 @@ Public Class FrmDataSet
             txtComputer.Focus()
             Exit Sub
         End If
-        Dim str As String = Environment.GetEnvironmentVariable("COMPUTERNAME").ToString.Trim
+        Dim str As String = Environment.GetEnvironmentVariable("COMPUTERNAME").Trim
         If txtComputer.Text.Trim = str Then
 
             CPF.txtsave(str, txtPwd.Text)
@@ -71,7 +71,7 @@ Public Class FrmDataSet
                 txtComputer.Focus()
                 Exit Sub
             End If
-            Dim str As String = Environment.GetEnvironmentVariable("COMPUTERNAME").ToString.Trim
+            Dim str As String = Environment.GetEnvironmentVariable("COMPUTERNAME").Trim
             If txtComputer.Text.Trim <> str Then
 
                 MessageBox.Show("请填写计算机名是" & str & "！", "提示")
@@ -99,14 +99,10 @@ Public Class FrmDataSet
                 MessageBox.Show("需要放置ApplictionStart.dll 到文件目录！", "提示")
 
             End If
-            Dim index As Integer() = GetBaudate()
-
-            Dim Baud1, Baud2 As Integer
-            BaudIndex(Baud1, Baud2)
-            txtComputer.Text = Environment.GetEnvironmentVariable("COMPUTERNAME").ToString.Trim
+            txtComputer.Text = Environment.GetEnvironmentVariable("COMPUTERNAME").Trim
             ' Without the config folder, CPF is never created. Loading stops here with Save and
             ' Exit disabled.
-            If Directory.Exists((Application.StartupPath & "\" & ConfigName)) = 0 Then
+            If Not Directory.Exists(Application.StartupPath & "\" & ConfigName) Then
                 MessageBox.Show("需要放置配置文件到文件目录！", "提示")
                 btnSave.Enabled = False
                 btnExit.Enabled = False
