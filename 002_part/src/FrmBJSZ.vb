@@ -15,7 +15,7 @@ Public Class FrmBJSZ
 
 
     '浏览窗体中任意位置，按回车跳转到下一输入焦点
-    Private Sub FrmBMSZ_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub FrmBJSZ_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = vbCr Then
             SendKeys.Send("{Tab}")
         End If
@@ -28,7 +28,7 @@ Public Class FrmBJSZ
 
     End Sub
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Close()
     End Sub
 

@@ -8,7 +8,7 @@ Public Class FrmBMSZ
     Dim dtPark As DataTable
     Dim strTable As String
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Close()
     End Sub
 End Class
