@@ -60,7 +60,7 @@ Partial Public Class FrmCamera
 
         ' This fills the cameras field that the preview indexes by SelectedIndex, so it must run
         ' before any preview; it also replaces the list built just above.
-        UpdateCameraListx()
+        LoadCameraList()
 
         btnStop.Enabled = False
 
@@ -80,7 +80,7 @@ Partial Public Class FrmCamera
         End If
     End Sub
 
-    Private Sub UpdateCameraListx()
+    Private Sub LoadCameraList()
         tscbxCameras.Items.Clear()
 
         cameras = New FilterInfoCollection(FilterCategory.VideoInputDevice)
