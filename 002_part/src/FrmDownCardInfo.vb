@@ -20,7 +20,7 @@ Public Class FrmDownCardInfo
     ''' Has the same signature as RecieveRefreshMethod, so that method can be held in
     ''' recieveRefreshDelegate.
     ''' </summary>
-    Delegate Sub RecieveRefreshMethodDelegate(ByVal str1 As String)
+    Delegate Sub RecieveRefreshMethodDelegate(ByVal SATNum As String)
     Dim recieveRefreshDelegate As RecieveRefreshMethodDelegate
     Public Sub RecieveRefreshMethod(ByVal SATNum As String)
         getSatNum(SATNum)
