@@ -23,20 +23,20 @@ Partial Public Class FrmQTSZ
     End Sub
 
     ''' <summary>
-    ''' Switching fires CheckedChanged on both radio buttons, so OO01Ol0 runs twice for each switch.
+    ''' Switching fires CheckedChanged on both radio buttons, so FillSZXM runs twice for each switch.
     ''' </summary>
     Private Sub rdbSR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbSR.CheckedChanged
-        OO01Ol0()
+        FillSZXM()
     End Sub
 
     Private Sub rdbZC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbZC.CheckedChanged
-        OO01Ol0()
+        FillSZXM()
     End Sub
 
     ''' <summary>
     ''' Lists the income items (收入) or the expense items (支出), as the chosen kind says.
     ''' </summary>
-    Private Sub OO01Ol0()
+    Private Sub FillSZXM()
         infoKind = DB.GetDataTable("select MC from T_SZXM where LB=@p1 order by ID", If(rdbSR.Checked, "收入", "支出"))
         cboSZ.Items.Clear()
         For Each dr As DataRow In infoKind.Rows
