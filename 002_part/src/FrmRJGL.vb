@@ -25,7 +25,7 @@ Public Class FrmRJGL
     ''' A click in either grid calls dgvInfo_Click with Nothing arguments, so that handler must not
     ''' read sender or e.
     ''' </summary>
-    Private Sub dgvLB_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFile.CellClick, dgvInfo.CellClick
+    Private Sub dgvInfo_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFile.CellClick, dgvInfo.CellClick
 
         dgvInfo_Click(Nothing, Nothing)
 
