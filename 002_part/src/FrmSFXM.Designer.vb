@@ -45,7 +45,7 @@ Partial Class FrmSFXM
         Me.Controls.Add(Me.Tools)
         Me.Name = "FrmSFXM"
         Me.Text = "收费项目"
-        AddHandler Me.tsbClose.Click, AddressOf Me.btnClose_Click
+        AddHandler Me.tsbClose.Click, AddressOf Me.tsbClose_Click
         AddHandler Me.dgvInfo.CellContentClick, AddressOf Me.dgvInfo_CellContentClick
         Me.Tools.ResumeLayout(False)
         Me.Tools.PerformLayout()
