@@ -8,7 +8,7 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class FrmXMCX
     Dim dt As DataTable
-    Private Sub FrmClassInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmXMCX_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The default range is the last 30 days up to today.
         dtpBegin.Value = Date.Today.AddDays(-30).ToString("yyyy-MM-dd")
         dtpEnd.Value = Date.Today.ToString("yyyy-MM-dd")

@@ -11,7 +11,7 @@ Public Class FrmXMHZ
     Private myExcel As New Utils.DgvToExcel
     Dim classid As String
 
-    Private Sub FrmClassInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmXMHZ_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dtpBegin.Value = Date.Today.AddDays(-30).ToString("yyyy-MM-dd")
         dtpEnd.Value = Date.Today.ToString("yyyy-MM-dd")
         Call Utility.fill_Park(cboPark, Utility.Ds)

@@ -144,7 +144,7 @@ Public Class FrmXQKQ
     End Sub
 
 
-    Private Sub FrmKC_Deactivate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub FrmXQKQ_Deactivate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' Leaving the form clears the search text, so the next search runs without a filter.
         Me.tstName.Text = ""
     End Sub
@@ -222,7 +222,7 @@ Public Class FrmXQKQ
 #Region "右键菜单"
 
     '功能：定位到树结构选择的节点
-    Private Sub trvGoodsAfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvInfo.AfterSelect
+    Private Sub trvInfo_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvInfo.AfterSelect
         If trvInfo.SelectedNode Is Nothing Then Exit Sub        '如果无选中节点，则退出该过程。 
         ' A non-empty tstName is what makes ShowInfo and SearchShow filter at all. Selecting a
         ' node therefore turns filtering on.
