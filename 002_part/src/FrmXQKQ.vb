@@ -88,19 +88,19 @@ Public Class FrmXQKQ
     End Sub
 
     Private Sub PrintTree()
-        Dim Advertisement As TreeNode       '定义一个根节点    
+        Dim rootNode As TreeNode       '定义一个根节点    
         Dim dtNJ As DataTable
         dtNJ = PublicDbImp.GetSingleInfo("SELECT NJID,NJMC FROM TD_RXNJ A LEFT JOIN TD_RXNF B ON A.NF = B.NFID  ORDER BY B.NFMC DESC,A.NJID DESC")
         With trvInfo                        '控制trvInfo的属性
             .Nodes.Clear()                  '清空所有子节点
-            Advertisement = Me.trvInfo.Nodes.Add("年级")
+            rootNode = Me.trvInfo.Nodes.Add("年级")
             For i = 0 To dtNJ.Rows.Count - 1
                 Dim mt As TreeNode
                 ' The node key is NJID and the text is NJMC. ShowInfo reads the key back through
                 ' Node.Name, so this key must stay the grade ID.
-                mt = Advertisement.Nodes.Add(dtNJ.Rows(i)(0), dtNJ.Rows(i)(1))
+                mt = rootNode.Nodes.Add(dtNJ.Rows(i)(0), dtNJ.Rows(i)(1))
             Next
-            Advertisement.ExpandAll()       '将Advertisement节点展开
+            rootNode.ExpandAll()       '将根节点展开
         End With
     End Sub
 
