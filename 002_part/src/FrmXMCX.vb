@@ -89,11 +89,11 @@ Public Class FrmXMCX
     Private Sub btnCXMX_Click(sender As Object, e As EventArgs) Handles btnCXMX.Click
         Dim Sql As String
         If dgvInfo.Rows.Count > 0 Then
-            Dim xm As String
-            xm = dgvInfo.Rows(dgvInfo.CurrentRow.Index).Cells(0).Value.ToString
+            Dim id As String
+            id = dgvInfo.Rows(dgvInfo.CurrentRow.Index).Cells(0).Value.ToString
 
             ' Fee records are matched on the PersonID of the current row.
-            Sql = "select * from T_Finance where PersonID='" & Replace(xm, "'", "''") & "'"
+            Sql = "select * from T_Finance where PersonID='" & Replace(id, "'", "''") & "'"
 
             dgvYE.DataSource = [Select](Sql)
         Else
@@ -103,7 +103,7 @@ Public Class FrmXMCX
 
     Private Sub btnVideo_Click(sender As Object, e As EventArgs) Handles btnVideo.Click
         Dim dt As DataTable
-        Dim dirName As String
+        Dim channels As String
 
         If dgvInfo.CurrentRow Is Nothing Then
             Return
@@ -112,21 +112,21 @@ Public Class FrmXMCX
 
         ' The channel list always starts with ":". A pupil with no linked channels sends ":"
         ' alone.
-        dirName = ":"
+        channels = ":"
 
         dt = [Select]("select * from T_Dev_Std_Link Where F_PID='" & Replace(perid, "'", "''") & "'")
         If dt.Rows.Count > 0 Then
             For i = 0 To dt.Rows.Count - 1
                 ' Only the first channel goes without a ";" separator. Channels 3 and 7 give
                 ' ":[Video3];[Video7]".
-                If dirName = ":" Then
-                    dirName = dirName & "[Video" & dt.Rows(i)("F_Channel").ToString & "]"
+                If channels = ":" Then
+                    channels = channels & "[Video" & dt.Rows(i)("F_Channel").ToString & "]"
                 Else
-                    dirName = dirName & ";" & "[Video" & dt.Rows(i)("F_Channel").ToString & "]"
+                    channels = channels & ";" & "[Video" & dt.Rows(i)("F_Channel").ToString & "]"
                 End If
             Next
         End If
-        Utils.Utility.ShowPopupWindow(InputMode:=0, LinkChannel:=dirName)
+        Utils.Utility.ShowPopupWindow(InputMode:=0, LinkChannel:=channels)
 
     End Sub
 
