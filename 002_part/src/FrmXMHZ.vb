@@ -29,7 +29,7 @@ Public Class FrmXMHZ
 
     Private Sub btnFind_Click(sender As Object, e As EventArgs) Handles btnFind.Click
 
-        Dim Sql, strSum, strYJ, TotalSum As String
+        Dim Sql, strSum, strYJ As String
         Dim dirName As String
         Dim dirValue As String
         Dim drv, dr, drMx As DataRow
@@ -119,8 +119,7 @@ Public Class FrmXMHZ
 
                 ' The outstanding amount is worked out from the raw numbers, not the formatted
                 ' text. A charge of 12000 with 8500 paid gives 3500.00.
-                TotalSum = FormatCurrency(CDec(strSum) - CDec(strYJ), 2)
-                sumTable.Rows(j)(3) = TotalSum
+                sumTable.Rows(j)(3) = FormatCurrency(CDec(strSum) - CDec(strYJ), 2)
             Next
 
         End If
@@ -130,9 +129,7 @@ Public Class FrmXMHZ
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        Dim rptTitle As String
-        rptTitle = cboPark.Text & "园区学费"
-        PrintDataGridView(dgvInfo, rptTitle)
+        PrintDataGridView(dgvInfo, cboPark.Text & "园区学费")
     End Sub
 
     ''' <summary>Runs the query; a form member, as Control.Select hides a module function of that name.</summary>

@@ -95,10 +95,9 @@ Public Class FrmXQKQ
             .Nodes.Clear()                  '清空所有子节点
             rootNode = Me.trvInfo.Nodes.Add("年级")
             For i = 0 To dtNJ.Rows.Count - 1
-                Dim mt As TreeNode
                 ' The node key is NJID and the text is NJMC. ShowInfo reads the key back through
                 ' Node.Name, so this key must stay the grade ID.
-                mt = rootNode.Nodes.Add(dtNJ.Rows(i)(0), dtNJ.Rows(i)(1))
+                rootNode.Nodes.Add(dtNJ.Rows(i)(0), dtNJ.Rows(i)(1))
             Next
             rootNode.ExpandAll()       '将根节点展开
         End With
@@ -226,7 +225,7 @@ Public Class FrmXQKQ
         If trvInfo.SelectedNode Is Nothing Then Exit Sub        '如果无选中节点，则退出该过程。 
         ' A non-empty tstName is what makes ShowInfo and SearchShow filter at all. Selecting a
         ' node therefore turns filtering on.
-        Me.tstName.Text = "" & trvInfo.SelectedNode.Text & ""
+        Me.tstName.Text = trvInfo.SelectedNode.Text
     End Sub
 
 #End Region
