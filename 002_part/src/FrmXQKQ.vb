@@ -88,19 +88,18 @@ Public Class FrmXQKQ
     End Sub
 
     Private Sub PrintTree()
-        Dim Advertisement As TreeNode       '定义一个根节点    
+        Dim rootNode As TreeNode       '定义一个根节点    
         Dim dtNJ As DataTable
         dtNJ = PublicDbImp.GetSingleInfo("SELECT NJID,NJMC FROM TD_RXNJ A LEFT JOIN TD_RXNF B ON A.NF = B.NFID  ORDER BY B.NFMC DESC,A.NJID DESC")
         With trvInfo                        '控制trvInfo的属性
             .Nodes.Clear()                  '清空所有子节点
-            Advertisement = Me.trvInfo.Nodes.Add("年级")
+            rootNode = Me.trvInfo.Nodes.Add("年级")
             For i = 0 To dtNJ.Rows.Count - 1
-                Dim mt As TreeNode
                 ' The node key is NJID and the text is NJMC. ShowInfo reads the key back through
                 ' Node.Name, so this key must stay the grade ID.
-                mt = Advertisement.Nodes.Add(dtNJ.Rows(i)(0), dtNJ.Rows(i)(1))
+                rootNode.Nodes.Add(dtNJ.Rows(i)(0), dtNJ.Rows(i)(1))
             Next
-            Advertisement.ExpandAll()       '将Advertisement节点展开
+            rootNode.ExpandAll()       '将根节点展开
         End With
     End Sub
 
@@ -144,7 +143,7 @@ Public Class FrmXQKQ
     End Sub
 
 
-    Private Sub FrmKC_Deactivate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub FrmXQKQ_Deactivate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' Leaving the form clears the search text, so the next search runs without a filter.
         Me.tstName.Text = ""
     End Sub
@@ -222,11 +221,11 @@ Public Class FrmXQKQ
 #Region "右键菜单"
 
     '功能：定位到树结构选择的节点
-    Private Sub trvGoodsAfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvInfo.AfterSelect
+    Private Sub trvInfo_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvInfo.AfterSelect
         If trvInfo.SelectedNode Is Nothing Then Exit Sub        '如果无选中节点，则退出该过程。 
         ' A non-empty tstName is what makes ShowInfo and SearchShow filter at all. Selecting a
         ' node therefore turns filtering on.
-        Me.tstName.Text = "" & trvInfo.SelectedNode.Text & ""
+        Me.tstName.Text = trvInfo.SelectedNode.Text
     End Sub
 
 #End Region
