@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 Public Class FrmMain
 
-    Dim strSql As String
+    Dim strConn As String
     Dim sqlConn As SqlConnection
 
     Private strDialog As String = "数据还原"
@@ -10,10 +10,7 @@ Public Class FrmMain
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         OpenFileDialog1.Filter = "BAK文件(*.bak)|*.bak|全部文件|*.*"
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            Dim strFileName As String
-            strFileName = OpenFileDialog1.FileName
-
-            txtPath.Text = strFileName
+            txtPath.Text = OpenFileDialog1.FileName
         End If
     End Sub
 
@@ -36,24 +33,24 @@ Public Class FrmMain
                 ' Index 0 is the Express entry and maps to the named instance .\sqlexpress; the
                 ' other entry maps to the default local instance.
                 If cboLX.SelectedIndex = 0 Then
-                    strSql = "Persist Security Info=False;Integrated Security=SSPI;database=master;server=.\sqlexpress;"
+                    strConn = "Persist Security Info=False;Integrated Security=SSPI;database=master;server=.\sqlexpress;"
                 Else
-                    strSql = "Persist Security Info=False;Integrated Security=SSPI;database=master;server=.;"
+                    strConn = "Persist Security Info=False;Integrated Security=SSPI;database=master;server=.;"
                 End If
-                sqlConn = New SqlConnection(strSql)
+                sqlConn = New SqlConnection(strConn)
                 ' Brackets quote the name and each "]" is doubled so it stays one identifier, e.g.
                 ' a]b becomes [a]]b].
                 Dim strDbName As String = "[" + cboDbName.Text.Replace("]", "]]") + "]"
                 ' REPLACE overwrites any existing database of that name. The restore needs the
                 ' database free of other connections, which is why the form tells the user to
                 ' close the software first.
-                Dim strln As String = "USE master;  restore database " + strDbName + " from disk = @path with replace; alter database " + strDbName + " set online with rollback immediate;"
+                Dim strSql As String = "USE master;  restore database " + strDbName + " from disk = @path with replace; alter database " + strDbName + " set online with rollback immediate;"
 
                 sqlConn.Open()
 
                 Dim CMD As SqlCommand = New SqlCommand
                 CMD.Connection = sqlConn
-                CMD.CommandText = strln
+                CMD.CommandText = strSql
                 ' The backup path is sent as a parameter rather than placed in the SQL text.
                 CMD.Parameters.AddWithValue("@path", txtPath.Text)
                 CMD.ExecuteNonQuery()
