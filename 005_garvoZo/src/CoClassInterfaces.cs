@@ -2,8 +2,8 @@ namespace garvoZo
 {
     using System.Runtime.InteropServices;
 
-    // Interfaces the other pieces name but none holds. Members only where callers use them;
-    // an IID is given only where the tree has it, the others stay plain interfaces.
+    // Interfaces that the coclasses and the control hosts name. Members only where callers use
+    // them; an IID only where it is known, the others stay plain interfaces.
 
     public interface ITalletraView
     {
