@@ -32,19 +32,19 @@ namespace garvoZo
         /// <summary>
         /// A sink carries a single delegate, so events for which it holds none are dropped here.
         /// </summary>
-        public void VideoAttach(object a, int b, object c, int d)
+        public void VideoAttach(object pVideo, int videoId, object pView, int viewId)
         {
             if ((this.m_VideoAttachDelegate != null))
             {
-                this.m_VideoAttachDelegate(a, b, c, d);
+                this.m_VideoAttachDelegate(pVideo, videoId, pView, viewId);
             }
         }
         
-        public void View(object a, int b, int c)
+        public void View(object pView, int flag, int value)
         {
             if ((this.m_ViewDelegate != null))
             {
-                this.m_ViewDelegate(a, b, c);
+                this.m_ViewDelegate(pView, flag, value);
             }
         }
     }
@@ -291,91 +291,91 @@ namespace garvoZo
             this.m_ShenZhenTongDelegate = null;
         }
         
-        public void DevChange(int a, int b, int c)
+        public void DevChange(int type, int idx, int dbt)
         {
             if ((this.m_DevChangeDelegate != null))
             {
-                this.m_DevChangeDelegate(a, b, c);
+                this.m_DevChangeDelegate(type, idx, dbt);
             }
         }
         
-        public void IdCard(int a)
+        public void IdCard(int ret)
         {
             if ((this.m_IdCardDelegate != null))
             {
-                this.m_IdCardDelegate(a);
+                this.m_IdCardDelegate(ret);
             }
         }
         
-        public void Ocr(int a, int b)
+        public void Ocr(int flag, int ret)
         {
             if ((this.m_OcrDelegate != null))
             {
-                this.m_OcrDelegate(a, b);
+                this.m_OcrDelegate(flag, ret);
             }
         }
         
-        public void Arrival(object a, int b)
+        public void Arrival(object pVideo, int id)
         {
             if ((this.m_ArrivalDelegate != null))
             {
-                this.m_ArrivalDelegate(a, b);
+                this.m_ArrivalDelegate(pVideo, id);
             }
         }
         
-        public void Touch(object a)
+        public void Touch(object pVideo)
         {
             if ((this.m_TouchDelegate != null))
             {
-                this.m_TouchDelegate(a);
+                this.m_TouchDelegate(pVideo);
             }
         }
         
-        public void MoveDetec(object a, int b)
+        public void MoveDetec(object pVideo, int id)
         {
             if ((this.m_MoveDetecDelegate != null))
             {
-                this.m_MoveDetecDelegate(a, b);
+                this.m_MoveDetecDelegate(pVideo, id);
             }
         }
         
-        public void Biokey(int a)
+        public void Biokey(int ret)
         {
             if ((this.m_BiokeyDelegate != null))
             {
-                this.m_BiokeyDelegate(a);
+                this.m_BiokeyDelegate(ret);
             }
         }
         
-        public void TemplOcr(int a)
+        public void TemplOcr(int ret)
         {
             if ((this.m_TemplOcrDelegate != null))
             {
-                this.m_TemplOcrDelegate(a);
+                this.m_TemplOcrDelegate(ret);
             }
         }
         
-        public void Reader(int a, int b)
+        public void Reader(int type, int subtype)
         {
             if ((this.m_ReaderDelegate != null))
             {
-                this.m_ReaderDelegate(a, b);
+                this.m_ReaderDelegate(type, subtype);
             }
         }
         
-        public void MagneticCard(int a)
+        public void MagneticCard(int type)
         {
             if ((this.m_MagneticCardDelegate != null))
             {
-                this.m_MagneticCardDelegate(a);
+                this.m_MagneticCardDelegate(type);
             }
         }
         
-        public void ShenZhenTong(int a)
+        public void ShenZhenTong(int ret)
         {
             if ((this.m_ShenZhenTongDelegate != null))
             {
-                this.m_ShenZhenTongDelegate(a);
+                this.m_ShenZhenTongDelegate(ret);
             }
         }
     }
