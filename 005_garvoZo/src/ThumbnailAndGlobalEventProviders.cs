@@ -51,12 +51,12 @@ internal sealed class _ITalletraThumbnailEvents_EventProvider : _ITalletraThumbn
 
 
 	/// <summary>
-	/// The cast throws InvalidCastException if obj does not expose connection points. The
+	/// The cast throws InvalidCastException if container does not expose connection points. The
 	/// connection point itself is looked up later by Init.
 	/// </summary>
-	public _ITalletraThumbnailEvents_EventProvider( Object obj )
+	public _ITalletraThumbnailEvents_EventProvider( Object container )
 	{
-      m_ConnectionPointContainer = (IConnectionPointContainer)obj;
+      m_ConnectionPointContainer = (IConnectionPointContainer)container;
     }
 
 	public void Dispose()
@@ -684,12 +684,12 @@ remove
 #endregion
 
 	/// <summary>
-	/// The cast throws InvalidCastException if obj does not expose connection points. No connection
-	/// is made until the first handler is added.
+	/// The cast throws InvalidCastException if container does not expose connection points. No
+	/// connection is made until the first handler is added.
 	/// </summary>
-	public _ITalletraGlobalEvents_EventProvider( Object obj )
+	public _ITalletraGlobalEvents_EventProvider( Object container )
 	{
-      m_ConnectionPointContainer = (IConnectionPointContainer)obj;
+      m_ConnectionPointContainer = (IConnectionPointContainer)container;
     }
 
 	/// <summary>Unadvises the sinks still attached and releases the connection point.</summary>
