@@ -45,7 +45,7 @@ internal sealed class _ITalletraThumbnailEvents_EventProvider : _ITalletraThumbn
 	IConnectionPoint pCP = null;
 	Guid tmp_guid = new Guid( new byte[] { 255, 142, 90, 27, 181, 77, 105, 70, 190, 25, 154, 220, 178, 177, 8, 110 } );
 	m_ConnectionPointContainer.FindConnectionPoint( ref tmp_guid, out pCP );
-	m_ConnectionPoint = (IConnectionPoint)pCP;
+	m_ConnectionPoint = pCP;
 	m_aEventSinkHelpers = new ArrayList();
 }
 
@@ -96,7 +96,7 @@ internal sealed class _ITalletraGlobalEvents_EventProvider : _ITalletraGlobalEve
 	IConnectionPoint pCP = null;
 	Guid tmp_guid = new Guid( new byte[] { 152, 118, 62, 1, 67, 236, 209, 74, 147, 11, 43, 74, 242, 131, 57, 177 } );
 	m_ConnectionPointContainer.FindConnectionPoint( ref tmp_guid, out pCP );
-	m_ConnectionPoint = (IConnectionPoint)pCP;
+	m_ConnectionPoint = pCP;
 	m_aEventSinkHelpers = new ArrayList();
 }
 

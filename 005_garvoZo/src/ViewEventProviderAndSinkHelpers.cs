@@ -68,22 +68,22 @@ namespace garvoZo
             // Interface identifier passed to FindConnectionPoint to select the event source on the
             // container.
             System.Guid tempGuid = new System.Guid(new byte[] {
-                    (byte)(104),
-                    (byte)(153),
-                    (byte)(244),
-                    (byte)(246),
-                    (byte)(163),
-                    (byte)(145),
-                    (byte)(213),
-                    (byte)(76),
-                    (byte)(168),
-                    (byte)(102),
-                    (byte)(110),
-                    (byte)(209),
-                    (byte)(33),
-                    (byte)(109),
-                    (byte)(218),
-                    (byte)(34)});
+                    104,
+                    153,
+                    244,
+                    246,
+                    163,
+                    145,
+                    213,
+                    76,
+                    168,
+                    102,
+                    110,
+                    209,
+                    33,
+                    109,
+                    218,
+                    34});
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid, out tempConnectionPoint);
             this.m_ConnectionPoint = tempConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
