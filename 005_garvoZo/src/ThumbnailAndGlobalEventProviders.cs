@@ -175,8 +175,8 @@ remove
 }
 
 /// <summary>
-/// Same steps as add_DevChange, but the handler goes in the IdCard slot and the sink's other slots
-/// stay null.
+/// Same steps as DevChange's add, but the handler goes in the IdCard slot and the sink's other
+/// slots stay null.
 /// </summary>
 public event _ITalletraGlobalEvents_IdCardEventHandler IdCard
 {
@@ -199,7 +199,7 @@ add
 }
 
 /// <summary>
-/// Same steps as remove_DevChange, but only sinks whose IdCard slot holds this handler match.
+/// Same steps as DevChange's remove, but only sinks whose IdCard slot holds this handler match.
 /// </summary>
 remove
 {
