@@ -45,18 +45,18 @@ internal sealed class _ITalletraThumbnailEvents_EventProvider : _ITalletraThumbn
 	IConnectionPoint pCP = null;
 	Guid tmp_guid = new Guid( new byte[] { 255, 142, 90, 27, 181, 77, 105, 70, 190, 25, 154, 220, 178, 177, 8, 110 } );
 	m_ConnectionPointContainer.FindConnectionPoint( ref tmp_guid, out pCP );
-	m_ConnectionPoint = (IConnectionPoint)pCP;
+	m_ConnectionPoint = pCP;
 	m_aEventSinkHelpers = new ArrayList();
 }
 
 
 	/// <summary>
-	/// The cast throws InvalidCastException if obj does not expose connection points. The
+	/// The cast throws InvalidCastException if container does not expose connection points. The
 	/// connection point itself is looked up later by Init.
 	/// </summary>
-	public _ITalletraThumbnailEvents_EventProvider( Object obj )
+	public _ITalletraThumbnailEvents_EventProvider( Object container )
 	{
-      m_ConnectionPointContainer = (IConnectionPointContainer)obj;
+      m_ConnectionPointContainer = (IConnectionPointContainer)container;
     }
 
 	public void Dispose()
@@ -96,7 +96,7 @@ internal sealed class _ITalletraGlobalEvents_EventProvider : _ITalletraGlobalEve
 	IConnectionPoint pCP = null;
 	Guid tmp_guid = new Guid( new byte[] { 152, 118, 62, 1, 67, 236, 209, 74, 147, 11, 43, 74, 242, 131, 57, 177 } );
 	m_ConnectionPointContainer.FindConnectionPoint( ref tmp_guid, out pCP );
-	m_ConnectionPoint = (IConnectionPoint)pCP;
+	m_ConnectionPoint = pCP;
 	m_aEventSinkHelpers = new ArrayList();
 }
 
@@ -175,8 +175,8 @@ remove
 }
 
 /// <summary>
-/// Same steps as add_DevChange, but the handler goes in the IdCard slot and the sink's other slots
-/// stay null.
+/// Same steps as DevChange's add, but the handler goes in the IdCard slot and the sink's other
+/// slots stay null.
 /// </summary>
 public event _ITalletraGlobalEvents_IdCardEventHandler IdCard
 {
@@ -199,7 +199,7 @@ add
 }
 
 /// <summary>
-/// Same steps as remove_DevChange, but only sinks whose IdCard slot holds this handler match.
+/// Same steps as DevChange's remove, but only sinks whose IdCard slot holds this handler match.
 /// </summary>
 remove
 {
@@ -684,12 +684,12 @@ remove
 #endregion
 
 	/// <summary>
-	/// The cast throws InvalidCastException if obj does not expose connection points. No connection
-	/// is made until the first handler is added.
+	/// The cast throws InvalidCastException if container does not expose connection points. No
+	/// connection is made until the first handler is added.
 	/// </summary>
-	public _ITalletraGlobalEvents_EventProvider( Object obj )
+	public _ITalletraGlobalEvents_EventProvider( Object container )
 	{
-      m_ConnectionPointContainer = (IConnectionPointContainer)obj;
+      m_ConnectionPointContainer = (IConnectionPointContainer)container;
     }
 
 	/// <summary>Unadvises the sinks still attached and releases the connection point.</summary>
