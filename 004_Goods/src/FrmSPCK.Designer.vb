@@ -143,7 +143,7 @@ Partial Class FrmSPCK
         Me.dgvInfo.AllowUserToAddRows = False
         Me.dgvInfo.ReadOnly = True
         Me.dgvInfo.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        AddHandler Me.dgvInfo.CellDoubleClick, AddressOf Me.dgvInfo_DoubleClick
+        AddHandler Me.dgvInfo.CellDoubleClick, AddressOf Me.dgvInfo_CellDoubleClick
         '
         'dgvName
         '

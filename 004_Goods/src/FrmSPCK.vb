@@ -14,9 +14,9 @@ Partial Public Class FrmSPCK
     Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Close()
     End Sub
-    Private Sub dgvInfo_DoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvInfo_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         ' Passes Nothing for both arguments, so the called handler must not read sender or e.
-        O010lll0Olll(Nothing, Nothing)
+        EditRow(Nothing, Nothing)
     End Sub
     ''' <summary>
     ''' Clicks on child controls do not raise the form's Click, so only background clicks hide
@@ -32,7 +32,7 @@ Partial Public Class FrmSPCK
     ''' <summary>
     ''' 双击明细行：读入编辑框，改为修改该行
     ''' </summary>
-    Private Sub O010lll0Olll(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub EditRow(ByVal sender As Object, ByVal e As EventArgs)
         If dgvInfo.CurrentRow Is Nothing Then Return
         Dim row As DataGridViewRow = dgvInfo.CurrentRow
         intRow = row.Index
