@@ -76,7 +76,7 @@ Partial Class FrmCKCX
         '
         Me.tsbClose.Name = "tsbClose"
         Me.tsbClose.Text = "关闭"
-        AddHandler Me.tsbClose.Click, AddressOf Me.btnReturn_Click
+        AddHandler Me.tsbClose.Click, AddressOf Me.tsbClose_Click
         '
         'GroupBox1
         '

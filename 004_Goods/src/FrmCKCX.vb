@@ -12,7 +12,7 @@ Partial Public Class FrmCKCX
     Dim strSQLKC As String
     Dim strKCTJ As String
 
-    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
     End Sub
 

@@ -25,7 +25,7 @@ Partial Class FrmDesign
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(75, 23)
         Me.btnClose.Text = "关闭"
-        AddHandler Me.btnClose.Click, AddressOf Me.btnReturn_Click
+        AddHandler Me.btnClose.Click, AddressOf Me.btnClose_Click
         '
         'FrmDesign
         '

@@ -3,7 +3,7 @@ Public Class FrmDesign
     ''' <summary>
     ''' Only closes the form. This handler itself saves nothing to the template.
     ''' </summary>
-    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
 
     End Sub

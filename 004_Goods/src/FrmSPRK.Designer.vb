@@ -297,7 +297,7 @@ Partial Class FrmSPRK
         Me.Controls.Add(Me.ToolStrip1)
         Me.Name = "FrmSPRK"
         Me.Text = "商品入库"
-        AddHandler Me.FormClosed, AddressOf Me.FrmBase_FormClosed
+        AddHandler Me.FormClosed, AddressOf Me.FrmSPRK_FormClosed
         CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dgvName, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dgvYP, System.ComponentModel.ISupportInitialize).EndInit()

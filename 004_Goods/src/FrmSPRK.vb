@@ -33,7 +33,7 @@ Partial Public Class FrmSPRK
         Me.Close()
     End Sub
 
-    Private Sub FrmBase_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub FrmSPRK_FormClosed(sender As Object, e As FormClosedEventArgs)
         ' Detach from FrmMain.UpdateStock so the event no longer calls into, or keeps hold of,
         ' this form after it closes.
         RemoveHandler FrmMain.UpdateStock, AddressOf UpdateStock

@@ -22,7 +22,7 @@ Public Class FrmWZRK
     Private report As GridppReport
     Private strValue4 As String
 
-    Private Sub tsbClose_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbClose.Click
+    Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 
@@ -30,7 +30,7 @@ Public Class FrmWZRK
     ''' <summary>
     ''' Leaving the name lookup grid hides it, so the list stays open only while it has focus.
     ''' </summary>
-    Private Sub dgvName_Leave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvName.Leave
+    Private Sub dgvName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvName.Leave
         dgvName.Visible = False
     End Sub
 End Class
