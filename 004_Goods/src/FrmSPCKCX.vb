@@ -136,7 +136,7 @@ Public Class FrmSPCKCX
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintBills(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Printing(False)
     End Sub
 
@@ -223,13 +223,13 @@ Public Class FrmSPCKCX
     End Sub
 
     Private Sub 显示明细ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示明细ToolStripMenuItem.Click
-        ToolStripButton13_Click(Nothing, Nothing)
+        ShowDetail(Nothing, Nothing)
     End Sub
 
     ''' <summary>
     ''' 显示明细：预览所选凭证的明细单
     ''' </summary>
-    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowDetail(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Printing(True)
     End Sub
 
