@@ -276,9 +276,7 @@ Public Class FrmSPCKCX
 
             Dim lst As New List(Of String)
 
-            Dim selectedCount As Integer = 0
             For Each dr As DataGridViewRow In dgv.SelectedRows
-                selectedCount = selectedCount + 1
                 Dim str As String = dr.Cells(2).Value.ToString
                 ' Several selected rows may share a voucher number; each number is queried only
                 ' once.
