@@ -136,7 +136,7 @@ Public Class FrmSPCKCX
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintBills(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Printing(False)
     End Sub
 
@@ -223,13 +223,13 @@ Public Class FrmSPCKCX
     End Sub
 
     Private Sub 显示明细ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示明细ToolStripMenuItem.Click
-        ToolStripButton13_Click(Nothing, Nothing)
+        ShowDetail(Nothing, Nothing)
     End Sub
 
     ''' <summary>
     ''' 显示明细：预览所选凭证的明细单
     ''' </summary>
-    Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowDetail(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Printing(True)
     End Sub
 
@@ -276,9 +276,7 @@ Public Class FrmSPCKCX
 
             Dim lst As New List(Of String)
 
-            Dim selectedCount As Integer = 0
             For Each dr As DataGridViewRow In dgv.SelectedRows
-                selectedCount = selectedCount + 1
                 Dim str As String = dr.Cells(2).Value.ToString
                 ' Several selected rows may share a voucher number; each number is queried only
                 ' once.
