@@ -131,8 +131,8 @@ Public Class FrmXMCX
     End Sub
 
     ''' <summary>Runs the query; a form member, as Control.Select hides a module function of that name.</summary>
-    Private Overloads Function [Select](ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Return CreateDataTable(sql, values)
+    Private Overloads Function [Select](ByVal sql As String) As DataTable
+        Return CreateDataTable(sql)
     End Function
 
 End Class
